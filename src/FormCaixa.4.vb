@@ -310,7 +310,7 @@ Partial Public Class FormCaixa
 
     End Sub
 
-    Private Sub DataGridView1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
 
 
         ''ABRIR datagridview1 de produtorecebido NA HORA DE TROCAR DE aCCESSO A DATAGRID SOLTO!
@@ -414,7 +414,7 @@ Partial Public Class FormCaixa
 
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
 
         flivre()
 
@@ -449,10 +449,10 @@ Partial Public Class FormCaixa
     End Sub
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        fecharVenda.ShowDialog()
+        fecharVenda2.ShowDialog()
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
         FillByProdToolStrip.Visible = False
         Label13.Visible = False
@@ -482,7 +482,7 @@ Partial Public Class FormCaixa
         Label9.Text = "Operador(a): " & StrConv(strLogin, VbStrConv.ProperCase)
     End Sub
 
-    Private Sub NdoCaixaTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NdoCaixaTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NdoCaixaTextBox1.TextChanged
         caixam.Text = "CAIXA " & NdoCaixaTextBox1.Text
         Label9.Text = "Operador(a): " & StrConv(strLogin, VbStrConv.ProperCase)
     End Sub
