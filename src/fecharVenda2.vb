@@ -226,6 +226,64 @@ Partial Public Class fecharVenda2
         txtrecebido.Select()
         txtrecebido.Focus()
     End Sub
+
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        txtformapagamento.Text = "Dinheiro"
+        txtrecebido.Select()
+        txtrecebido.Focus()
+    End Sub
+
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
+        txtrecebido_KeyDown(txtrecebido, New KeyEventArgs(Keys.F2))
+    End Sub
+
+    ''' <summary>
+    ''' Runs on every ShowDialog of the default instance, so it prepares each sale: the next sale
+    ''' id, the total from FormCaixa, till number, operator, discount and a clean screen.
+    ''' </summary>
+    Private Sub fecharVenda2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        FormCaixa.Timer_1.Stop()
+        organiza()
+        gravaid.Text = DataGridView1.CurrentCell.Value + 1
+        deletaLinha()
+
+        txtvalor.Text = FormCaixa.somado.Text
+        txtvalor1.Text = CDec(FormCaixa.somado.Text)
+        txtncaixa.Text = FormCaixa.NdoCaixaTextBox1.Text
+        ncaixa.Text = FormCaixa.NdoCaixaTextBox1.Text
+        txtoperador.Text = strLogin
+        If IsNumeric(FormCaixa.desconto.Text) AndAlso CDec(FormCaixa.desconto.Text) <> 0 Then
+            vldesconto.Text = FormCaixa.desconto.Text
+        Else
+            vldesconto.Text = "R$0,00"
+        End If
+
+        txtformapagamento.Text = "Dinheiro"
+        Label1.Text = "Forma de Pagamento: " & txtformapagamento.Text
+        txtrecebido.Text = ""
+        txtrecebido.ReadOnly = False
+        txttroco.Text = ""
+        lbltroco.Text = ""
+        Panel1.Visible = False
+        GroupBox1.Visible = True
+        GroupBox1.Enabled = True
+        txtvalor.ForeColor = Color.FromArgb(0, 0, 100)
+        txtrecebido.Select()
+    End Sub
+
+    Private Sub fecharVenda2_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        FormCaixa.Timer_1.Start()
+        ' FormCaixa adds the cart again on every F4, so the copy is dropped here.
+        Me.ListView1.Items.Clear()
+    End Sub
+
+    Private Sub fecharVenda2_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
+        ControlPaint.DrawBorder(e.Graphics, Me.ClientRectangle, Color.Red, ButtonBorderStyle.Solid)
+    End Sub
+
+    Private Sub txtvalor1_TextChanged(sender As Object, e As EventArgs) Handles txtvalor1.TextChanged
+        If IsNumeric(txtvalor1.Text) Then txtvalor.Text = CDec(txtvalor1.Text).ToString("C")
+    End Sub
 #End Region
 
 End Class
