@@ -42,6 +42,10 @@ Partial Public Class fecharVenda2
         sf.Alignment = StringAlignment.Far '//  Alinhar o texto a direita do StringFormat
         Dim sf2 As New StringFormat
         sf2.Alignment = StringAlignment.Center
+        ' Mono clips text in a layout rectangle on the printer page to a wrongly scaled rectangle,
+        ' so nothing would print; unclipped, the text lands where .NET draws it.
+        sf.FormatFlags = StringFormatFlags.NoClip
+        sf2.FormatFlags = StringFormatFlags.NoClip
         '----------------------- FINAL DA STRING FORMATADA --------------------------------------------------------------------
 
         '----------------------- FORMATANDO CAMPO ENDEREÇO --------------------------------------------------------------------
@@ -316,6 +320,10 @@ Partial Public Class fecharVenda2
         sf.Alignment = StringAlignment.Far '//  Alinhar o texto a direita do StringFormat
         Dim sf2 As New StringFormat
         sf2.Alignment = StringAlignment.Center
+        ' Mono clips text in a layout rectangle on the printer page to a wrongly scaled rectangle,
+        ' so nothing would print; unclipped, the text lands where .NET draws it.
+        sf.FormatFlags = StringFormatFlags.NoClip
+        sf2.FormatFlags = StringFormatFlags.NoClip
         '----------------------- FINAL DA STRING FORMATADA --------------------------------------------------------------------
 
         '----------------------- FORMATANDO CAMPO NOMES --------------------------------------------------------------------

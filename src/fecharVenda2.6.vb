@@ -29,6 +29,9 @@ Partial Class fecharVenda2
         numbers.Alignment = StringAlignment.Far
         Dim centro As New StringFormat
         centro.Alignment = StringAlignment.Center
+        ' Unclipped for Mono, as in PrintDocument1_PrintPage.
+        numbers.FormatFlags = StringFormatFlags.NoClip
+        centro.FormatFlags = StringFormatFlags.NoClip
         e.Graphics.DrawString(StrConv(FormCaixa.txtendereco.Text, VbStrConv.Uppercase), New Font("Microsoft Sans Serif", 9, FontStyle.Bold), Brushes.Black, 20, 15)
         e.Graphics.DrawString(StrConv(FormCaixa.EnderecoLabel1.Text, VbStrConv.Uppercase), New Font("Microsoft Sans Serif", 7, FontStyle.Regular), Brushes.Black, 20, 30)
         e.Graphics.DrawString(StrConv(FormCaixa.MaskedTextBox1.Text, VbStrConv.Uppercase), New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, 42)

@@ -243,6 +243,9 @@ Partial Public Class fecharVenda2
     ''' </summary>
     Private Sub fecharVenda2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         FormCaixa.Timer_1.Stop()
+        For Each b In Ligacoes(Me)
+            b.Control.CausesValidation = False
+        Next
         organiza()
         gravaid.Text = DataGridView1.CurrentCell.Value + 1
         deletaLinha()
@@ -280,6 +283,43 @@ Partial Public Class fecharVenda2
     Private Sub fecharVenda2_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
         ControlPaint.DrawBorder(e.Graphics, Me.ClientRectangle, Color.Red, ButtonBorderStyle.Solid)
     End Sub
+
+    ' Mono's BindingSource.AddNew leaves the position on the old row and the bound boxes showing its
+    ' values, its Validate/EndEdit never write the boxes into the row, and closing the form validates
+    ' every box (an empty number box then stops the close). So the boxes don't validate (Load), and
+    ' NovaLinha and Validate do here what .NET does: the new row becomes current with empty boxes,
+    ' and the boxes' text goes into the current row before EndEdit.
+    Private Sub NovaLinha(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles TvendasBindingSource.ListChanged, Tvendas2BindingSource.ListChanged, TcontasBindingSource.ListChanged
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Exit Sub
+        Dim bs = CType(sender, BindingSource)
+        If Not CType(bs.List(e.NewIndex), DataRowView).IsNew Then Exit Sub
+        bs.Position = e.NewIndex
+        For Each b In Ligacoes(Me)
+            If b.DataSource Is sender Then b.Control.Text = ""
+        Next
+    End Sub
+
+    Private Shadows Function Validate() As Boolean
+        For Each b In Ligacoes(Me)
+            Dim linha = TryCast(CType(b.DataSource, BindingSource).Current, DataRowView)
+            If linha Is Nothing Or b.Control.Text = "" Then Continue For
+            Dim campo = b.BindingMemberInfo.BindingField
+            Dim valor = Convert.ChangeType(b.Control.Text, linha.Row.Table.Columns(campo).DataType)
+            If Not valor.Equals(linha(campo)) Then linha(campo) = valor
+        Next
+        Return MyBase.Validate()
+    End Function
+
+    Private Iterator Function Ligacoes(pai As Control) As IEnumerable(Of Binding)
+        For Each c As Control In pai.Controls
+            For Each b As Binding In c.DataBindings
+                Yield b
+            Next
+            For Each b In Ligacoes(c)
+                Yield b
+            Next
+        Next
+    End Function
 
     Private Sub txtvalor1_TextChanged(sender As Object, e As EventArgs) Handles txtvalor1.TextChanged
         If IsNumeric(txtvalor1.Text) Then txtvalor.Text = CDec(txtvalor1.Text).ToString("C")
