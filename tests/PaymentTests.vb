@@ -38,10 +38,19 @@ Public Class PaymentTests
                                                               End Sub)))
     End Sub
 
-    ' F4 in the till opens the payment screen; pay runs on it and the call returns when it has closed.
+    ' F4 in the till opens the payment screen; pay runs on it once it shows (the posted call runs in its modal loop),
+    ' and this returns when it has closed.
     Private Shared Sub Pay(cx As FormCaixa, pay As Action(Of fecharVenda2))
         failure = Nothing
-        OnDialog("fecharVenda2", Sub(f) pay(CType(f, fecharVenda2)))
+        cx.BeginInvoke(New Action(Sub()
+                                      Dim f = Forms.fecharVenda2
+                                      Try
+                                          pay(f)
+                                      Catch ex As Exception
+                                          failure = ex
+                                          f.Close()
+                                      End Try
+                                  End Sub))
         Ui.Key(cx.codigodoproduto, Keys.F4)
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
@@ -170,10 +179,10 @@ Public Class PaymentTests
         OnDialog("parcelas", Sub(d) CType(d, parcelas).Button2.PerformClick())
         Pay(cx, Sub(f)
                     Ui.Key(f.txtrecebido, Keys.F2)
-                    after = Forms.parcelas.TextBox1.Text & "|" & f.txtrecebido.ReadOnly
+                    after = Forms.parcelas.TextBox1.Text & "|" & f.txtrecebido.Text
                     Ui.Key(f.txtrecebido, Keys.Escape)
                 End Sub)
-        Assert.Equal("-1|False", after)
+        Assert.Equal("-1|", after)
         Assert.Empty(Rows("SELECT * FROM tvendas"))
         Assert.Equal(2, cx.ListView1.Items.Count)
     End Sub
