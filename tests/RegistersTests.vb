@@ -1,0 +1,292 @@
+' The registers (users, employees, suppliers), opened from the admin area's tab buttons after logging in as adm.
+Imports System.Runtime.ExceptionServices
+
+Public Class RegistersTests
+
+    ' Clicks the admin area's button that opens a register as a dialog, and drives that dialog with act once it shows.
+    ' A failure inside the dialog closes it and is raised here.
+    Private Shared Sub Drive(opener As Button, name As String, act As Action(Of Form))
+        Dim err As Exception = Nothing
+        Dialogs.OnForm(name, Sub(f) f.BeginInvoke(New Action(
+            Sub()
+                Try
+                    act(f)
+                Catch ex As Exception
+                    err = ex
+                    f.Close()
+                End Try
+            End Sub)))
+        opener.PerformClick()
+        If err IsNot Nothing Then ExceptionDispatchInfo.Capture(err).Throw()
+    End Sub
+
+    ' The user types into a field and leaves it.
+    Private Shared Sub Type(c As Control, text As String)
+        c.Focus()
+        c.Text = text
+        c.FindForm().Validate()
+    End Sub
+
+    Private Shared Function Adm() As frmAdm
+        App.Start()
+        App.Login("adm", "adm")
+        Return Forms.frmAdm
+    End Function
+
+    ' ---- Users (usuarios)
+
+    <Fact>
+    Public Sub RegisterUserStoresTheRowAndTheNewUserLogsIn()
+        Dim a = Adm()
+        Drive(a.teste, "cadastro", Sub(f)
+                                       Dim c = CType(f, cadastro)
+                                       Assert.Equal("Administrador", c.PerfilComboBox.Text)
+                                       Type(c.LoginTextBox, "MARIA")
+                                       Type(c.SenhaTextBox, "m123")
+                                       Type(c.EstabelecimentonomeTextBox, "Mercado Central")
+                                       Type(c.CnpjTextBox, "12.345.678/0001-90")
+                                       c.TipoComboBox.SelectedIndex = 1
+                                       Type(c.EnderecoTextBox, "Rua A, 10")
+                                       c.salvar.PerformClick()
+                                       Assert.Contains("Novo Usuário MARIA Cadastrado", Dialogs.Last())
+                                       Assert.Equal("", c.LoginTextBox.Text)
+                                       c.Button1.PerformClick()
+                                   End Sub)
+        Dim t = Db.Table("SELECT senha, perfil, estabelecimentonome, cnpj, tipo, endereco FROM usuarios WHERE login = 'MARIA'")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal({"m123", "Administrador", "Mercado Central", "12.345.678/0001-90", "Pessoa Jurídica", "Rua A, 10"},
+                     t.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
+        Assert.Equal(3, a.SistemaDataSet.usuarios.Rows.Count)
+        App.Login("MARIA", "m123")
+        Assert.Equal("MARIA", mdl.strLogin)
+    End Sub
+
+    <Fact>
+    Public Sub RegisterUserRefusesAnEmptyLoginOrPassword()
+        Dim a = Adm()
+        Drive(a.teste, "cadastro", Sub(f)
+                                       Dim c = CType(f, cadastro)
+                                       Type(c.SenhaTextBox, "x1")
+                                       c.salvar.PerformClick()
+                                       Assert.Contains("Insira um Login", Dialogs.Last())
+                                       Type(c.SenhaTextBox, "")
+                                       Type(c.LoginTextBox, "JOAO")
+                                       c.salvar.PerformClick()
+                                       Assert.Contains("Insira uma Senha", Dialogs.Last())
+                                       Type(c.LoginTextBox, "")
+                                       c.salvar.PerformClick()
+                                       Assert.Contains("Verifique os Campos", Dialogs.Last())
+                                       c.Button1.PerformClick()
+                                   End Sub)
+        Assert.Equal(2L, Db.Scalar("SELECT COUNT(*) FROM usuarios"))
+    End Sub
+
+    <Fact>
+    Public Sub EditUserChangesTheRowAndShowsOrHidesThePassword()
+        Dim a = Adm()
+        Drive(a.Button3, "feditar", Sub(f)
+                                        Dim c = CType(f, feditar)
+                                        c.ToolStripButton3.PerformClick()
+                                        Assert.Equal("PDV", c.LoginTextBox.Text.ToUpper())
+                                        Assert.Equal("•"c, c.SenhaTextBox.PasswordChar)
+                                        c.sim.Checked = True
+                                        Assert.Equal(ChrW(0), c.SenhaTextBox.PasswordChar)
+                                        c.nao.Checked = True
+                                        Assert.Equal("•"c, c.SenhaTextBox.PasswordChar)
+                                        Type(c.SenhaTextBox, "novo")
+                                        Type(c.EnderecoTextBox, "Av. B, 2")
+                                        c.salvar.PerformClick()
+                                        Assert.Contains("Gravados no Sistema", Dialogs.Last())
+                                        c.Button3.PerformClick()
+                                    End Sub)
+        Dim t = Db.Table("SELECT senha, endereco FROM usuarios WHERE perfil = 'Operador'")
+        Assert.Equal({"novo", "Av. B, 2"}, t.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
+        Assert.Equal("Av. B, 2", a.SistemaDataSet.usuarios.Rows(1)("endereco"))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteUserAsksAndOnlyYesRemovesTheRow()
+        Dim a = Adm()
+        Db.Exec("INSERT INTO usuarios (login, senha, perfil) VALUES (?, ?, ?)", "JOSE", "j1", "Operador")
+        Drive(a.Button2, "fexcluir", Sub(f)
+                                         Dim c = CType(f, fexcluir)
+                                         c.BindingNavigatorMoveLastItem.PerformClick()
+                                         Assert.Equal("JOSE", c.LoginTextBox.Text)
+                                         Dialogs.Answer("No")
+                                         c.confirmarexclusao.PerformClick()
+                                         Assert.Contains("Permanece Ativo", Dialogs.Last())
+                                         Assert.Equal(3L, Db.Scalar("SELECT COUNT(*) FROM usuarios"))
+                                         Dialogs.Answer("Yes")
+                                         c.confirmarexclusao.PerformClick()
+                                         Assert.Contains("Excluído Com Suecesso", Dialogs.Last())
+                                         c.Button3.PerformClick()
+                                     End Sub)
+        Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM usuarios WHERE login = 'JOSE'"))
+        Assert.Equal(2, a.SistemaDataSet.usuarios.Rows.Count)
+    End Sub
+
+    ' ---- Employees (tfuncionarios)
+
+    <Fact>
+    Public Sub RegisterEmployeeStoresTheRow()
+        Dim a = Adm()
+        Drive(a.Button5, "funcCadastro", Sub(f)
+                                             Dim c = CType(f, funcCadastro)
+                                             Type(c.NomeTextBox, "Ana Souza")
+                                             Type(c.CargoTextBox, "Caixa")
+                                             Type(c.EnderecoTextBox, "Rua C, 3")
+                                             c.AdmissaoDateTimePicker.Focus()
+                                             c.AdmissaoDateTimePicker.Value = New Date(2024, 3, 1)
+                                             Type(c.MaskedTextBox1, "1133334444")
+                                             Type(c.SalárioTextBox, "2500,50")
+                                             c.salvar.PerformClick()
+                                             Assert.Contains("Funcionário Ana Souza Cadastrado", Dialogs.Last())
+                                             c.Button1.PerformClick()
+                                         End Sub)
+        Dim t = Db.Table("SELECT nome, cargo, endereco, admissao, telefone, ""salário"" FROM tfuncionarios")
+        Assert.Equal(1, t.Rows.Count)
+        Dim r = t.Rows(0)
+        Assert.Equal({"Ana Souza", "Caixa", "Rua C, 3", "(11) 3333-4444"}, {r(0), r(1), r(2), r(4)}.Select(Function(x) CStr(x)).ToArray())
+        Assert.Equal(New Date(2024, 3, 1), CDate(r(3)).Date)
+        Assert.Equal(2500.5, CDbl(r(5)))
+        Assert.Equal(1, a.TfuncionariosDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(x) Not x.IsNewRow))
+    End Sub
+
+    <Fact>
+    Public Sub RegisterEmployeeRefusesAnEmptyName()
+        Dim a = Adm()
+        Drive(a.Button5, "funcCadastro", Sub(f)
+                                             Dim c = CType(f, funcCadastro)
+                                             Type(c.CargoTextBox, "Caixa")
+                                             c.salvar.PerformClick()
+                                             Assert.Contains("Insira Um Nome Para o Funcionário", Dialogs.Last())
+                                             c.Button1.PerformClick()
+                                         End Sub)
+        Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM tfuncionarios"))
+    End Sub
+
+    <Fact>
+    Public Sub EditEmployeeChangesTheRow()
+        Dim a = Adm()
+        Db.Exec("INSERT INTO tfuncionarios (nome, cargo, admissao) VALUES (?, ?, ?)", "Ana", "Caixa", New Date(2024, 3, 1))
+        Db.Exec("INSERT INTO tfuncionarios (nome, cargo, admissao) VALUES (?, ?, ?)", "Beto", "Repositor", New Date(2023, 5, 2))
+        Drive(a.Button1, "funcieditar", Sub(f)
+                                            Dim c = CType(f, funcieditar)
+                                            Assert.False(c.AdmissaoDateTimePicker.Enabled)
+                                            c.ToolStripButton3.PerformClick()
+                                            Assert.Equal("Beto", c.NomeTextBox.Text)
+                                            c.sim.Checked = True
+                                            Assert.True(c.AdmissaoDateTimePicker.Enabled)
+                                            Type(c.CargoTextBox, "Gerente")
+                                            Type(c.SalárioTextBox, "3100")
+                                            c.salvar.PerformClick()
+                                            Assert.Contains("Foram Gravados no Sistema", Dialogs.Last())
+                                            c.Button1.PerformClick()
+                                        End Sub)
+        Dim t = Db.Table("SELECT nome, cargo, ""salário"" FROM tfuncionarios ORDER BY matricula")
+        Assert.Equal("Caixa", t.Rows(0)("cargo"))
+        Assert.Equal("Gerente", t.Rows(1)("cargo"))
+        Assert.Equal(3100.0, CDbl(t.Rows(1)(2)))
+        Assert.Equal("Gerente", a.SistemaDataSet.tfuncionarios.Rows(1)("cargo"))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteEmployeeAsksAndOnlyYesRemovesTheRow()
+        Dim a = Adm()
+        Db.Exec("INSERT INTO tfuncionarios (nome, cargo, admissao) VALUES (?, ?, ?)", "Ana", "Caixa", New Date(2024, 3, 1))
+        Db.Exec("INSERT INTO tfuncionarios (nome, cargo, admissao) VALUES (?, ?, ?)", "Beto", "Repositor", New Date(2023, 5, 2))
+        Drive(a.Button4, "funciexcluir", Sub(f)
+                                             Dim c = CType(f, funciexcluir)
+                                             c.ToolStripButton4.PerformClick()
+                                             Assert.Equal("Beto", c.NomeTextBox.Text)
+                                             Dialogs.Answer("No")
+                                             c.salvar.PerformClick()
+                                             Assert.Contains("Permanece Cadastrado", Dialogs.Last())
+                                             Assert.Equal(2L, Db.Scalar("SELECT COUNT(*) FROM tfuncionarios"))
+                                             Dialogs.Answer("Yes")
+                                             c.salvar.PerformClick()
+                                             Assert.Contains("O Funcionário Foi Excluído", Dialogs.Last())
+                                             c.Button1.PerformClick()
+                                         End Sub)
+        Assert.Equal({"Ana"}, Db.Table("SELECT nome FROM tfuncionarios").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
+        Assert.Equal(1, a.TfuncionariosDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(x) Not x.IsNewRow))
+    End Sub
+
+    ' ---- Suppliers (tfornecedores)
+
+    <Fact>
+    Public Sub RegisterSupplierStoresTheRow()
+        Dim a = Adm()
+        Drive(a.Button9, "frmFornecedores", Sub(f)
+                                                Dim c = CType(f, frmFornecedores)
+                                                Type(c.EmpresaTextBox, "Distribuidora Sul")
+                                                Type(c.ResponsavelTextBox, "Carlos")
+                                                Type(c.TelefoneTextBox, "(11) 4444-5555")
+                                                Type(c.SegmentoTextBox, "Bebidas")
+                                                c.salvar.PerformClick()
+                                                Assert.Contains("O Fornecedor Distribuidora Sul Foi Cadastrado", Dialogs.Last())
+                                                c.Button1.PerformClick()
+                                            End Sub)
+        Dim t = Db.Table("SELECT empresa, responsavel, telefone, segmento FROM tfornecedores")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal({"Distribuidora Sul", "Carlos", "(11) 4444-5555", "Bebidas"}, t.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
+        Assert.Equal(1, a.TfornecedoresDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(x) Not x.IsNewRow))
+    End Sub
+
+    <Fact>
+    Public Sub RegisterSupplierRefusesAnEmptyCompany()
+        Dim a = Adm()
+        Drive(a.Button9, "frmFornecedores", Sub(f)
+                                                Dim c = CType(f, frmFornecedores)
+                                                Type(c.ResponsavelTextBox, "Carlos")
+                                                c.salvar.PerformClick()
+                                                Assert.Contains("Insira Um Nome Antes de Salvar", Dialogs.Last())
+                                                c.Button1.PerformClick()
+                                            End Sub)
+        Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM tfornecedores"))
+    End Sub
+
+    <Fact>
+    Public Sub EditSupplierChangesTheRow()
+        Dim a = Adm()
+        Db.Exec("INSERT INTO tfornecedores (empresa, responsavel, segmento) VALUES (?, ?, ?)", "Alfa", "Rui", "Limpeza")
+        Db.Exec("INSERT INTO tfornecedores (empresa, responsavel, segmento) VALUES (?, ?, ?)", "Beta", "Lia", "Frios")
+        Drive(a.Button7, "frmFornecEd", Sub(f)
+                                            Dim c = CType(f, frmFornecEd)
+                                            c.ToolStripButton4.PerformClick()
+                                            Assert.Equal("Beta", c.EmpresaTextBox.Text)
+                                            Type(c.ResponsavelTextBox, "Lia Costa")
+                                            Type(c.TelefoneTextBox, "(21) 2222-3333")
+                                            c.salvar.PerformClick()
+                                            Assert.Contains("Os Dados do Fornecedor Beta Foram Gravados", Dialogs.Last())
+                                            c.Button1.PerformClick()
+                                        End Sub)
+        Dim t = Db.Table("SELECT responsavel, telefone, segmento FROM tfornecedores WHERE empresa = 'Beta'")
+        Assert.Equal({"Lia Costa", "(21) 2222-3333", "Frios"}, t.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
+        Assert.Equal("Rui", Db.Scalar("SELECT responsavel FROM tfornecedores WHERE empresa = 'Alfa'"))
+        Assert.Equal("Lia Costa", a.SistemaDataSet.tfornecedores.FindByempresa("Beta")("responsavel"))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteSupplierAsksAndOnlyYesRemovesTheRow()
+        Dim a = Adm()
+        Db.Exec("INSERT INTO tfornecedores (empresa, responsavel, segmento) VALUES (?, ?, ?)", "Alfa", "Rui", "Limpeza")
+        Db.Exec("INSERT INTO tfornecedores (empresa, responsavel, segmento) VALUES (?, ?, ?)", "Beta", "Lia", "Frios")
+        Drive(a.Button8, "frmFornecEx", Sub(f)
+                                            Dim c = CType(f, frmFornecEx)
+                                            c.ToolStripButton4.PerformClick()
+                                            Assert.Equal("Beta", c.EmpresaTextBox.Text)
+                                            Dialogs.Answer("No")
+                                            c.salvar.PerformClick()
+                                            Assert.Contains("Permanece Ativo", Dialogs.Last())
+                                            Assert.Equal(2L, Db.Scalar("SELECT COUNT(*) FROM tfornecedores"))
+                                            Dialogs.Answer("Yes")
+                                            c.salvar.PerformClick()
+                                            Assert.Contains("Excluído Com Suecesso", Dialogs.Last())
+                                            c.Button1.PerformClick()
+                                        End Sub)
+        Assert.Equal("Alfa", Db.Scalar("SELECT group_concat(empresa) FROM tfornecedores"))
+        Assert.Equal(1, a.TfornecedoresDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(x) Not x.IsNewRow))
+    End Sub
+
+End Class
