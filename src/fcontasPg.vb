@@ -162,6 +162,8 @@ Public Class fcontasPg
 
             Dim valor = CDec(Me.ValorliquidoTextBox.Text())
             Me.Validate()
+            ' Under Mono Validate and EndEdit take no field into the row: each field is written to it here.
+            For Each b As Binding In Me.Tcontas1BindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
             Me.Tcontas1BindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
             MsgBox("Conta A Pagar Cadastrada com Sucesso." & Chr(10) & Chr(10) & "Veja os Dados:" & Chr(10) & "Descrição da Conta: " & Me.cmbComponentes.Text() & Chr(10) & "Tipo / Status: A Pagar (Em Aberto)" & Chr(10) & "Data de Vencimento: " & Me.VencimentoDateTimePicker.Text() & Chr(10) & "Valor a Pagar: " & valor.ToString("C"), MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
@@ -232,6 +234,7 @@ Public Class fcontasPg
         ComboFormaPagamento.Visible = True
         cmbComponentes.Visible = True
         cmbComponentes.Select()
+        Me.BeginInvoke(New MethodInvoker(AddressOf mostraNovaConta))
 
         ' Saving, closing and the toolbar stay disabled until the entry is saved.
         ' ValorliquidoTextBox_TextChanged turns salvar back on once an amount is typed.
@@ -243,6 +246,18 @@ Public Class fcontasPg
         Me.ToolStripButton3.Enabled = False
         Me.Button2.Enabled = False
 
+    End Sub
+
+    ''' <summary>
+    ''' Runs after the navigator's AddNew, which under Mono leaves the position on the old row: the entry moves to
+    ''' the new row and shows its fields. A blank due date can't be shown in the picker; it keeps Today.
+    ''' </summary>
+    Private Sub mostraNovaConta()
+        Try
+            Me.Tcontas1BindingSource.MoveLast()
+        Catch
+        End Try
+        For Each b As Binding In Me.Tcontas1BindingSource.CurrencyManager.Bindings : Try : b.ReadValue() : Catch : End Try : Next
     End Sub
 
     Private Sub verifica()

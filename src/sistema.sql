@@ -219,3 +219,13 @@ CREATE TABLE banco (
 
 INSERT INTO usuarios (login, senha, perfil) VALUES ('adm', 'adm', 'Administrador');
 INSERT INTO usuarios (login, senha, perfil) VALUES ('pdv', 'pdv', 'Operador');
+
+-- The expense kinds that the bill form (fcontasPg) offers as a bill's description; no screen of the program fills this table.
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Aluguel');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Água');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Energia Elétrica');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Telefone e Internet');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Salários');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Impostos');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Fornecedores');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Outras Despesas');

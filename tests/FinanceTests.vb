@@ -1,0 +1,92 @@
+' Finance: the admin area's Financeiro tab (logged in as adm) opens bills payable, the bills and receivables reports,
+' the sales per operator and the cards; each form opens with Show.
+Public Class FinanceTests
+
+    Private Shared Function Open(Of T As Form)(pick As Func(Of frmAdm, Button)) As T
+        App.Login("adm", "adm")
+        Dim a = Forms.frmAdm
+        a.TabControl1.SelectedTab = a.TabPage3
+        Ui.Pump(50)
+        pick(a).PerformClick()
+        Ui.Pump(200)
+        Return Application.OpenForms.OfType(Of T)().Single(Function(f) f.Visible)
+    End Function
+
+    ' The user goes into a field and types; leaving it hands the value to the row.
+    Private Shared Sub Type(c As Control, text As String)
+        c.Focus()
+        c.Text = text
+    End Sub
+
+    Private Shared Sub Click(b As Button)
+        b.Focus()
+        b.PerformClick()
+        Ui.Pump(100)
+    End Sub
+
+    Private Shared Function Said(text As String) As Boolean
+        Return Dialogs.Shown.Any(Function(s) s.Contains(text))
+    End Function
+
+    Private Shared Sub Bill(situacao As String, descricao As String, valor As Double, vencimento As Date)
+        Db.Exec("INSERT INTO tcontas1 (situacao, descricao, classificacao, valorliquido, valorfaturado, formaPagamento, vencimento, forma1, forma2) VALUES (?, ?, 'A Pagar', ?, ?, 'Dinheiro', ?, ?, ?)",
+                situacao, descricao, valor, If(situacao = "Pago", CObj(valor), DBNull.Value), vencimento, CStr(vencimento.Year), vencimento.Month)
+    End Sub
+
+    Private Shared Function Column(g As DataGridView, name As String) As String()
+        Return g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(name).Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub BillsPayableTotalsRegisterPayAndFilters()
+        App.Start()
+        Bill("Aberto", "Aluguel", 100, Today)
+        Bill("Pago", "Água", 40, Today)
+        Bill("Aberto", "Impostos", 70, Today.AddMonths(1))
+        Dim f = Open(Of fcontasPg)(Function(a) a.Button12)
+        ' The month's totals: all, open, paid.
+        Assert.Equal({"R$ 140,00", "R$ 100,00", "R$ 40,00"}, {f.TextBox3.Text, f.TextBox4.Text, f.TextBox5.Text})
+
+        ' Register a bill due today.
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Ui.Pump(100)
+        f.cmbComponentes.SelectedIndex = f.cmbComponentes.FindStringExact("Energia Elétrica")
+        f.ComboFormaPagamento.SelectedIndex = f.ComboFormaPagamento.FindStringExact("Cartão (Débito)")
+        Type(f.ValorliquidoTextBox, "150,50")
+        f.VencimentoDateTimePicker.Focus()
+        f.VencimentoDateTimePicker.Value = Today
+        f.VencimentoDateTimePicker.Checked = True
+        Type(f.ObservacoesTextBox, "conta da loja")
+        Click(f.salvar)
+        Assert.True(Said("Conta A Pagar Cadastrada com Sucesso"))
+        Dim t = Db.Table("SELECT situacao, classificacao, valorliquido, formaPagamento, vencimento, observacoes, forma1, forma2 FROM tcontas1 WHERE descricao = 'Energia Elétrica'")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal({"Aberto", "A Pagar", "150,5", "Cartão (Débito)", CStr(Today), "conta da loja", CStr(Today.Year), CStr(Today.Month)},
+                     t.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
+        Assert.Equal({"R$ 290,50", "R$ 250,50", "R$ 40,00"}, {f.TextBox3.Text, f.TextBox4.Text, f.TextBox5.Text})
+
+        ' Pay the selected bill; a paid one is refused.
+        Dim g = f.Tcontas1DataGridView
+        g.CurrentCell = g.Rows(Array.IndexOf(Column(g, "DataGridViewTextBoxColumn3"), "Aluguel")).Cells(1)
+        f.ToolStripButton2.PerformClick()
+        Ui.Pump(100)
+        Assert.True(Said("Você Informou o Pagamento da Conta ""Aluguel"""))
+        Assert.Equal({"Pago", "100"}, Db.Table("SELECT situacao, valorfaturado FROM tcontas1 WHERE descricao = 'Aluguel'").Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
+        Assert.Equal({"R$ 290,50", "R$ 150,50", "R$ 140,00"}, {f.TextBox3.Text, f.TextBox4.Text, f.TextBox5.Text})
+        g.CurrentCell = g.Rows(Array.IndexOf(Column(g, "DataGridViewTextBoxColumn3"), "Água")).Cells(1)
+        f.ToolStripButton2.PerformClick()
+        Ui.Pump(100)
+        Assert.True(Said("Esta Conta Não Aparece Como Aberta"))
+
+        ' Open bills only; this month's open bills.
+        f.ToolStripButton1.PerformClick()
+        Assert.Equal({"Impostos", "Energia Elétrica"}, Column(g, "DataGridViewTextBoxColumn3").OrderByDescending(Function(s) s.Length <> 16).ToArray())
+        f.ToolStripButton3.PerformClick()
+        Assert.Equal({"Energia Elétrica"}, Column(g, "DataGridViewTextBoxColumn3"))
+
+        Click(f.Button1)
+        Assert.False(f.Visible)
+        Assert.Equal(4L, Db.Scalar("SELECT COUNT(*) FROM tcontas1"))
+    End Sub
+
+End Class
