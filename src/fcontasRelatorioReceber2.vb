@@ -21,6 +21,9 @@ Public Class fcontasRelatorioReceber2
 
     Private Sub fcontasRelatorioReceber2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
+        ' The hidden users grid is only read. Under Mono a grid with a new-user row starts a new user when the rows
+        ' arrive and then keeps stale rows after each refill, so it gets no new-user row.
+        Me.UsuariosDataGridView.AllowUserToAddRows = False
         Me.UsuariosTableAdapter.Fill(Me.SistemaDataSet.usuarios)
         Me.TcontasTableAdapter.Fill(Me.SistemaDataSet.tcontas)
         Me.TcartaoTableAdapter.Fill(Me.SistemaDataSet.tcartao)

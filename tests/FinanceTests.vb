@@ -2,8 +2,9 @@
 ' the sales per operator and the cards; each form opens with Show.
 Public Class FinanceTests
 
+    ' Clicks a button of the Financeiro tab (logging in as adm first if the admin area isn't open) and returns the form shown.
     Private Shared Function Open(Of T As Form)(pick As Func(Of frmAdm, Button)) As T
-        App.Login("adm", "adm")
+        If Not Forms.frmAdm.Visible Then App.Login("adm", "adm")
         Dim a = Forms.frmAdm
         a.TabControl1.SelectedTab = a.TabPage3
         Ui.Pump(50)
@@ -87,6 +88,60 @@ Public Class FinanceTests
         Click(f.Button1)
         Assert.False(f.Visible)
         Assert.Equal(4L, Db.Scalar("SELECT COUNT(*) FROM tcontas1"))
+    End Sub
+
+    <Fact>
+    Public Sub BillsAndReceivablesReportsListTheRowsOfTheirTables()
+        App.Start()
+        Bill("Aberto", "Aluguel", 100, Today)
+        Bill("Pago", "Água", 40, Today.AddMonths(-1))
+        Db.Exec("INSERT INTO tcontas (descricao, classificacao, valorliquido, valorfaturado, forma, forma2, ""Mês"", vencimento, situacao, formaPagamento, bandeira) VALUES ('Venda em Cartão (Crédito) - Visa', 'A Receber', 50, 48.5, ?, ?, 'Março', ?, 'Fechado', 'Cartão (Crédito)', 'Visa')",
+                CStr(Today.Year), 3, New Date(Today.Year, 3, 10))
+        Dim pagar = Open(Of relatorioDetalhado)(Function(a) a.Button10)
+        Dim g = Ui.Find(Of DataGridView)(pagar.ReportViewer1, "DataSet1")
+        Assert.Equal({"Aluguel", "Água"}, Column(g, "descricao"))
+        Assert.Equal({"Aberto", "Pago"}, Column(g, "situacao"))
+        Assert.Equal({"100", "40"}, Column(g, "valorliquido"))
+        Dim receber = Open(Of relatorioaReceber)(Function(a) a.Button16)
+        g = Ui.Find(Of DataGridView)(receber.ReportViewer1, "DataSet1")
+        Assert.Equal({"Venda em Cartão (Crédito) - Visa"}, Column(g, "descricao"))
+        Assert.Equal({"48,5"}, Column(g, "valorfaturado"))
+        Assert.Equal({"Março"}, Column(g, "Mês"))
+    End Sub
+
+    <Fact>
+    Public Sub SalesPerOperatorTotalsOneOperatorsSalesAndMonthlyTotals()
+        App.Start()
+        Dim y = Today.Year
+        Db.Exec("INSERT INTO usuarios (login, senha, perfil) VALUES ('maria', 'm1', 'Operador')")
+        For Each v In {New With {.op = "pdv", .d = New Date(y, 1, 10), .v = 10.0}, New With {.op = "pdv", .d = New Date(y, 3, 5), .v = 5.5},
+                       New With {.op = "pdv", .d = New Date(y - 1, 3, 5), .v = 100.0}, New With {.op = "maria", .d = New Date(y, 2, 20), .v = 30.0},
+                       New With {.op = "maria", .d = New Date(y, 3, 15), .v = 7.0}, New With {.op = "adm", .d = New Date(y, 2, 1), .v = 1000.0}}
+            Db.Exec("INSERT INTO tvendas2 (data, valor, status, ncaixa, operador, formapagamento, parcelas) VALUES (?, ?, 'Fechado', 1, ?, 'Dinheiro', '1')", v.d, v.v, v.op)
+        Next
+        Dim f = Open(Of fcontasRelatorioReceber2)(Function(a) a.btnContasR)
+        ' Each operator's total of all sales (administrators aren't listed).
+        Dim g = f.DataGridView1
+        Assert.Equal({"pdv", "maria"}, Column(g, "Operadores"))
+        Assert.Equal({"R$ 115,50", "R$ 37,00"}, Column(g, "Histórico de Vendas"))
+
+        ' One operator's sales.
+        f.cmbComponentes.SelectedIndex = f.cmbComponentes.FindStringExact("maria")
+        Assert.Equal("maria", f.OperadorToolStripTextBox.Text)
+        f.ToolStripButton2.PerformClick()
+        Assert.Equal({"30", "7"}, Column(f.Tvendas2DataGridView, "DataGridViewTextBoxColumn32"))
+
+        ' The operator's twelve monthly totals of this year, January to December.
+        f.cmbComponentes.SelectedIndex = f.cmbComponentes.FindStringExact("pdv")
+        f.ToolStripButton3.PerformClick()
+        Dim months = {f.TextBox4, f.TextBox11, f.TextBox3, f.TextBox14, f.TextBox10, f.TextBox5, f.TextBox2, f.TextBox13, f.TextBox12, f.TextBox9, f.TextBox1, f.TextBox8}
+        Assert.Equal({"R$ 10,00", "R$ 0,00", "R$ 5,50"}.Concat(Enumerable.Repeat("R$ 0,00", 9)), months.Select(Function(t) t.Text))
+        Assert.Contains("pdv", f.GroupBox2.Text)
+
+        ' "Mostrar Administradores" lists the administrators' sales too.
+        f.checkMostrar.Checked = True
+        Assert.Equal({"adm", "pdv", "maria"}, Column(g, "Operadores"))
+        Assert.Equal("R$ 1.000,00", g.Rows(0).Cells(1).Value)
     End Sub
 
 End Class
