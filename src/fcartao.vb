@@ -49,6 +49,8 @@ Public Class fcartao
             TxparceladoTextBox.Text = TxparceladoMTextBox.Text / 100
 
             Me.Validate()
+            ' Under Mono Validate and EndEdit take no field into the row: each field is written to it here.
+            For Each b As Binding In Me.TcartaoBindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
             ' EndEdit pulls every bound control's text into the current row, so the fractions set
             ' above must come first or the old values are saved.
             Me.TcartaoBindingSource.EndEdit()
@@ -142,6 +144,8 @@ Public Class fcartao
         ' Refilling first discards any pending unsaved new row before a blank one is added.
         Me.TcartaoTableAdapter.Fill(Me.SistemaDataSet.tcartao)
         Me.TcartaoBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row.
+        Me.TcartaoBindingSource.MoveLast()
         BandeiraTextBox.Enabled = True
         TipoTextBox.Enabled = True
         TxjurosTextBox.Enabled = True

@@ -144,4 +144,52 @@ Public Class FinanceTests
         Assert.Equal("R$ 1.000,00", g.Rows(0).Cells(1).Value)
     End Sub
 
+    <Fact>
+    Public Sub CardsRegisterEditDeleteAndRefuseAnEmptyBrand()
+        App.Start()
+        Dim f = Open(Of fcartao)(Function(a) a.btncartao)
+        Dim card = Function(b As String) Db.Table("SELECT tipo, txjuros, txparcelado, txjurosM, txparceladoM FROM tcartao WHERE bandeira = ?", b)
+        ' A brand or type left empty is refused.
+        Click(f.Button4)
+        Type(f.TipoTextBox, "Crédito")
+        Click(f.salvar)
+        Assert.True(Said("Informe a Bandeira e o Tipo do Cartão"))
+        Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM tcartao"))
+
+        ' Register: the rates typed in % are stored as fractions.
+        For Each c In {({"Visa", "Crédito", "2,5", "3,9"}), ({"Maestro", "Débito", "1,2", "0"})}
+            Click(f.Button4)
+            Type(f.BandeiraTextBox, c(0))
+            Type(f.TipoTextBox, c(1))
+            Type(f.TxjurosMTextBox, c(2))
+            Type(f.TxparceladoMTextBox, c(3))
+            Click(f.salvar)
+            Assert.True(Said("O Cartão " & c(0) & " Foi Cadastrado no Sistema"))
+        Next
+        Dim t = card("Visa")
+        Assert.Equal({"Crédito", "0,025", "0,039", "2,5", "3,9"}, t.Rows(0).ItemArray.Select(Function(x) If(TypeOf x Is Double, CStr(Math.Round(x, 6)), CStr(x))).ToArray())
+        Assert.Equal(2, f.TcartaoDataGridView.Rows.Count)
+
+        ' Edit: unlock the fields, pick the card in the grid, change it.
+        Click(f.Button3)
+        Dim g = f.TcartaoDataGridView
+        g.CurrentCell = g.Rows(Array.IndexOf(Column(g, "DataGridViewTextBoxColumn1"), "Maestro")).Cells(0)
+        Type(f.TxjurosMTextBox, "1,5")
+        Click(f.salvar)
+        Assert.Equal(0.015, Math.Round(CDbl(card("Maestro").Rows(0)("txjuros")), 6))
+        Assert.Equal(0.025, Math.Round(CDbl(card("Visa").Rows(0)("txjuros")), 6))
+
+        ' Delete the selected card after Yes; No keeps it.
+        g.CurrentCell = g.Rows(Array.IndexOf(Column(g, "DataGridViewTextBoxColumn1"), "Maestro")).Cells(0)
+        Dialogs.Answer("No")
+        Click(f.Button2)
+        Assert.True(Said("Você Decidiu Abortar a Exclusão"))
+        Dialogs.Answer("Yes")
+        Click(f.Button2)
+        Assert.True(Said("O Cartão Maestro Foi Excluído"))
+        Assert.Equal({"Visa"}, Db.Table("SELECT bandeira FROM tcartao").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
+        Click(f.Button1)
+        Assert.False(f.Visible)
+    End Sub
+
 End Class
