@@ -245,6 +245,8 @@ Public Class fcontasPg
         Me.ToolStripButton2.Enabled = False
         Me.ToolStripButton3.Enabled = False
         Me.Button2.Enabled = False
+        ' Button2, shown after a payment, sits over salvar.
+        Me.Button2.Visible = False
 
     End Sub
 

@@ -19,7 +19,9 @@ Public Class FinanceTests
         c.Text = text
     End Sub
 
+    ' A mouse click on a button: it reaches the button only where nothing covers it.
     Private Shared Sub Click(b As Button)
+        Assert.Same(b, b.Parent.GetChildAtPoint(b.Location + New System.Drawing.Size(b.Width \ 2, b.Height \ 2), GetChildAtPointSkip.Invisible))
         b.Focus()
         b.PerformClick()
         Ui.Pump(100)
@@ -39,7 +41,7 @@ Public Class FinanceTests
     End Function
 
     <Fact>
-    Public Sub BillsPayableTotalsRegisterPayAndFilters()
+    Public Sub BillsPayableTotalsPayRegisterAndFilters()
         App.Start()
         Bill("Aberto", "Aluguel", 100, Today)
         Bill("Pago", "Água", 40, Today)
@@ -48,7 +50,20 @@ Public Class FinanceTests
         ' The month's totals: all, open, paid.
         Assert.Equal({"R$ 140,00", "R$ 100,00", "R$ 40,00"}, {f.TextBox3.Text, f.TextBox4.Text, f.TextBox5.Text})
 
-        ' Register a bill due today.
+        ' Pay the selected bill; a paid one is refused.
+        Dim g = f.Tcontas1DataGridView
+        g.CurrentCell = g.Rows(Array.IndexOf(Column(g, "DataGridViewTextBoxColumn3"), "Aluguel")).Cells(1)
+        f.ToolStripButton2.PerformClick()
+        Ui.Pump(100)
+        Assert.True(Said("Você Informou o Pagamento da Conta ""Aluguel"""))
+        Assert.Equal({"Pago", "100"}, Db.Table("SELECT situacao, valorfaturado FROM tcontas1 WHERE descricao = 'Aluguel'").Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
+        Assert.Equal({"R$ 140,00", "R$ 0,00", "R$ 140,00"}, {f.TextBox3.Text, f.TextBox4.Text, f.TextBox5.Text})
+        g.CurrentCell = g.Rows(Array.IndexOf(Column(g, "DataGridViewTextBoxColumn3"), "Água")).Cells(1)
+        f.ToolStripButton2.PerformClick()
+        Ui.Pump(100)
+        Assert.True(Said("Esta Conta Não Aparece Como Aberta"))
+
+        ' Register a bill due today (after a payment, as well).
         f.BindingNavigatorAddNewItem.PerformClick()
         Ui.Pump(100)
         f.cmbComponentes.SelectedIndex = f.cmbComponentes.FindStringExact("Energia Elétrica")
@@ -64,24 +79,11 @@ Public Class FinanceTests
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal({"Aberto", "A Pagar", "150,5", "Cartão (Débito)", CStr(Today), "conta da loja", CStr(Today.Year), CStr(Today.Month)},
                      t.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
-        Assert.Equal({"R$ 290,50", "R$ 250,50", "R$ 40,00"}, {f.TextBox3.Text, f.TextBox4.Text, f.TextBox5.Text})
-
-        ' Pay the selected bill; a paid one is refused.
-        Dim g = f.Tcontas1DataGridView
-        g.CurrentCell = g.Rows(Array.IndexOf(Column(g, "DataGridViewTextBoxColumn3"), "Aluguel")).Cells(1)
-        f.ToolStripButton2.PerformClick()
-        Ui.Pump(100)
-        Assert.True(Said("Você Informou o Pagamento da Conta ""Aluguel"""))
-        Assert.Equal({"Pago", "100"}, Db.Table("SELECT situacao, valorfaturado FROM tcontas1 WHERE descricao = 'Aluguel'").Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
         Assert.Equal({"R$ 290,50", "R$ 150,50", "R$ 140,00"}, {f.TextBox3.Text, f.TextBox4.Text, f.TextBox5.Text})
-        g.CurrentCell = g.Rows(Array.IndexOf(Column(g, "DataGridViewTextBoxColumn3"), "Água")).Cells(1)
-        f.ToolStripButton2.PerformClick()
-        Ui.Pump(100)
-        Assert.True(Said("Esta Conta Não Aparece Como Aberta"))
 
         ' Open bills only; this month's open bills.
         f.ToolStripButton1.PerformClick()
-        Assert.Equal({"Impostos", "Energia Elétrica"}, Column(g, "DataGridViewTextBoxColumn3").OrderByDescending(Function(s) s.Length <> 16).ToArray())
+        Assert.Equal({"Energia Elétrica", "Impostos"}, Column(g, "DataGridViewTextBoxColumn3").OrderBy(Function(d) d))
         f.ToolStripButton3.PerformClick()
         Assert.Equal({"Energia Elétrica"}, Column(g, "DataGridViewTextBoxColumn3"))
 
