@@ -123,7 +123,8 @@ Friend Module Dialogs
                 Dim fld = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Shown.Add(If(fld IsNot Nothing, CStr(fld.GetValue(f)), f.Text))
                 Dim buttons = f.Controls.OfType(Of Button)().ToList()
-                Dim want = If(answers.Count > 0, answers.Dequeue(), Nothing)
+                ' A box without the awaited button (a timer's notice shown meanwhile) leaves the answer for the next box.
+                Dim want = If(answers.Count > 0 AndAlso buttons.Any(Function(x) x.Text.Replace("&", "") = answers.Peek()), answers.Dequeue(), Nothing)
                 Dim b = buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = want)
                 If b Is Nothing Then b = buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = "OK")
                 If b Is Nothing Then b = buttons.Last()
