@@ -69,6 +69,10 @@ Public Class FinanceTests
         f.cmbComponentes.SelectedIndex = f.cmbComponentes.FindStringExact("Energia Elétrica")
         f.ComboFormaPagamento.SelectedIndex = f.ComboFormaPagamento.FindStringExact("Cartão (Débito)")
         Type(f.ValorliquidoTextBox, "150,50")
+        ' Typing the amount unticks the due date: saving is refused until it is ticked.
+        Click(f.salvar)
+        Assert.True(Said("Informe Uma Data Para o Vencimento"))
+        Assert.Equal(3L, Db.Scalar("SELECT COUNT(*) FROM tcontas1"))
         f.VencimentoDateTimePicker.Focus()
         f.VencimentoDateTimePicker.Value = Today
         f.VencimentoDateTimePicker.Checked = True
