@@ -14,6 +14,8 @@ Public Class cadastro
     Private Sub cadastro_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.UsuariosTableAdapter.Fill(Me.SistemaDataSet.usuarios)
         Me.UsuariosBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row.
+        Me.UsuariosBindingSource.MoveLast()
         LoginTextBox.Select()
         TipoComboBox.SelectedIndex = 0
         PerfilComboBox.SelectedIndex = 1
@@ -27,6 +29,8 @@ Public Class cadastro
     Private Sub recarrega()
         Me.UsuariosTableAdapter.Fill(Me.SistemaDataSet.usuarios)
         Me.UsuariosBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row.
+        Me.UsuariosBindingSource.MoveLast()
         LoginTextBox.Select()
         TipoComboBox.SelectedIndex = 0
         PerfilComboBox.SelectedIndex = 1

@@ -5,6 +5,8 @@ Public Class frmFornecedores
         Me.TfornecedoresTableAdapter.Fill(Me.SistemaDataSet.tfornecedores)
         'abre arquivo para receber os dados
         Me.TfornecedoresBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row.
+        Me.TfornecedoresBindingSource.MoveLast()
         'Ajusta o cursor para o campo Empresa
         Me.EmpresaTextBox.Select()
 
@@ -25,6 +27,8 @@ Public Class frmFornecedores
         Me.TfornecedoresTableAdapter.Fill(Me.SistemaDataSet.tfornecedores)
         'abre arquivo para receber os dados
         Me.TfornecedoresBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row.
+        Me.TfornecedoresBindingSource.MoveLast()
         'Ajusta o cursor para o campo Empresa
         Me.EmpresaTextBox.Select()
 

@@ -12,6 +12,8 @@ Public Class funcCadastro
         ' row, so each entry starts as an insert.
         Me.TfuncionariosTableAdapter.Fill(Me.SistemaDataSet.tfuncionarios)
         Me.TfuncionariosBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row.
+        Me.TfuncionariosBindingSource.MoveLast()
         NomeTextBox.Select()
         If NomeTextBox.Text = "" Then
             Exit Sub
@@ -26,6 +28,8 @@ Public Class funcCadastro
 
         Me.TfuncionariosTableAdapter.Fill(Me.SistemaDataSet.tfuncionarios)
         Me.TfuncionariosBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row.
+        Me.TfuncionariosBindingSource.MoveLast()
         NomeTextBox.Select()
         If NomeTextBox.Text = "" Then
             Exit Sub

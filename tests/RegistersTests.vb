@@ -3,7 +3,7 @@ Imports System.Runtime.ExceptionServices
 
 Public Class RegistersTests
 
-    ' Clicks the admin area's button that opens a register as a dialog, and drives that dialog with act once it shows.
+    ' Goes to the admin area's tab that holds the button and clicks it: it opens a register as a dialog, and drives that dialog with act once it shows.
     ' A failure inside the dialog closes it and is raised here.
     Private Shared Sub Drive(opener As Button, name As String, act As Action(Of Form))
         Dim err As Exception = Nothing
@@ -16,15 +16,25 @@ Public Class RegistersTests
                     f.Close()
                 End Try
             End Sub)))
+        Dim p = opener.Parent
+        Do While p IsNot Nothing
+            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
+            p = p.Parent
+        Loop
         opener.PerformClick()
         If err IsNot Nothing Then ExceptionDispatchInfo.Capture(err).Throw()
     End Sub
 
-    ' The user types into a field and leaves it.
+    ' The user goes into a field and types; leaving it (for the next field or a button) hands the value to the row.
     Private Shared Sub Type(c As Control, text As String)
         c.Focus()
         c.Text = text
-        c.FindForm().Validate()
+    End Sub
+
+    ' A mouse click on a button or radio button: it takes the focus, then acts.
+    Private Shared Sub Click(b As ButtonBase)
+        b.Focus()
+        If TypeOf b Is RadioButton Then CType(b, RadioButton).Checked = True Else CType(b, Button).PerformClick()
     End Sub
 
     Private Shared Function Adm() As frmAdm
@@ -45,18 +55,19 @@ Public Class RegistersTests
                                        Type(c.SenhaTextBox, "m123")
                                        Type(c.EstabelecimentonomeTextBox, "Mercado Central")
                                        Type(c.CnpjTextBox, "12.345.678/0001-90")
+                                       c.TipoComboBox.Focus()
                                        c.TipoComboBox.SelectedIndex = 1
                                        Type(c.EnderecoTextBox, "Rua A, 10")
-                                       c.salvar.PerformClick()
+                                       Click(c.salvar)
                                        Assert.Contains("Novo Usuário MARIA Cadastrado", Dialogs.Last())
                                        Assert.Equal("", c.LoginTextBox.Text)
-                                       c.Button1.PerformClick()
+                                       Click(c.Button1)
                                    End Sub)
         Dim t = Db.Table("SELECT senha, perfil, estabelecimentonome, cnpj, tipo, endereco FROM usuarios WHERE login = 'MARIA'")
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal({"m123", "Administrador", "Mercado Central", "12.345.678/0001-90", "Pessoa Jurídica", "Rua A, 10"},
                      t.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
-        Assert.Equal(3, a.SistemaDataSet.usuarios.Rows.Count)
+        Assert.Equal(3, a.UsuariosBindingSource.Count)
         App.Login("MARIA", "m123")
         Assert.Equal("MARIA", mdl.strLogin)
     End Sub
@@ -67,16 +78,16 @@ Public Class RegistersTests
         Drive(a.teste, "cadastro", Sub(f)
                                        Dim c = CType(f, cadastro)
                                        Type(c.SenhaTextBox, "x1")
-                                       c.salvar.PerformClick()
+                                       Click(c.salvar)
                                        Assert.Contains("Insira um Login", Dialogs.Last())
                                        Type(c.SenhaTextBox, "")
                                        Type(c.LoginTextBox, "JOAO")
-                                       c.salvar.PerformClick()
+                                       Click(c.salvar)
                                        Assert.Contains("Insira uma Senha", Dialogs.Last())
                                        Type(c.LoginTextBox, "")
-                                       c.salvar.PerformClick()
+                                       Click(c.salvar)
                                        Assert.Contains("Verifique os Campos", Dialogs.Last())
-                                       c.Button1.PerformClick()
+                                       Click(c.Button1)
                                    End Sub)
         Assert.Equal(2L, Db.Scalar("SELECT COUNT(*) FROM usuarios"))
     End Sub
@@ -89,19 +100,19 @@ Public Class RegistersTests
                                         c.ToolStripButton3.PerformClick()
                                         Assert.Equal("PDV", c.LoginTextBox.Text.ToUpper())
                                         Assert.Equal("•"c, c.SenhaTextBox.PasswordChar)
-                                        c.sim.Checked = True
+                                        Click(c.sim)
                                         Assert.Equal(ChrW(0), c.SenhaTextBox.PasswordChar)
-                                        c.nao.Checked = True
+                                        Click(c.nao)
                                         Assert.Equal("•"c, c.SenhaTextBox.PasswordChar)
                                         Type(c.SenhaTextBox, "novo")
                                         Type(c.EnderecoTextBox, "Av. B, 2")
-                                        c.salvar.PerformClick()
+                                        Click(c.salvar)
                                         Assert.Contains("Gravados no Sistema", Dialogs.Last())
-                                        c.Button3.PerformClick()
+                                        Click(c.Button3)
                                     End Sub)
         Dim t = Db.Table("SELECT senha, endereco FROM usuarios WHERE perfil = 'Operador'")
         Assert.Equal({"novo", "Av. B, 2"}, t.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
-        Assert.Equal("Av. B, 2", a.SistemaDataSet.usuarios.Rows(1)("endereco"))
+        Assert.Equal("Av. B, 2", a.SistemaDataSet.Tables("usuarios").Rows(1)("endereco"))
     End Sub
 
     <Fact>
@@ -113,16 +124,16 @@ Public Class RegistersTests
                                          c.BindingNavigatorMoveLastItem.PerformClick()
                                          Assert.Equal("JOSE", c.LoginTextBox.Text)
                                          Dialogs.Answer("No")
-                                         c.confirmarexclusao.PerformClick()
+                                         Click(c.confirmarexclusao)
                                          Assert.Contains("Permanece Ativo", Dialogs.Last())
                                          Assert.Equal(3L, Db.Scalar("SELECT COUNT(*) FROM usuarios"))
                                          Dialogs.Answer("Yes")
-                                         c.confirmarexclusao.PerformClick()
+                                         Click(c.confirmarexclusao)
                                          Assert.Contains("Excluído Com Suecesso", Dialogs.Last())
-                                         c.Button3.PerformClick()
+                                         Click(c.Button3)
                                      End Sub)
         Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM usuarios WHERE login = 'JOSE'"))
-        Assert.Equal(2, a.SistemaDataSet.usuarios.Rows.Count)
+        Assert.Equal(2, a.UsuariosBindingSource.Count)
     End Sub
 
     ' ---- Employees (tfuncionarios)
@@ -139,9 +150,9 @@ Public Class RegistersTests
                                              c.AdmissaoDateTimePicker.Value = New Date(2024, 3, 1)
                                              Type(c.MaskedTextBox1, "1133334444")
                                              Type(c.SalárioTextBox, "2500,50")
-                                             c.salvar.PerformClick()
+                                             Click(c.salvar)
                                              Assert.Contains("Funcionário Ana Souza Cadastrado", Dialogs.Last())
-                                             c.Button1.PerformClick()
+                                             Click(c.Button1)
                                          End Sub)
         Dim t = Db.Table("SELECT nome, cargo, endereco, admissao, telefone, ""salário"" FROM tfuncionarios")
         Assert.Equal(1, t.Rows.Count)
@@ -158,9 +169,9 @@ Public Class RegistersTests
         Drive(a.Button5, "funcCadastro", Sub(f)
                                              Dim c = CType(f, funcCadastro)
                                              Type(c.CargoTextBox, "Caixa")
-                                             c.salvar.PerformClick()
+                                             Click(c.salvar)
                                              Assert.Contains("Insira Um Nome Para o Funcionário", Dialogs.Last())
-                                             c.Button1.PerformClick()
+                                             Click(c.Button1)
                                          End Sub)
         Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM tfuncionarios"))
     End Sub
@@ -175,19 +186,19 @@ Public Class RegistersTests
                                             Assert.False(c.AdmissaoDateTimePicker.Enabled)
                                             c.ToolStripButton3.PerformClick()
                                             Assert.Equal("Beto", c.NomeTextBox.Text)
-                                            c.sim.Checked = True
+                                            Click(c.sim)
                                             Assert.True(c.AdmissaoDateTimePicker.Enabled)
                                             Type(c.CargoTextBox, "Gerente")
                                             Type(c.SalárioTextBox, "3100")
-                                            c.salvar.PerformClick()
+                                            Click(c.salvar)
                                             Assert.Contains("Foram Gravados no Sistema", Dialogs.Last())
-                                            c.Button1.PerformClick()
+                                            Click(c.Button1)
                                         End Sub)
         Dim t = Db.Table("SELECT nome, cargo, ""salário"" FROM tfuncionarios ORDER BY matricula")
         Assert.Equal("Caixa", t.Rows(0)("cargo"))
         Assert.Equal("Gerente", t.Rows(1)("cargo"))
         Assert.Equal(3100.0, CDbl(t.Rows(1)(2)))
-        Assert.Equal("Gerente", a.SistemaDataSet.tfuncionarios.Rows(1)("cargo"))
+        Assert.Equal("Gerente", a.TfuncionariosDataGridView.Rows(1).Cells("DataGridViewTextBoxColumn3").Value)
     End Sub
 
     <Fact>
@@ -200,13 +211,13 @@ Public Class RegistersTests
                                              c.ToolStripButton4.PerformClick()
                                              Assert.Equal("Beto", c.NomeTextBox.Text)
                                              Dialogs.Answer("No")
-                                             c.salvar.PerformClick()
+                                             Click(c.salvar)
                                              Assert.Contains("Permanece Cadastrado", Dialogs.Last())
                                              Assert.Equal(2L, Db.Scalar("SELECT COUNT(*) FROM tfuncionarios"))
                                              Dialogs.Answer("Yes")
-                                             c.salvar.PerformClick()
+                                             Click(c.salvar)
                                              Assert.Contains("O Funcionário Foi Excluído", Dialogs.Last())
-                                             c.Button1.PerformClick()
+                                             Click(c.Button1)
                                          End Sub)
         Assert.Equal({"Ana"}, Db.Table("SELECT nome FROM tfuncionarios").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
         Assert.Equal(1, a.TfuncionariosDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(x) Not x.IsNewRow))
@@ -223,9 +234,9 @@ Public Class RegistersTests
                                                 Type(c.ResponsavelTextBox, "Carlos")
                                                 Type(c.TelefoneTextBox, "(11) 4444-5555")
                                                 Type(c.SegmentoTextBox, "Bebidas")
-                                                c.salvar.PerformClick()
+                                                Click(c.salvar)
                                                 Assert.Contains("O Fornecedor Distribuidora Sul Foi Cadastrado", Dialogs.Last())
-                                                c.Button1.PerformClick()
+                                                Click(c.Button1)
                                             End Sub)
         Dim t = Db.Table("SELECT empresa, responsavel, telefone, segmento FROM tfornecedores")
         Assert.Equal(1, t.Rows.Count)
@@ -239,9 +250,9 @@ Public Class RegistersTests
         Drive(a.Button9, "frmFornecedores", Sub(f)
                                                 Dim c = CType(f, frmFornecedores)
                                                 Type(c.ResponsavelTextBox, "Carlos")
-                                                c.salvar.PerformClick()
+                                                Click(c.salvar)
                                                 Assert.Contains("Insira Um Nome Antes de Salvar", Dialogs.Last())
-                                                c.Button1.PerformClick()
+                                                Click(c.Button1)
                                             End Sub)
         Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM tfornecedores"))
     End Sub
@@ -257,14 +268,14 @@ Public Class RegistersTests
                                             Assert.Equal("Beta", c.EmpresaTextBox.Text)
                                             Type(c.ResponsavelTextBox, "Lia Costa")
                                             Type(c.TelefoneTextBox, "(21) 2222-3333")
-                                            c.salvar.PerformClick()
+                                            Click(c.salvar)
                                             Assert.Contains("Os Dados do Fornecedor Beta Foram Gravados", Dialogs.Last())
-                                            c.Button1.PerformClick()
+                                            Click(c.Button1)
                                         End Sub)
         Dim t = Db.Table("SELECT responsavel, telefone, segmento FROM tfornecedores WHERE empresa = 'Beta'")
         Assert.Equal({"Lia Costa", "(21) 2222-3333", "Frios"}, t.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
         Assert.Equal("Rui", Db.Scalar("SELECT responsavel FROM tfornecedores WHERE empresa = 'Alfa'"))
-        Assert.Equal("Lia Costa", a.SistemaDataSet.tfornecedores.FindByempresa("Beta")("responsavel"))
+        Assert.Equal("Lia Costa", a.SistemaDataSet.Tables("tfornecedores").Rows.Find("Beta")("responsavel"))
     End Sub
 
     <Fact>
@@ -277,13 +288,13 @@ Public Class RegistersTests
                                             c.ToolStripButton4.PerformClick()
                                             Assert.Equal("Beta", c.EmpresaTextBox.Text)
                                             Dialogs.Answer("No")
-                                            c.salvar.PerformClick()
+                                            Click(c.salvar)
                                             Assert.Contains("Permanece Ativo", Dialogs.Last())
                                             Assert.Equal(2L, Db.Scalar("SELECT COUNT(*) FROM tfornecedores"))
                                             Dialogs.Answer("Yes")
-                                            c.salvar.PerformClick()
+                                            Click(c.salvar)
                                             Assert.Contains("Excluído Com Suecesso", Dialogs.Last())
-                                            c.Button1.PerformClick()
+                                            Click(c.Button1)
                                         End Sub)
         Assert.Equal("Alfa", Db.Scalar("SELECT group_concat(empresa) FROM tfornecedores"))
         Assert.Equal(1, a.TfornecedoresDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(x) Not x.IsNewRow))
