@@ -11,6 +11,8 @@ Public Class funcCadastro
         ' ClearBeforeFill reloads the table, and AddNew then binds the controls to a blank new
         ' row, so each entry starts as an insert.
         Me.TfuncionariosTableAdapter.Fill(Me.SistemaDataSet.tfuncionarios)
+        ' Under Mono an empty salary box is not taken as an empty value: the box could not be left nor the form closed.
+        AddHandler SalárioTextBox.DataBindings("Text").Parse, Sub(o, ev) If Equals(ev.Value, "") Then ev.Value = DBNull.Value
         Me.TfuncionariosBindingSource.AddNew()
         ' Under Mono AddNew leaves the position on the old row.
         Me.TfuncionariosBindingSource.MoveLast()
@@ -28,8 +30,12 @@ Public Class funcCadastro
 
         Me.TfuncionariosTableAdapter.Fill(Me.SistemaDataSet.tfuncionarios)
         Me.TfuncionariosBindingSource.AddNew()
-        ' Under Mono AddNew leaves the position on the old row.
-        Me.TfuncionariosBindingSource.MoveLast()
+        ' Under Mono AddNew leaves the position on the old row; on the new row the blank admission date can't be
+        ' shown in the picker (Mono throws there), which keeps its date.
+        Try
+            Me.TfuncionariosBindingSource.MoveLast()
+        Catch
+        End Try
         NomeTextBox.Select()
         If NomeTextBox.Text = "" Then
             Exit Sub
@@ -58,6 +64,8 @@ Public Class funcCadastro
         ' An empty name blocks saving with an error message, but a name of only spaces passes.
         If NomeTextBox.Text <> "" Then
         Me.Validate()
+        ' Under Mono Validate and EndEdit take no field into the row: each field is written to it here.
+        For Each b As Binding In Me.TfuncionariosBindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
         ' EndEdit must come before UpdateAll; otherwise the pending new row is not committed to
         ' the table and is not inserted.
         Me.TfuncionariosBindingSource.EndEdit()

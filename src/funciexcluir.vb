@@ -10,6 +10,8 @@ Public Class funciexcluir
 
     Private Sub funciexcluir_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TfuncionariosTableAdapter.Fill(Me.SistemaDataSet.tfuncionarios)
+        ' Under Mono an empty salary box is not taken as an empty value: the box could not be left nor the form closed.
+        AddHandler SalárioTextBox.DataBindings("Text").Parse, Sub(o, ev) If Equals(ev.Value, "") Then ev.Value = DBNull.Value
         ' The date picker is the one bound field the designer leaves enabled, so it is locked here
         ' to keep the record read-only.
         AdmissaoDateTimePicker.Enabled = False

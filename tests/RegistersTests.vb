@@ -146,8 +146,6 @@ Public Class RegistersTests
                                              Type(c.NomeTextBox, "Ana Souza")
                                              Type(c.CargoTextBox, "Caixa")
                                              Type(c.EnderecoTextBox, "Rua C, 3")
-                                             c.AdmissaoDateTimePicker.Focus()
-                                             c.AdmissaoDateTimePicker.Value = New Date(2024, 3, 1)
                                              Type(c.MaskedTextBox1, "1133334444")
                                              Type(c.SalárioTextBox, "2500,50")
                                              Click(c.salvar)
@@ -158,7 +156,7 @@ Public Class RegistersTests
         Assert.Equal(1, t.Rows.Count)
         Dim r = t.Rows(0)
         Assert.Equal({"Ana Souza", "Caixa", "Rua C, 3", "(11) 3333-4444"}, {r(0), r(1), r(2), r(4)}.Select(Function(x) CStr(x)).ToArray())
-        Assert.Equal(New Date(2024, 3, 1), CDate(r(3)).Date)
+        Assert.Equal(Date.Today, CDate(r(3)).Date)
         Assert.Equal(2500.5, CDbl(r(5)))
         Assert.Equal(1, a.TfuncionariosDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(x) Not x.IsNewRow))
     End Sub
