@@ -4,16 +4,17 @@ Imports System.Runtime.ExceptionServices
 Public Class RegistersTests
 
     ' Goes to the admin area's tab that holds the button and clicks it: it opens a register as a dialog, and drives that dialog with act once it shows.
-    ' A failure inside the dialog closes it and is raised here.
+    ' A failure inside the dialog (or a dialog left open) ends it and is raised here.
     Private Shared Sub Drive(opener As Button, name As String, act As Action(Of Form))
         Dim err As Exception = Nothing
         Dialogs.OnForm(name, Sub(f) f.BeginInvoke(New Action(
             Sub()
                 Try
                     act(f)
+                    If f.Visible Then Throw New Exception(name & " did not close")
                 Catch ex As Exception
                     err = ex
-                    f.Close()
+                    f.Dispose()
                 End Try
             End Sub)))
         Dim p = opener.Parent
