@@ -14,8 +14,12 @@ Public Class funcCadastro
         ' Under Mono an empty salary box is not taken as an empty value: the box could not be left nor the form closed.
         AddHandler SalárioTextBox.DataBindings("Text").Parse, Sub(o, ev) If Equals(ev.Value, "") Then ev.Value = DBNull.Value
         Me.TfuncionariosBindingSource.AddNew()
-        ' Under Mono AddNew leaves the position on the old row.
-        Me.TfuncionariosBindingSource.MoveLast()
+        ' Under Mono AddNew leaves the position on the old row; on the new row the blank admission date can't be
+        ' shown in the picker (Mono throws there), which keeps its date.
+        Try
+            Me.TfuncionariosBindingSource.MoveLast()
+        Catch
+        End Try
         NomeTextBox.Select()
         If NomeTextBox.Text = "" Then
             Exit Sub

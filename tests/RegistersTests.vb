@@ -142,8 +142,11 @@ Public Class RegistersTests
     <Fact>
     Public Sub RegisterEmployeeStoresTheRow()
         Dim a = Adm()
+        Db.Exec("INSERT INTO tfuncionarios (nome, cargo, admissao) VALUES (?, ?, ?)", "Beto", "Repositor", New Date(2023, 5, 2))
+        Dim shown As Date
         Drive(a.Button5, "funcCadastro", Sub(f)
                                              Dim c = CType(f, funcCadastro)
+                                             shown = c.AdmissaoDateTimePicker.Value.Date ' the admission date shown is kept
                                              Type(c.NomeTextBox, "Ana Souza")
                                              Type(c.CargoTextBox, "Caixa")
                                              Type(c.EnderecoTextBox, "Rua C, 3")
@@ -153,13 +156,13 @@ Public Class RegistersTests
                                              Assert.Contains("Funcionário Ana Souza Cadastrado", Dialogs.Last())
                                              Click(c.Button1)
                                          End Sub)
-        Dim t = Db.Table("SELECT nome, cargo, endereco, admissao, telefone, ""salário"" FROM tfuncionarios")
+        Dim t = Db.Table("SELECT nome, cargo, endereco, admissao, telefone, ""salário"" FROM tfuncionarios WHERE nome <> 'Beto'")
         Assert.Equal(1, t.Rows.Count)
         Dim r = t.Rows(0)
         Assert.Equal({"Ana Souza", "Caixa", "Rua C, 3", "(11) 3333-4444"}, {r(0), r(1), r(2), r(4)}.Select(Function(x) CStr(x)).ToArray())
-        Assert.Equal(Date.Today, CDate(r(3)).Date)
+        Assert.Equal(shown, CDate(r(3)).Date)
         Assert.Equal(2500.5, CDbl(r(5)))
-        Assert.Equal(1, a.TfuncionariosDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(x) Not x.IsNewRow))
+        Assert.Equal(2, a.TfuncionariosDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(x) Not x.IsNewRow))
     End Sub
 
     <Fact>
