@@ -14,12 +14,13 @@ Public Class funcCadastro
         ' Under Mono an empty salary box is not taken as an empty value: the box could not be left nor the form closed.
         AddHandler SalárioTextBox.DataBindings("Text").Parse, Sub(o, ev) If Equals(ev.Value, "") Then ev.Value = DBNull.Value
         Me.TfuncionariosBindingSource.AddNew()
-        ' Under Mono AddNew leaves the position on the old row; on the new row the blank admission date can't be
-        ' shown in the picker (Mono throws there), which keeps its date.
+        ' Under Mono AddNew leaves the position on the old row. The move to the new row stops at its blank admission
+        ' date, which the picker can't show (it keeps its date): each field is then shown from the new row.
         Try
             Me.TfuncionariosBindingSource.MoveLast()
         Catch
         End Try
+        For Each b As Binding In Me.TfuncionariosBindingSource.CurrencyManager.Bindings : Try : b.ReadValue() : Catch : End Try : Next
         NomeTextBox.Select()
         If NomeTextBox.Text = "" Then
             Exit Sub
@@ -34,12 +35,13 @@ Public Class funcCadastro
 
         Me.TfuncionariosTableAdapter.Fill(Me.SistemaDataSet.tfuncionarios)
         Me.TfuncionariosBindingSource.AddNew()
-        ' Under Mono AddNew leaves the position on the old row; on the new row the blank admission date can't be
-        ' shown in the picker (Mono throws there), which keeps its date.
+        ' Under Mono AddNew leaves the position on the old row. The move to the new row stops at its blank admission
+        ' date, which the picker can't show (it keeps its date): each field is then shown from the new row.
         Try
             Me.TfuncionariosBindingSource.MoveLast()
         Catch
         End Try
+        For Each b As Binding In Me.TfuncionariosBindingSource.CurrencyManager.Bindings : Try : b.ReadValue() : Catch : End Try : Next
         NomeTextBox.Select()
         If NomeTextBox.Text = "" Then
             Exit Sub

@@ -142,10 +142,11 @@ Public Class RegistersTests
     <Fact>
     Public Sub RegisterEmployeeStoresTheRow()
         Dim a = Adm()
-        Db.Exec("INSERT INTO tfuncionarios (nome, cargo, admissao) VALUES (?, ?, ?)", "Beto", "Repositor", New Date(2023, 5, 2))
+        Db.Exec("INSERT INTO tfuncionarios (nome, cargo, admissao, ""salário"") VALUES (?, ?, ?, ?)", "Beto", "Repositor", New Date(2023, 5, 2), 1800.0)
         Dim shown As Date
         Drive(a.Button5, "funcCadastro", Sub(f)
                                              Dim c = CType(f, funcCadastro)
+                                             Assert.Equal({"", ""}, {c.NomeTextBox.Text, c.SalárioTextBox.Text})
                                              shown = c.AdmissaoDateTimePicker.Value.Date ' the admission date shown is kept
                                              Type(c.NomeTextBox, "Ana Souza")
                                              Type(c.CargoTextBox, "Caixa")
