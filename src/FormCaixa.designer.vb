@@ -1434,11 +1434,13 @@ Partial Class FormCaixa
         Me.TrecebermercadoriasDataGridView.AllowUserToDeleteRows = False
         Me.TrecebermercadoriasDataGridView.AutoGenerateColumns = False
         Me.TrecebermercadoriasDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.TrecebermercadoriasDataGridView.ColumnHeadersVisible = False
         Me.TrecebermercadoriasDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30})
         Me.TrecebermercadoriasDataGridView.DataSource = Me.TrecebermercadoriasBindingSource
         Me.TrecebermercadoriasDataGridView.Location = New System.Drawing.Point(913, 498)
         Me.TrecebermercadoriasDataGridView.Name = "TrecebermercadoriasDataGridView"
         Me.TrecebermercadoriasDataGridView.ReadOnly = True
+        Me.TrecebermercadoriasDataGridView.ScrollBars = System.Windows.Forms.ScrollBars.None
         Me.TrecebermercadoriasDataGridView.Size = New System.Drawing.Size(65, 28)
         Me.TrecebermercadoriasDataGridView.TabIndex = 0
         '

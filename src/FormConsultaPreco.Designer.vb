@@ -162,6 +162,7 @@ Partial Class FormConsultaPreco
         Me.DataGridView10.Location = New System.Drawing.Point(22, 18)
         Me.DataGridView10.Name = "DataGridView10"
         Me.DataGridView10.ReadOnly = True
+        Me.DataGridView10.RowHeadersVisible = False
         Me.DataGridView10.Size = New System.Drawing.Size(25, 14)
         Me.DataGridView10.TabIndex = 148
         '

@@ -129,7 +129,8 @@ Friend Module Dialogs
                 If b Is Nothing Then b = buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = "OK")
                 If b Is Nothing Then b = buttons.Last()
                 b.PerformClick()
-            ElseIf f.Modal AndAlso f.GetType().Assembly Is GetType(Interaction).Assembly Then
+            ElseIf f.Modal AndAlso (f.GetType().Assembly Is GetType(Interaction).Assembly OrElse f.GetType() Is GetType(Form)) AndAlso f.Controls.OfType(Of TextBox)().Any() Then
+                ' (Mono's InputBox is a plain Form with a TextBox, OK and Cancel.)
                 seen.Add(f)
                 Shown.Add(String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
                 Dim buttons = f.Controls.OfType(Of Button)().ToList()
