@@ -267,11 +267,6 @@ Partial Public Class FormCaixa
             Me.Enabled = False
         End If
 
-        'Verificação do Caixa Livre
-        If e.KeyCode = Keys.L Then
-            codigodoproduto.Text = ""
-            flivre()
-        End If
 
         'Verificação de Cancelar Item, F10. Habilita configuração de Campos conforme necessário.
         If e.KeyCode = Keys.F10 Then

@@ -225,11 +225,6 @@ Partial Public Class FormCaixa
 
 
 
-        If (e.KeyCode = Keys.L) Then
-            codigodoproduto.Text = ""
-            flivre()
-
-        End If
 
         If (e.KeyCode = Keys.F10) Then
             btnf10()
