@@ -26,6 +26,12 @@ Public Class festoque
     End Sub
 
     Private Sub festoque_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono the bindings lose the designer's formattingEnabled (a blank date then throws in its picker), and an
+        ' empty number box is not taken as an empty value (the box could not be left nor the form closed).
+        For Each b As Binding In TrecebermercadoriasBindingSource.CurrencyManager.Bindings
+            b.FormattingEnabled = True
+            AddHandler b.Parse, Sub(o, ev) If Equals(ev.Value, "") AndAlso ev.DesiredType IsNot GetType(String) Then ev.Value = DBNull.Value
+        Next
 
         'carrega dados dos fornecedores cadastrados
         Me.TfornecedoresTableAdapter.Fill(Me.SistemaDataSet.tfornecedores)
@@ -37,6 +43,8 @@ Public Class festoque
         ' Starts a blank row for the bound boxes. Nothing reaches the database until UpdateAll
         ' runs in salvar_Click.
         TrecebermercadoriasBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row.
+        TrecebermercadoriasBindingSource.MoveLast()
 
         ProdutorecebidoTextBox.Select()
 
@@ -125,6 +133,9 @@ Public Class festoque
                 ' Validate and EndEdit have to run before UpdateAll, or the values in the bound
                 ' boxes are never written into the row.
                 Me.Validate()
+                ' Under Mono Validate and EndEdit take no field into the row: each field is written to it here, the
+                ' text boxes last as they are bound last (the date boxes hold the dates, the pickers may not).
+                For Each b As Binding In Me.TrecebermercadoriasBindingSource.CurrencyManager.Bindings.Cast(Of Binding)().OrderBy(Function(x) TypeOf x.Control Is TextBox) : Try : b.WriteValue() : Catch : End Try : Next
                 Me.TrecebermercadoriasBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
                 frmAdm.calcularColunasEstoque()
@@ -153,6 +164,8 @@ Public Class festoque
         Me.TrecebermercadoriasTableAdapter.Fill(Me.SistemaDataSet.trecebermercadorias)
         Me.TrecebermercadoriasTableAdapter.Fill(Me.SistemaDataSet.trecebermercadorias)
         TrecebermercadoriasBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row.
+        TrecebermercadoriasBindingSource.MoveLast()
 
         ProdutorecebidoTextBox.Select()
 

@@ -88,11 +88,11 @@ Friend Module Dialogs
     Private ReadOnly answers As New Queue(Of String)
     Private ReadOnly handlers As New List(Of KeyValuePair(Of String, Action(Of Form)))
     Private ReadOnly seen As New HashSet(Of Form)
-    Private WithEvents watch As Timer
+    Private WithEvents watch As System.Windows.Forms.Timer
 
     Public Sub Reset()
         Shown.Clear() : answers.Clear() : handlers.Clear() : seen.Clear()
-        If watch Is Nothing Then watch = New Timer With {.Interval = 50}
+        If watch Is Nothing Then watch = New System.Windows.Forms.Timer With {.Interval = 50}
         watch.Start()
     End Sub
 
@@ -117,7 +117,7 @@ Friend Module Dialogs
             Dim h = handlers.FirstOrDefault(Function(p) p.Key = f.Name)
             If h.Value IsNot Nothing Then
                 seen.Add(f) : handlers.Remove(h)
-                h.Value(f)
+                h.Value.Invoke(f)
             ElseIf f.GetType().Name.Contains("MessageBox") Then
                 seen.Add(f)
                 Dim fld = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
