@@ -220,11 +220,11 @@ Public Class festoqueNativo
 
     End Sub
     Private Sub editar_Click(sender As System.Object, e As System.EventArgs) Handles editar.Click
-        ' Row 0 is always used, not the selected row. Cells(4) is the fifth grid column in
+        ' The chosen row is used. Cells(4) is the fifth grid column in
         ' AddRange order, the barcode column, so moving columns changes which value the dialog
         ' gets. This needs at least one row, which is why editar is shown only after a search that
         ' returns rows.
-        TrecebermercadoriasDataGridView.CurrentCell = TrecebermercadoriasDataGridView.Rows(0).Cells(4)
+        TrecebermercadoriasDataGridView.CurrentCell = TrecebermercadoriasDataGridView.CurrentRow.Cells(4)
         TrecebermercadoriasDataGridView.CurrentCell.Selected = True
         ' Setting TextBox1 fires TextChanged, which copies the value into produtoEd before the
         ' dialog opens. This line must stay ahead of ShowDialog.

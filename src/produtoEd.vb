@@ -31,6 +31,8 @@ Public Class produtoEd
 
         End If
         If TextBox1.Text <> "sv" And TextBox1.Text <> "" Then
+            ' The suppliers are loaded here too, or ComboBox1 is empty and saving clears the product's supplier.
+            Me.TfornecedoresTableAdapter.Fill(Me.SistemaDataSet.tfornecedores)
             Try
                 Me.TrecebermercadoriasTableAdapter.pCodbarras(Me.SistemaDataSet.trecebermercadorias, TextBox1.Text)
             Catch ex As Exception
@@ -78,6 +80,8 @@ Public Class produtoEd
             Me.QuantdadeestoqueTextBox.Text = Me.QuantidadecompradaTextBox.Text - Me.QuantidadevendidaTextBox.Text
 
             Me.Validate()
+            ' Under Mono Validate and EndEdit take no field into the row: each field is written to it here.
+            For Each b As Binding In Me.TrecebermercadoriasBindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
             Me.TrecebermercadoriasBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
             MsgBox("Sucesso! O Produto Editado Agora Está Ativo no Sistema.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
@@ -133,9 +137,6 @@ Public Class produtoEd
     End Sub
 
     Private Sub PrecovendaTextBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrecovendaTextBox.Enter
-        ' Entering the sale price box resets the sold quantity to 0. After that, the next save
-        ' makes stock equal to the bought quantity.
-        Me.QuantidadevendidaTextBox.Text = 0
     End Sub
 
     Private Sub PrecovendaTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrecovendaTextBox.TextChanged

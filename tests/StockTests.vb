@@ -52,11 +52,11 @@ Public Class StockTests
     End Sub
 
     Private Sub Product(nota As String, nome As String, codbarras As String, compra As Double, venda As Double,
-                        comprada As Integer, Optional vendida As Integer = 0, Optional baixa As Integer = 0)
+                        comprada As Integer, Optional vendida As Integer = 0)
         Db.Exec("INSERT INTO trecebermercadorias ([nota fiscal], fornecedor, produtorecebido, validade, precocompra, precovenda, " &
                 "quantidadecomprada, datacompra, codbarras, lote, quantidadevendida, quantdadeestoque, status, baixa) " &
-                "VALUES (?, 'Distribuidora Sul', ?, ?, ?, ?, ?, ?, ?, 'L1', ?, ?, '30  Dias', ?)",
-                nota, nome, Today.AddDays(30), compra, venda, comprada, Today, codbarras, vendida, comprada - vendida - baixa, baixa)
+                "VALUES (?, 'Distribuidora Sul', ?, ?, ?, ?, ?, ?, ?, 'L1', ?, ?, '30  Dias', 0)",
+                nota, nome, Today.AddDays(30), compra, venda, comprada, Today, codbarras, vendida, comprada - vendida)
     End Sub
 
     Private Function Row(codbarras As String) As DataRow
@@ -185,10 +185,10 @@ Public Class StockTests
         Drive("produtoEd", Sub(f)
                                Dim ed = DirectCast(f, produtoEd)
                                editing = ed.ProdutorecebidoTextBox.Text
-                               ed.ProdutorecebidoTextBox.Text = "Chá Mate Limão"
-                               ed.QuantidadecompradaTextBox.Text = "18"
-                               ed.salvar.PerformClick()
-                               ed.Button1.PerformClick()
+                               Type(ed.ProdutorecebidoTextBox, "Chá Mate Limão")
+                               Type(ed.QuantidadecompradaTextBox, "18")
+                               Press(ed.salvar)
+                               Press(ed.Button1)
                            End Sub)
         Click(nat.editar)
         Assert.Equal("Chá Mate", editing)
@@ -205,16 +205,17 @@ Public Class StockTests
                                Dim ed = DirectCast(f, produtoEd)
                                Dim g = ed.TrecebermercadoriasDataGridView
                                g.CurrentCell = g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("DataGridViewTextBoxColumn10").Value) = "444").Cells(1)
-                               ed.PrecovendaTextBox.Text = "13,90"
-                               ed.salvar.PerformClick()
+                               Type(ed.PrecovendaTextBox, "13,90")
+                               Press(ed.salvar)
                                g.CurrentCell = g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("DataGridViewTextBoxColumn10").Value) = "666").Cells(1)
-                               ed.Button2.PerformClick()
-                               ed.Button1.PerformClick()
+                               Press(ed.Button2)
+                               Press(ed.Button1)
                            End Sub)
         Click(adm.btnproduto)
         Dim cafe = Row("444")
-        Assert.Equal(13.9, CDbl(cafe("precovenda")))
+        Assert.Equal(13.9, CDbl(cafe("precovenda")), 4) ' the test's SQLite reader gives REAL columns as Single
         Assert.Equal(15, CInt(cafe("quantdadeestoque")))
+        Assert.Equal(5, CInt(cafe("quantidadevendida")))
         Assert.Null(Row("666"))
         Assert.Contains(Dialogs.Shown, Function(s) s.Contains("O Produto Foi Apagado no Sistema."))
         Assert.Equal("2", adm.TextBox4.Text)
@@ -235,18 +236,18 @@ Public Class StockTests
                                             g.CurrentCell = g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(3).Value) = "Sabão em Pó").Cells(3)
                                         End Sub
                              pick()
-                             p.QuantBaixa.Text = "11"
-                             p.confirmarexclusao.PerformClick()
+                             Type(p.QuantBaixa, "11")
+                             Press(p.confirmarexclusao)
+                             Type(p.QuantBaixa, "3")
                              Dialogs.Answer("No")
-                             p.QuantBaixa.Text = "3"
-                             p.confirmarexclusao.PerformClick()
+                             Press(p.confirmarexclusao)
                              Dialogs.Answer("Yes")
-                             p.confirmarexclusao.PerformClick()
+                             Press(p.confirmarexclusao)
                              pick()
-                             p.QuantBaixa.Text = "4"
+                             Type(p.QuantBaixa, "4")
                              Dialogs.Answer("Yes")
-                             p.confirmarexclusao.PerformClick()
-                             p.Button3.PerformClick()
+                             Press(p.confirmarexclusao)
+                             Press(p.Button3)
                          End Sub)
         Click(adm.btnBaixaEstoque)
 

@@ -112,6 +112,7 @@ Friend Module Dialogs
     End Function
 
     Private Sub watch_Tick(sender As Object, e As EventArgs) Handles watch.Tick
+        seen.RemoveWhere(Function(x) Not x.Visible) ' a dialog shown again (the same default instance) is handled again
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If seen.Contains(f) OrElse Not f.Visible Then Continue For
             Dim h = handlers.FirstOrDefault(Function(p) p.Key = f.Name)
