@@ -561,4 +561,11 @@ Partial Public Class FormCaixa
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
 
     End Sub
+
+    ' KeyPreview is on: Ctrl+R, wherever the focus is in the till, opens the database repair (DatabaseSistema).
+    Private Sub FormCaixa_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.R And e.Modifiers = Keys.Control Then
+            DatabaseSistema.ShowDialog()
+        End If
+    End Sub
 End Class
