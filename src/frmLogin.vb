@@ -161,8 +161,6 @@ Public Class frmLogin
         Main()
         If My.Computer.FileSystem.FileExists("C:\Sistema de Gerenciamento\sistema.dsg") = True Then
             Me.ConfTableAdapter.Fill(Me.SistemaDataSet.conf)
-            ' The first start (no store data yet) asks for it in conf, which then ends the program.
-            If Me.SistemaDataSet.conf.Rows.Count = 0 Then conf.ShowDialog()
         Else
             MsgBox("Desculpe! Seu período de testes acabou." & vbLf & vbLf & _
                    "Caso tenha interesse em adquirir o Sistema de Gerenciamento sem Limitações, " & _
