@@ -114,7 +114,9 @@ Public Class formback
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Me.Close()
-        formrestarBK.ShowDialog()
+        ' Modeless: under Mono a Close() is dropped while another form is modal, and formrestart22 closes the admin area
+        ' from inside this splash's countdown (the program then ends and the loader starts it again).
+        formrestarBK.Show()
     End Sub
 
     Private Sub formback_LostFocus(sender As Object, e As EventArgs) Handles Me.LostFocus
