@@ -88,11 +88,11 @@ Friend Module Dialogs
     Private ReadOnly answers As New Queue(Of String)
     Private ReadOnly handlers As New List(Of KeyValuePair(Of String, Action(Of Form)))
     Private ReadOnly seen As New HashSet(Of Form)
-    Private WithEvents watch As Timer
+    Private WithEvents watch As System.Windows.Forms.Timer
 
     Public Sub Reset()
         Shown.Clear() : answers.Clear() : handlers.Clear() : seen.Clear()
-        If watch Is Nothing Then watch = New Timer With {.Interval = 50}
+        If watch Is Nothing Then watch = New System.Windows.Forms.Timer With {.Interval = 50}
         watch.Start()
     End Sub
 
@@ -117,13 +117,14 @@ Friend Module Dialogs
             Dim h = handlers.FirstOrDefault(Function(p) p.Key = f.Name)
             If h.Value IsNot Nothing Then
                 seen.Add(f) : handlers.Remove(h)
-                h.Value(f)
+                h.Value.Invoke(f)
             ElseIf f.GetType().Name.Contains("MessageBox") Then
                 seen.Add(f)
                 Dim fld = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Shown.Add(If(fld IsNot Nothing, CStr(fld.GetValue(f)), f.Text))
                 Dim buttons = f.Controls.OfType(Of Button)().ToList()
-                Dim want = If(answers.Count > 0, answers.Dequeue(), Nothing)
+                ' A box without the awaited button (a timer's notice shown meanwhile) leaves the answer for the next box.
+                Dim want = If(answers.Count > 0 AndAlso buttons.Any(Function(x) x.Text.Replace("&", "") = answers.Peek()), answers.Dequeue(), Nothing)
                 Dim b = buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = want)
                 If b Is Nothing Then b = buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = "OK")
                 If b Is Nothing Then b = buttons.Last()
