@@ -12,7 +12,6 @@ db='C:\Sistema de Gerenciamento\sistema.dsg'
 # The restore loader and recdrs.mpxt, where the code names them (C:\Program Files\Sistema de Gerenciamento\...). Mono's Shell
 # checks the path with / for \ (a folder tree), then runs the file of that one name; the links keep the loader next to the program.
 # Laid only where missing: the run folder is not changed again (the trial counts from it).
-chmod +x "$(dirname "$exe")/carregaBackup.exe"
 for f in 'C:\Program Files\Sistema de Gerenciamento\carregaBackup.dll' 'C:/Program Files/Sistema de Gerenciamento/carregaBackup.dll'; do
   [ -L "$f" ] || { mkdir -p "$(dirname "$f")" && ln -s "$(dirname "$exe")/carregaBackup.exe" "$f"; }
 done

@@ -34,6 +34,12 @@ Friend Module App
                 cmd.ExecuteNonQuery()
             End Using
         End Using
+        ' The restore loader (linked next to the program, as start.sh does) and recdrs.mpxt, where the code names them.
+        Dim loader As New Mono.Unix.UnixFileInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "carregaBackup.exe"))
+        Directory.CreateDirectory("C:/Program Files/Sistema de Gerenciamento")
+        loader.CreateSymbolicLink("C:\Program Files\Sistema de Gerenciamento\carregaBackup.dll")
+        loader.CreateSymbolicLink("C:/Program Files/Sistema de Gerenciamento/carregaBackup.dll")
+        File.WriteAllText("C:\Program Files\Sistema de Gerenciamento\recdrs.mpxt", "")
     End Sub
 
     ' Logs in on the login screen as the user does: login, Enter, password, Enter.
