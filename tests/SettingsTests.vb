@@ -31,10 +31,6 @@ Public Class SettingsTests
         Return Dialogs.Shown.Any(Function(s) s.Contains(text))
     End Function
 
-    Private Shared Function Users() As Long
-        Return CLng(Db.Scalar("SELECT COUNT(*) FROM usuarios"))
-    End Function
-
     <Fact>
     Public Sub StoreConfigurationReplacesTheStoredOneAndTheTillAndAdminAreaShowIt()
         App.Start()
