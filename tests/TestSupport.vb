@@ -34,6 +34,12 @@ Friend Module App
                 cmd.ExecuteNonQuery()
             End Using
         End Using
+        ' The restore loader (linked next to the program, as start.sh does) and recdrs.mpxt, where the code names them.
+        Dim loader As New Mono.Unix.UnixFileInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "carregaBackup.exe"))
+        Directory.CreateDirectory("C:/Program Files/Sistema de Gerenciamento")
+        loader.CreateSymbolicLink("C:\Program Files\Sistema de Gerenciamento\carregaBackup.dll")
+        loader.CreateSymbolicLink("C:/Program Files/Sistema de Gerenciamento/carregaBackup.dll")
+        File.WriteAllText("C:\Program Files\Sistema de Gerenciamento\recdrs.mpxt", "")
     End Sub
 
     ' Logs in on the login screen as the user does: login, Enter, password, Enter.
@@ -124,7 +130,8 @@ Friend Module Dialogs
                 Dim fld = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Shown.Add(If(fld IsNot Nothing, CStr(fld.GetValue(f)), f.Text))
                 Dim buttons = f.Controls.OfType(Of Button)().ToList()
-                Dim want = If(answers.Count > 0, answers.Dequeue(), Nothing)
+                ' A box without the awaited button (a timer's notice shown meanwhile) leaves the answer for the next box.
+                Dim want = If(answers.Count > 0 AndAlso buttons.Any(Function(x) x.Text.Replace("&", "") = answers.Peek()), answers.Dequeue(), Nothing)
                 Dim b = buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = want)
                 If b Is Nothing Then b = buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = "OK")
                 If b Is Nothing Then b = buttons.Last()
