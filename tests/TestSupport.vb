@@ -34,6 +34,12 @@ Friend Module App
                 cmd.ExecuteNonQuery()
             End Using
         End Using
+        ' The restore loader (linked next to the program, as start.sh does) and recdrs.mpxt, where the code names them.
+        Dim loader As New Mono.Unix.UnixFileInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "carregaBackup.exe"))
+        Directory.CreateDirectory("C:/Program Files/Sistema de Gerenciamento")
+        loader.CreateSymbolicLink("C:\Program Files\Sistema de Gerenciamento\carregaBackup.dll")
+        loader.CreateSymbolicLink("C:/Program Files/Sistema de Gerenciamento/carregaBackup.dll")
+        File.WriteAllText("C:\Program Files\Sistema de Gerenciamento\recdrs.mpxt", "")
     End Sub
 
     ' Logs in on the login screen as the user does: login, Enter, password, Enter.
@@ -112,7 +118,7 @@ Friend Module Dialogs
     End Function
 
     Private Sub watch_Tick(sender As Object, e As EventArgs) Handles watch.Tick
-        seen.RemoveWhere(Function(x) Not x.Visible) ' a dialog closed and shown again (a default instance) is a new showing
+        seen.RemoveWhere(Function(x) Not x.Visible) ' a dialog shown again (the same default instance) is handled again
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If seen.Contains(f) OrElse Not f.Visible Then Continue For
             Dim h = handlers.FirstOrDefault(Function(p) p.Key = f.Name)
