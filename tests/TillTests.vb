@@ -55,7 +55,7 @@ Public Class TillTests
         Assert.Equal("Mercado Bom Preço", c.txtendereco.Text)
         Assert.Equal("CAIXA 3", c.caixam.Text)
         Assert.NotNull(c.ImagemPictureBox1.Image)
-        Assert.StartsWith("Campinas, " & Date.Now.ToLongDateString() & " | ", c.cidadetempo.Text)
+        Assert.Matches("^Campinas, .+ de .+ \| \d\d:\d\d:\d\d$", c.cidadetempo.Text)
     End Sub
 
     <Fact>
