@@ -51,8 +51,7 @@ Public Class cadastro
                 LoginTextBox.SelectedText = Char.ToUpper(CChar(LoginTextBox.Text))
             End If
             Me.Validate()
-            ' Under Mono Validate and EndEdit take no field into the row: each field is written to it here.
-            For Each b As Binding In Me.UsuariosBindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
+            GravaCampos(Me.UsuariosBindingSource)
             Me.UsuariosBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
             MsgBox("Novo Usuário " & LoginTextBox.Text & " Cadastrado no Sistema.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Zenretor Sistema de Gerenciamento")

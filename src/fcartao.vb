@@ -49,8 +49,7 @@ Public Class fcartao
             TxparceladoTextBox.Text = TxparceladoMTextBox.Text / 100
 
             Me.Validate()
-            ' Under Mono Validate and EndEdit take no field into the row: each field is written to it here.
-            For Each b As Binding In Me.TcartaoBindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
+            GravaCampos(Me.TcartaoBindingSource)
             ' EndEdit pulls every bound control's text into the current row, so the fractions set
             ' above must come first or the old values are saved.
             Me.TcartaoBindingSource.EndEdit()

@@ -162,8 +162,7 @@ Public Class fcontasPg
 
             Dim valor = CDec(Me.ValorliquidoTextBox.Text())
             Me.Validate()
-            ' Under Mono Validate and EndEdit take no field into the row: each field is written to it here.
-            For Each b As Binding In Me.Tcontas1BindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
+            GravaCampos(Me.Tcontas1BindingSource)
             Me.Tcontas1BindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
             MsgBox("Conta A Pagar Cadastrada com Sucesso." & Chr(10) & Chr(10) & "Veja os Dados:" & Chr(10) & "Descrição da Conta: " & Me.cmbComponentes.Text() & Chr(10) & "Tipo / Status: A Pagar (Em Aberto)" & Chr(10) & "Data de Vencimento: " & Me.VencimentoDateTimePicker.Text() & Chr(10) & "Valor a Pagar: " & valor.ToString("C"), MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
@@ -259,7 +258,7 @@ Public Class fcontasPg
             Me.Tcontas1BindingSource.MoveLast()
         Catch
         End Try
-        For Each b As Binding In Me.Tcontas1BindingSource.CurrencyManager.Bindings : Try : b.ReadValue() : Catch : End Try : Next
+        LeCampos(Me.Tcontas1BindingSource)
     End Sub
 
     Private Sub verifica()

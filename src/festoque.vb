@@ -133,9 +133,7 @@ Public Class festoque
                 ' Validate and EndEdit have to run before UpdateAll, or the values in the bound
                 ' boxes are never written into the row.
                 Me.Validate()
-                ' Under Mono Validate and EndEdit take no field into the row: each field is written to it here, the
-                ' text boxes last as they are bound last (the date boxes hold the dates, the pickers may not).
-                For Each b As Binding In Me.TrecebermercadoriasBindingSource.CurrencyManager.Bindings.Cast(Of Binding)().OrderBy(Function(x) TypeOf x.Control Is TextBox) : Try : b.WriteValue() : Catch : End Try : Next
+                GravaCampos(Me.TrecebermercadoriasBindingSource)
                 Me.TrecebermercadoriasBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
                 frmAdm.calcularColunasEstoque()

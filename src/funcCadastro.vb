@@ -20,7 +20,7 @@ Public Class funcCadastro
             Me.TfuncionariosBindingSource.MoveLast()
         Catch
         End Try
-        For Each b As Binding In Me.TfuncionariosBindingSource.CurrencyManager.Bindings : Try : b.ReadValue() : Catch : End Try : Next
+        LeCampos(Me.TfuncionariosBindingSource)
         NomeTextBox.Select()
         If NomeTextBox.Text = "" Then
             Exit Sub
@@ -41,7 +41,7 @@ Public Class funcCadastro
             Me.TfuncionariosBindingSource.MoveLast()
         Catch
         End Try
-        For Each b As Binding In Me.TfuncionariosBindingSource.CurrencyManager.Bindings : Try : b.ReadValue() : Catch : End Try : Next
+        LeCampos(Me.TfuncionariosBindingSource)
         NomeTextBox.Select()
         If NomeTextBox.Text = "" Then
             Exit Sub
@@ -70,8 +70,7 @@ Public Class funcCadastro
         ' An empty name blocks saving with an error message, but a name of only spaces passes.
         If NomeTextBox.Text <> "" Then
         Me.Validate()
-        ' Under Mono Validate and EndEdit take no field into the row: each field is written to it here.
-        For Each b As Binding In Me.TfuncionariosBindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
+        GravaCampos(Me.TfuncionariosBindingSource)
         ' EndEdit must come before UpdateAll; otherwise the pending new row is not committed to
         ' the table and is not inserted.
         Me.TfuncionariosBindingSource.EndEdit()

@@ -15,4 +15,19 @@ Module mdl
         Return New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Sistema de Gerenciamento\sistema.dsg")
     End Function
 
+    'No Mono, Validate e EndEdit não levam os campos à linha atual: cada campo ligado é gravado nela aqui,
+    'os TextBox por último (guardam as datas que os DateTimePicker da mesma coluna podem não ter)
+    Public Sub GravaCampos(bs As BindingSource)
+        For Each b As Binding In bs.CurrencyManager.Bindings.Cast(Of Binding)().OrderBy(Function(x) TypeOf x.Control Is TextBox)
+            Try : b.WriteValue() : Catch : End Try
+        Next
+    End Sub
+
+    'Mostra nos campos ligados os valores da linha atual
+    Public Sub LeCampos(bs As BindingSource)
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            Try : b.ReadValue() : Catch : End Try
+        Next
+    End Sub
+
 End Module

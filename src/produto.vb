@@ -129,8 +129,7 @@ Public Class produto
                 ' Validate and EndEdit push the bound text boxes into the current row. Without
                 ' them, UpdateAll would not save the new stock and total.
                 Me.Validate()
-                ' Under Mono Validate and EndEdit take no field into the row: each field is written to it here.
-                For Each b As Binding In Me.TrecebermercadoriasBindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
+                GravaCampos(Me.TrecebermercadoriasBindingSource)
                 Me.TrecebermercadoriasBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
                 MsgBox("Baixa de Estoque CONFIRMADA Pelo Administrador do Sistema." & vbLf & "Veja os Dados da Baixa de Estoque:" & vbLf & vbLf & "Produto: " & ProdutorecebidoTextBox.Text & vbLf & "Quantidade Após a Baixa: " & quantnova.Text & " No Estoque" & vbLf & "Valor da Baixa de Estoque: RS " & valorbaixa.Text, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Zenretor Sistema de Gerenciamento")

@@ -80,8 +80,7 @@ Public Class produtoEd
             Me.QuantdadeestoqueTextBox.Text = Me.QuantidadecompradaTextBox.Text - Me.QuantidadevendidaTextBox.Text
 
             Me.Validate()
-            ' Under Mono Validate and EndEdit take no field into the row: each field is written to it here.
-            For Each b As Binding In Me.TrecebermercadoriasBindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
+            GravaCampos(Me.TrecebermercadoriasBindingSource)
             Me.TrecebermercadoriasBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
             MsgBox("Sucesso! O Produto Editado Agora Está Ativo no Sistema.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
