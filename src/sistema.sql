@@ -159,7 +159,8 @@ CREATE TABLE conf (
     Estabelecimento VARCHAR(255) NOT NULL PRIMARY KEY,
     Endereco        VARCHAR(255),
     Cidade          VARCHAR(255),
-    CNPJ            INTEGER,
+    -- A Long Integer, as in the DataSet: like Access, a value that is no whole number of that size is refused.
+    CNPJ            INTEGER CHECK (CNPJ IS NULL OR (typeof(CNPJ) = 'integer' AND CNPJ BETWEEN -2147483648 AND 2147483647)),
     NdoCaixa        VARCHAR(255),
     Imagem          BLOB
 );
