@@ -225,11 +225,6 @@ Partial Public Class FormCaixa
 
 
 
-        If (e.KeyCode = Keys.L) Then
-            codigodoproduto.Text = ""
-            flivre()
-
-        End If
 
         If (e.KeyCode = Keys.F10) Then
             btnf10()
@@ -560,5 +555,12 @@ Partial Public Class FormCaixa
 
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
 
+    End Sub
+
+    ' KeyPreview is on: Ctrl+R, wherever the focus is in the till, opens the database repair (DatabaseSistema).
+    Private Sub FormCaixa_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.R And e.Modifiers = Keys.Control Then
+            DatabaseSistema.ShowDialog()
+        End If
     End Sub
 End Class

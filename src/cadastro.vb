@@ -14,6 +14,8 @@ Public Class cadastro
     Private Sub cadastro_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.UsuariosTableAdapter.Fill(Me.SistemaDataSet.usuarios)
         Me.UsuariosBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row.
+        Me.UsuariosBindingSource.MoveLast()
         LoginTextBox.Select()
         TipoComboBox.SelectedIndex = 0
         PerfilComboBox.SelectedIndex = 1
@@ -27,6 +29,8 @@ Public Class cadastro
     Private Sub recarrega()
         Me.UsuariosTableAdapter.Fill(Me.SistemaDataSet.usuarios)
         Me.UsuariosBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row.
+        Me.UsuariosBindingSource.MoveLast()
         LoginTextBox.Select()
         TipoComboBox.SelectedIndex = 0
         PerfilComboBox.SelectedIndex = 1
@@ -47,6 +51,7 @@ Public Class cadastro
                 LoginTextBox.SelectedText = Char.ToUpper(CChar(LoginTextBox.Text))
             End If
             Me.Validate()
+            GravaCampos(Me.UsuariosBindingSource)
             Me.UsuariosBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
             MsgBox("Novo Usuário " & LoginTextBox.Text & " Cadastrado no Sistema.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Zenretor Sistema de Gerenciamento")

@@ -11,7 +11,16 @@ Public Class funcCadastro
         ' ClearBeforeFill reloads the table, and AddNew then binds the controls to a blank new
         ' row, so each entry starts as an insert.
         Me.TfuncionariosTableAdapter.Fill(Me.SistemaDataSet.tfuncionarios)
+        ' Under Mono an empty salary box is not taken as an empty value: the box could not be left nor the form closed.
+        AddHandler SalárioTextBox.DataBindings("Text").Parse, Sub(o, ev) If Equals(ev.Value, "") Then ev.Value = DBNull.Value
         Me.TfuncionariosBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row. The move to the new row stops at its blank admission
+        ' date, which the picker can't show (it keeps its date): each field is then shown from the new row.
+        Try
+            Me.TfuncionariosBindingSource.MoveLast()
+        Catch
+        End Try
+        LeCampos(Me.TfuncionariosBindingSource)
         NomeTextBox.Select()
         If NomeTextBox.Text = "" Then
             Exit Sub
@@ -26,6 +35,13 @@ Public Class funcCadastro
 
         Me.TfuncionariosTableAdapter.Fill(Me.SistemaDataSet.tfuncionarios)
         Me.TfuncionariosBindingSource.AddNew()
+        ' Under Mono AddNew leaves the position on the old row. The move to the new row stops at its blank admission
+        ' date, which the picker can't show (it keeps its date): each field is then shown from the new row.
+        Try
+            Me.TfuncionariosBindingSource.MoveLast()
+        Catch
+        End Try
+        LeCampos(Me.TfuncionariosBindingSource)
         NomeTextBox.Select()
         If NomeTextBox.Text = "" Then
             Exit Sub
@@ -54,6 +70,7 @@ Public Class funcCadastro
         ' An empty name blocks saving with an error message, but a name of only spaces passes.
         If NomeTextBox.Text <> "" Then
         Me.Validate()
+        GravaCampos(Me.TfuncionariosBindingSource)
         ' EndEdit must come before UpdateAll; otherwise the pending new row is not committed to
         ' the table and is not inserted.
         Me.TfuncionariosBindingSource.EndEdit()

@@ -129,6 +129,7 @@ Public Class produto
                 ' Validate and EndEdit push the bound text boxes into the current row. Without
                 ' them, UpdateAll would not save the new stock and total.
                 Me.Validate()
+                GravaCampos(Me.TrecebermercadoriasBindingSource)
                 Me.TrecebermercadoriasBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
                 MsgBox("Baixa de Estoque CONFIRMADA Pelo Administrador do Sistema." & vbLf & "Veja os Dados da Baixa de Estoque:" & vbLf & vbLf & "Produto: " & ProdutorecebidoTextBox.Text & vbLf & "Quantidade Após a Baixa: " & quantnova.Text & " No Estoque" & vbLf & "Valor da Baixa de Estoque: RS " & valorbaixa.Text, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Zenretor Sistema de Gerenciamento")

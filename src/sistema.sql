@@ -159,7 +159,8 @@ CREATE TABLE conf (
     Estabelecimento VARCHAR(255) NOT NULL PRIMARY KEY,
     Endereco        VARCHAR(255),
     Cidade          VARCHAR(255),
-    CNPJ            INTEGER,
+    -- A Long Integer, as in the DataSet: like Access, a value that is no whole number of that size is refused.
+    CNPJ            INTEGER CHECK (CNPJ IS NULL OR (typeof(CNPJ) = 'integer' AND CNPJ BETWEEN -2147483648 AND 2147483647)),
     NdoCaixa        VARCHAR(255),
     Imagem          BLOB
 );
@@ -219,3 +220,13 @@ CREATE TABLE banco (
 
 INSERT INTO usuarios (login, senha, perfil) VALUES ('adm', 'adm', 'Administrador');
 INSERT INTO usuarios (login, senha, perfil) VALUES ('pdv', 'pdv', 'Operador');
+
+-- The expense kinds that the bill form (fcontasPg) offers as a bill's description; no screen of the program fills this table.
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Aluguel');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Água');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Energia Elétrica');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Telefone e Internet');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Salários');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Impostos');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Fornecedores');
+INSERT INTO "Despesas Anuais" (Despesas) VALUES ('Outras Despesas');

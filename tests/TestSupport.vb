@@ -34,6 +34,12 @@ Friend Module App
                 cmd.ExecuteNonQuery()
             End Using
         End Using
+        ' The restore loader (linked next to the program, as start.sh does) and recdrs.mpxt, where the code names them.
+        Dim loader As New Mono.Unix.UnixFileInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "carregaBackup.exe"))
+        Directory.CreateDirectory("C:/Program Files/Sistema de Gerenciamento")
+        loader.CreateSymbolicLink("C:\Program Files\Sistema de Gerenciamento\carregaBackup.dll")
+        loader.CreateSymbolicLink("C:/Program Files/Sistema de Gerenciamento/carregaBackup.dll")
+        File.WriteAllText("C:\Program Files\Sistema de Gerenciamento\recdrs.mpxt", "")
     End Sub
 
     ' Logs in on the login screen as the user does: login, Enter, password, Enter.
@@ -112,6 +118,7 @@ Friend Module Dialogs
     End Function
 
     Private Sub watch_Tick(sender As Object, e As EventArgs) Handles watch.Tick
+        seen.RemoveWhere(Function(x) Not x.Visible) ' a dialog shown again (the same default instance) is handled again
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If seen.Contains(f) OrElse Not f.Visible Then Continue For
             Dim h = handlers.FirstOrDefault(Function(p) p.Key = f.Name)
@@ -123,12 +130,14 @@ Friend Module Dialogs
                 Dim fld = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Shown.Add(If(fld IsNot Nothing, CStr(fld.GetValue(f)), f.Text))
                 Dim buttons = f.Controls.OfType(Of Button)().ToList()
-                Dim want = If(answers.Count > 0, answers.Dequeue(), Nothing)
+                ' A box without the awaited button (a timer's notice shown meanwhile) leaves the answer for the next box.
+                Dim want = If(answers.Count > 0 AndAlso buttons.Any(Function(x) x.Text.Replace("&", "") = answers.Peek()), answers.Dequeue(), Nothing)
                 Dim b = buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = want)
                 If b Is Nothing Then b = buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = "OK")
                 If b Is Nothing Then b = buttons.Last()
                 b.PerformClick()
-            ElseIf f.Modal AndAlso f.GetType().Assembly Is GetType(Interaction).Assembly Then
+            ElseIf f.Modal AndAlso (f.GetType().Assembly Is GetType(Interaction).Assembly OrElse f.GetType() Is GetType(Form)) AndAlso f.Controls.OfType(Of TextBox)().Any() Then
+                ' (Mono's InputBox is a plain Form with a TextBox, OK and Cancel.)
                 seen.Add(f)
                 Shown.Add(String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
                 Dim buttons = f.Controls.OfType(Of Button)().ToList()
