@@ -9,6 +9,7 @@ Partial Public Class FormCaixa
         FillByProdToolStrip.Visible = False
         Label13.Visible = False
         Me.Conf1TableAdapter.Fill(Me.SistemaDataSet.conf1)
+        LeCampos(Me.Conf1BindingSource)
         Me.TrecebermercadoriasTableAdapter.Fill(Me.SistemaDataSet.trecebermercadorias)
         Me.ConfTableAdapter.Fill(Me.SistemaDataSet.conf)
         Me.TprodutosTableAdapter.Fill(Me.SistemaDataSet.tprodutos)

@@ -99,11 +99,11 @@ Public Class PaymentTests
                 End Sub)
         Assert.Equal("   Ops... O Valor Recebido Não Cobre o Valor da Venda.   ||0", refused)
         Assert.Equal("R$ 2,25", troco)
-        Assert.Equal({"3|17,75|Fechado|pdv|Dinheiro|1|3"}, Texts("SELECT idvenda, valor, status, operador, formapagamento, parcelas, idcancela FROM tvendas"))
+        Assert.Equal({"3|17,75|Fechado|1|pdv|Dinheiro|1|3"}, Texts("SELECT idvenda, valor, status, ncaixa, operador, formapagamento, parcelas, idcancela FROM tvendas"))
         Assert.Equal({"17,75|Dinheiro|1|3-1|3"}, Texts("SELECT valor, formapagamento, parcelas, idvendaParcela, idcancela FROM tvendas2"))
         Assert.Equal({"Venda em Dinheiro|A Receber|17,75|17,75|sb|3"}, Texts("SELECT descricao, classificacao, valorliquido, valorfaturado, bandeira, idcancela FROM tcontas"))
         Dim receipt = Printed(since)
-        For Each s In {"1 ARROZ", "2 FEIJAO", "SUBTOTAL: R$ 7,25", "R$ 17,75", "R$ 20,00", "TROCO R$ 2,25", "VENDA ID Cod: 3", "TOTAL DE ITENS 2", "FORMA DE PAGAMENTO: Dinheiro", "Operador(a): pdv"}
+        For Each s In {"MERCADO TESTE", "RUA A, 10", "PDV: 1", "1 ARROZ", "2 FEIJAO", "SUBTOTAL: R$ 7,25", "R$ 17,75", "R$ 20,00", "TROCO R$ 2,25", "VENDA ID Cod: 3", "TOTAL DE ITENS 2", "FORMA DE PAGAMENTO: Dinheiro", "Operador(a): pdv"}
             Assert.Contains(s, receipt)
         Next
         ' Finish: the sold quantities leave the stock and add to the sold count; the till is clean.
