@@ -304,8 +304,11 @@ Partial Public Class fecharVenda2
             Dim linha = TryCast(CType(b.DataSource, BindingSource).Current, DataRowView)
             If linha Is Nothing Or b.Control.Text = "" Then Continue For
             Dim campo = b.BindingMemberInfo.BindingField
-            Dim valor = Convert.ChangeType(b.Control.Text, linha.Row.Table.Columns(campo).DataType)
-            If Not valor.Equals(linha(campo)) Then linha(campo) = valor
+            Try
+                Dim valor = Convert.ChangeType(b.Control.Text, linha.Row.Table.Columns(campo).DataType)
+                If Not valor.Equals(linha(campo)) Then linha(campo) = valor
+            Catch
+            End Try
         Next
         Return MyBase.Validate()
     End Function
