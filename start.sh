@@ -5,7 +5,7 @@ set -euo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
 dir=$(mkdir -p "${1:-$here/run}" && cd "${1:-$here/run}" && pwd)
 exe="$here/src/bin/Debug/net48/Gerenciamento com PVD.exe"
-[ -f "$exe" ] || dotnet build "$here/src" -nologo -v q
+dotnet build "$here/src" -nologo -v q >/dev/null
 cd "$dir"
 db='C:\Sistema de Gerenciamento\sistema.dsg'
 [ -f "$db" ] || sqlite3 "$db" < "$here/src/sistema.sql"
