@@ -93,7 +93,7 @@ Public Class SettingsTests
         Assert.True(f.Label5.Visible)
         Assert.False(f.Button3.Enabled)
         f.salvar.PerformClick()
-        Ui.Pump(4000)
+        Ui.Until(Function() f.Button3.Enabled, 8000)
         Assert.True(Said("Foi Executado Com Sucesso!"))
         Assert.Equal(File.ReadAllBytes(App.DataFile), File.ReadAllBytes(Backup))
         Dim written = File.GetLastWriteTime(Backup)
@@ -105,7 +105,7 @@ Public Class SettingsTests
         ' A later backup replaces the earlier one.
         Db.Exec("INSERT INTO usuarios (login, senha, perfil) VALUES ('novo', 'n', 'Operador')")
         f.salvar.PerformClick()
-        Ui.Pump(500)
+        Ui.Until(Function() Said("Foi Atualizado Com Sucesso!"), 5000)
         Assert.True(Said("Foi Atualizado Com Sucesso!"))
         Assert.Equal(File.ReadAllBytes(App.DataFile), File.ReadAllBytes(Backup))
     End Sub
@@ -125,7 +125,7 @@ Public Class SettingsTests
         Ui.Pump(200)
         Forms.formback.Button3.PerformClick()
         ' formrestarBK counts down, then formrestart22 starts the loader and closes the admin area.
-        Ui.Pump(1500)
+        Ui.Until(Function() adm.IsDisposed, 5000)
         Assert.True(adm.IsDisposed)
         ' formrestarBK hides frmAdm after that, which makes a new (never shown) one: its session timer must not run here.
         Forms.frmAdm.Dispose()

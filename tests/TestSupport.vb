@@ -20,8 +20,13 @@ Friend Module App
     Public Sub Start()
         Thread.CurrentThread.CurrentCulture = New CultureInfo("pt-BR")
         Thread.CurrentThread.CurrentUICulture = New CultureInfo("pt-BR")
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
+        ' Every form the last test left, shown or not (a default instance made by another form's code still runs its timers);
+        ' disposing one may make another default instance, so until none is left.
+        Dim instances = GetType(Gerenciamento_com_PVD.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
+        For pass = 1 To 3
+            Dim left = Application.OpenForms.Cast(Of Form)().Concat(instances.Select(Function(i) TryCast(i.GetValue(Forms), Form))).
+                Where(Function(f) f IsNot Nothing AndAlso Not f.IsDisposed).ToList()
+            For Each f In left : f.Dispose() : Next
         Next
         Dialogs.Reset()
         Dim sql = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sistema.sql"))
@@ -68,6 +73,14 @@ Friend Module Ui
             Application.DoEvents()
             Thread.Sleep(5)
         Loop While Date.Now < t
+    End Sub
+
+    ' Lets the program run until the condition holds, or the time is up.
+    Public Sub Until(cond As Func(Of Boolean), ms As Integer)
+        Dim t = Date.Now.AddMilliseconds(ms)
+        Do While Not cond() AndAlso Date.Now < t
+            Pump(20)
+        Loop
     End Sub
 
     ' A key pressed on a control (or on a form with KeyPreview) as the user presses it.

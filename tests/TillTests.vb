@@ -24,13 +24,6 @@ Public Class TillTests
         Return Forms.FormCaixa
     End Function
 
-    Private Sub Until(cond As Func(Of Boolean), ms As Integer)
-        Dim t = Date.Now.AddMilliseconds(ms)
-        Do While Not cond() AndAlso Date.Now < t
-            Ui.Pump(20)
-        Loop
-    End Sub
-
     ' Runs the steps on a dialog of the program once it is shown (after the helper's tick, so its own boxes get answered).
     Private Sub OnDialog(name As String, act As Action(Of Form))
         Dialogs.OnForm(name, Sub(f) f.BeginInvoke(New MethodInvoker(Sub() act(f))))
@@ -293,13 +286,17 @@ Public Class TillTests
 
         ' When its countdown runs out, the nag screen locks the till.
         c.Label_11.Text = "0"
-        Ui.Pump(1100)
+        Until(Function() Forms.Fteste2.Visible, 3000)
         Assert.True(Forms.Fteste2.Visible)
         Assert.False(c.Enabled)
+        ' Its first step takes the till off the taskbar; the session countdown goes on.
+        Until(Function() Forms.Fteste2.Label_3.Text = "29", 3000)
+        Ui.Pump(100)
+        Assert.InRange(CInt(c.Label_22.Text), 885, 896)
 
         ' A minute before the end, the warning and the last countdown.
         c.Label_22.Text = "61"
-        Ui.Pump(1100)
+        Until(Function() c.Timer_3.Enabled, 3000)
         Assert.Contains(Dialogs.Shown, Function(s) s.StartsWith("Caso exista venda aberta, você tem 60 segundos"))
         Assert.True(c.Label_23.Visible)
         Assert.True(c.Timer_3.Enabled)
