@@ -8,7 +8,7 @@ exe="$here/src/bin/Debug/net48/Gerenciamento com PVD.exe"
 dotnet build "$here/src" -nologo -v q >/dev/null
 cd "$dir"
 db='C:\Sistema de Gerenciamento\sistema.dsg'
-[ -f "$db" ] || sqlite3 "$db" < "$here/src/sistema.sql"
+[ -f "$db" ] || sqlite3 "$db" < "$here/src/sistema.sql" >/dev/null
 # The restore loader and recdrs.mpxt, where the code names them (C:\Program Files\Sistema de Gerenciamento\...). Mono's Shell
 # checks the path with / for \ (a folder tree), then runs the file of that one name; the links keep the loader next to the program.
 # Laid only where missing: the run folder is not changed again (the trial counts from it).

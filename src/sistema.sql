@@ -4,6 +4,8 @@
 --   sqlite3 'C:\Sistema de Gerenciamento\sistema.dsg' < <checkout>/src/sistema.sql
 -- Types: Integer -> INTEGER, String(n) -> VARCHAR(n), Double/Single -> REAL, Date -> DATETIME, Byte() -> BLOB.
 -- An AutoNumber is INTEGER PRIMARY KEY AUTOINCREMENT.
+-- The rollback journal is laid with the data file and kept (as the stand-in keeps it): see stubs/OleDb/OleDbConnection.vb.
+PRAGMA journal_mode=PERSIST;
 
 CREATE TABLE usuarios (
     "Código"            INTEGER PRIMARY KEY AUTOINCREMENT,

@@ -49,6 +49,8 @@ Public Class RegistersTests
     <Fact>
     Public Sub RegisterUserStoresTheRowAndTheNewUserLogsIn()
         Dim a = Adm()
+        ' The trial counts from the run folder's creation time, which Mono reads as the folder's last change: saving keeps it.
+        Dim trialStart = File.GetCreationTime(Directory.GetCurrentDirectory())
         Drive(a.teste, "cadastro", Sub(f)
                                        Dim c = CType(f, cadastro)
                                        Assert.Equal("Administrador", c.PerfilComboBox.Text)
@@ -69,6 +71,7 @@ Public Class RegistersTests
         Assert.Equal({"m123", "Administrador", "Mercado Central", "12.345.678/0001-90", "Pessoa Jurídica", "Rua A, 10"},
                      t.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
         Assert.Equal(3, a.UsuariosBindingSource.Count)
+        Assert.Equal(trialStart, File.GetCreationTime(Directory.GetCurrentDirectory()))
         App.Login("MARIA", "m123")
         Assert.Equal("MARIA", mdl.strLogin)
     End Sub

@@ -8,6 +8,8 @@ Friend Module App
 
     Private runDir As String
     Public Const DataFile As String = "C:\Sistema de Gerenciamento\sistema.dsg"
+    ' The journal kept, as the program keeps it (the run folder's entries then stay as laid).
+    Public Const Connection As String = "Data Source=" & DataFile & ";Journal Mode=Persist"
 
     ' The program's default form instances (My.Forms of the program).
     Public ReadOnly Property Forms As Gerenciamento_com_PVD.My.MyProject.MyForms
@@ -33,7 +35,7 @@ Friend Module App
         runDir = Path.Combine(Path.GetTempPath(), "pvd-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(runDir)
         Directory.SetCurrentDirectory(runDir)
-        Using cn As New SqliteConnection("Data Source=" & DataFile)
+        Using cn As New SqliteConnection(Connection)
             cn.Open()
             Using cmd As New SqliteCommand(sql, cn)
                 cmd.ExecuteNonQuery()
@@ -178,21 +180,21 @@ Friend Module Db
     End Function
 
     Public Sub Exec(sql As String, ParamArray args As Object())
-        Using cn As New SqliteConnection("Data Source=" & App.DataFile)
+        Using cn As New SqliteConnection(App.Connection)
             cn.Open()
             Command(cn, sql, args).ExecuteNonQuery()
         End Using
     End Sub
 
     Public Function Scalar(sql As String, ParamArray args As Object()) As Object
-        Using cn As New SqliteConnection("Data Source=" & App.DataFile)
+        Using cn As New SqliteConnection(App.Connection)
             cn.Open()
             Return Command(cn, sql, args).ExecuteScalar()
         End Using
     End Function
 
     Public Function Table(sql As String, ParamArray args As Object()) As DataTable
-        Using cn As New SqliteConnection("Data Source=" & App.DataFile)
+        Using cn As New SqliteConnection(App.Connection)
             cn.Open()
             Dim t As New DataTable
             t.Load(Command(cn, sql, args).ExecuteReader())

@@ -71,6 +71,9 @@ Namespace Global.System.Data.OleDb
             Dim builder As New SqliteConnectionStringBuilder()
             builder.DataSource = Me.DataSource
             builder.FailIfMissing = True
+            ' The rollback journal is kept, not made and deleted at each write: Mono gives a folder's last change for its
+            ' creation time, which the trial counts from, and the data file lies in the working folder here.
+            builder.JournalMode = SQLiteJournalModeEnum.Persist
             Dim connection As New SqliteConnection(builder.ConnectionString)
             connection.Open()
             _inner = connection
