@@ -5,16 +5,19 @@
 ''' </summary>
 Public Class parcelas
 
+    ' The kind of card offered (tcartao.tipo); the debit dialog parcela1 offers "Débito".
+    Protected tipo As String = "Crédito"
+
     Private Sub parcelas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.TcartaoTableAdapter.Fill(Me.SistemaDataSet.tcartao)
-        Me.TcartaoBindingSource.Filter = "tipo = 'Crédito'"
+        Me.TcartaoBindingSource.Filter = "tipo = '" & tipo & "'"
         TextBox1.Text = "1"
         ListBox1.Select()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If TcartaoBindingSource.Count = 0 Then
-            MsgBox("Nenhum Cartão de Crédito Cadastrado no Sistema.", MsgBoxStyle.Information, "Sistema de Gerenciamento")
+            MsgBox("Nenhum Cartão de " & tipo & " Cadastrado no Sistema.", MsgBoxStyle.Information, "Sistema de Gerenciamento")
         ElseIf Not IsNumeric(TextBox1.Text) OrElse CDbl(TextBox1.Text) < 1 OrElse CDbl(TextBox1.Text) <> Fix(CDbl(TextBox1.Text)) Then
             MsgBox("Informe o Número de Parcelas.", MsgBoxStyle.Information, "Sistema de Gerenciamento")
             TextBox1.Select()
