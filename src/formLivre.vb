@@ -1,26 +1,16 @@
+''' <summary>
+''' The till-free screen (L / "Caixa Livre"): the preparation screen (formPrepacao) with its own texts, left with Esc.
+''' The till is disabled while it is shown; closing it gives the till back.
+''' </summary>
 Public Class formLivre
+    Inherits formPrepacao
 
-    Private Sub formLivre_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        ControlPaint.DrawBorder(e.Graphics, Me.ClientRectangle, Color.Red, ButtonBorderStyle.Solid)
-    End Sub
-
-    'Esc retorna ao caixa.
-    Private Sub formLivre_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.Escape Then
-            Me.Close()
-        End If
-    End Sub
-
-    Private Sub btnvoltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnvoltar.Click
-        Me.Close()
-    End Sub
-
-    ''' <summary>
-    ''' The till is disabled while this screen is shown; closing it gives the till back.
-    ''' </summary>
-    Private Sub formLivre_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        FormCaixa.Enabled = True
-        FormCaixa.codigodoproduto.Focus()
+    Public Sub New()
+        teclaRetorno = Keys.Escape
+        Me.Name = "formLivre"
+        Me.Text = "Sistema de Gerenciamento - Caixa Livre"
+        Me.Label6.Text = "Caixa Livre"
+        Me.btnvoltar.Text = "Retornar ao Caixa (Esc)"
     End Sub
 
 End Class

@@ -4,9 +4,11 @@ Public Class formPrepacao
         ControlPaint.DrawBorder(e.Graphics, Me.ClientRectangle, Color.Red, ButtonBorderStyle.Solid)
     End Sub
 
-    'F8 (Preparação On/Off) ou Esc retornam ao caixa.
+    'F8 (Preparação On/Off) ou Esc retornam ao caixa; na tela de Caixa Livre (formLivre), só Esc.
+    Protected teclaRetorno As Keys = Keys.F8
+
     Private Sub formPrepacao_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.F8 Or e.KeyCode = Keys.Escape Then
+        If e.KeyCode = teclaRetorno Or e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
     End Sub
