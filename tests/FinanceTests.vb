@@ -99,7 +99,7 @@ Public Class FinanceTests
     <Fact>
     Public Sub BillsAndReceivablesReportsListTheRowsOfTheirTables()
         App.Start()
-        Bill("Aberto", "Aluguel", 100, Today)
+        Bill("Aberto", "Aluguel", 89.9, Today)
         Bill("Pago", "Água", 40, Today.AddMonths(-1))
         Db.Exec("INSERT INTO tcontas (descricao, classificacao, valorliquido, valorfaturado, forma, forma2, ""Mês"", vencimento, situacao, formaPagamento, bandeira) VALUES ('Venda em Cartão (Crédito) - Visa', 'A Receber', 50, 48.5, ?, ?, 'Março', ?, 'Fechado', 'Cartão (Crédito)', 'Visa')",
                 CStr(Today.Year), 3, New Date(Today.Year, 3, 10))
@@ -107,7 +107,7 @@ Public Class FinanceTests
         Dim g = Ui.Find(Of DataGridView)(pagar.ReportViewer1, "DataSet1")
         Assert.Equal({"Aluguel", "Água"}, Column(g, "descricao"))
         Assert.Equal({"Aberto", "Pago"}, Column(g, "situacao"))
-        Assert.Equal({"100", "40"}, Column(g, "valorliquido"))
+        Assert.Equal({"89,9", "40"}, Column(g, "valorliquido")) ' as stored, not widened from single precision
         Dim receber = Open(Of relatorioaReceber)(Function(a) a.Button16)
         g = Ui.Find(Of DataGridView)(receber.ReportViewer1, "DataSet1")
         Assert.Equal({"Venda em Cartão (Crédito) - Visa"}, Column(g, "descricao"))

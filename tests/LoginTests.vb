@@ -20,6 +20,13 @@ Public Class LoginTests
     End Sub
 
     <Fact>
+    Public Sub LoginAndPasswordAreComparedWithoutRegardToCase()
+        App.Start()
+        App.Login("ADM", "ADM")
+        Assert.True(Forms.frmAdm.Visible)
+    End Sub
+
+    <Fact>
     Public Sub WrongPasswordOrEmptyFieldsStayOnTheLoginScreen()
         App.Start()
         Dim login = App.Login("adm", "errada")

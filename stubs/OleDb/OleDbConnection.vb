@@ -1,7 +1,8 @@
 ' STAND-IN: System.Data.OleDb for machines without OleDb and the Access (Jet) engine, such as Linux under Mono.
 ' Compiled into the program only when not building on Windows (see the .vbproj); the work is handed to SQLite through
 ' Mono.Data.Sqlite. This file: OleDbConnection. The connection string's Data Source names the database file (an SQLite
-' file here); the Provider part and any other keys are ignored. As with Access, a missing file is an error, not a new file.
+' file here); the Provider part and any other keys are ignored. As with Access, a missing file is an error, not a new file,
+' and text compares without regard to case.
 
 Imports Mono.Data.Sqlite
 
@@ -13,6 +14,10 @@ Namespace Global.System.Data.OleDb
         Private _connectionString As String = ""
         Private _inner As SqliteConnection
         Private ReadOnly _readers As New List(Of OleDbDataReader)
+
+        Shared Sub New()
+            SqliteFunction.RegisterFunction(GetType(TextComparison))
+        End Sub
 
         Public Sub New()
         End Sub
@@ -114,6 +119,17 @@ Namespace Global.System.Data.OleDb
             If disposing Then Close()
             MyBase.Dispose(disposing)
         End Sub
+
+    End Class
+
+    ' SQLite's default comparison of text (BINARY), in the program's connections: ignoring case, as Access compares text.
+    <SqliteFunction(Name:="BINARY", FuncType:=FunctionType.Collation)>
+    Friend NotInheritable Class TextComparison
+        Inherits SqliteFunction
+
+        Public Overrides Function Compare(ByVal param1 As String, ByVal param2 As String) As Integer
+            Return String.Compare(param1, param2, StringComparison.OrdinalIgnoreCase)
+        End Function
 
     End Class
 

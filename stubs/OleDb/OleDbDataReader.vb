@@ -1,8 +1,9 @@
 ' STAND-IN: System.Data.OleDb for machines without OleDb and the Access (Jet) engine, such as Linux under Mono.
 ' Compiled into the program only when not building on Windows (see the .vbproj); the work is handed to SQLite through
 ' Mono.Data.Sqlite. This file: OleDbDataReader. Values come back with the types Access gives: whole numbers as Integer
-' (Int32; SQLite gives Int64), dates as Date, whether the date was stored by a Date parameter (yyyy-MM-dd HH:mm:ss) or
-' as text in the user's date format. A column's type follows the type its table declares.
+' (Int32; SQLite gives Int64), numbers with decimals as Double (Mono.Data.Sqlite gives a REAL column as Single), dates
+' as Date, whether the date was stored by a Date parameter (yyyy-MM-dd HH:mm:ss) or as text in the user's date format.
+' A column's type follows the type its table declares.
 
 Imports Mono.Data.Sqlite
 
@@ -79,6 +80,8 @@ Namespace Global.System.Data.OleDb
             Select Case Kind(ordinal)
                 Case ColumnKind.Whole
                     Return Convert.ToInt32(_inner.GetValue(ordinal))
+                Case ColumnKind.Real
+                    Return _inner.GetDouble(ordinal)
                 Case ColumnKind.Date
                     Try
                         Return _inner.GetDateTime(ordinal)
