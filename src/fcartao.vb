@@ -145,6 +145,8 @@ Public Class fcartao
         Me.TcartaoBindingSource.AddNew()
         ' Under Mono AddNew leaves the position on the old row.
         Me.TcartaoBindingSource.MoveLast()
+        ' The type list starts without a choice: picking the type of the card before would change nothing.
+        TipoTextBox.SelectedIndex = -1
         BandeiraTextBox.Enabled = True
         TipoTextBox.Enabled = True
         TxjurosTextBox.Enabled = True

@@ -232,6 +232,9 @@ Public Class fcontasPg
         datinha.Text = VencimentoDateTimePicker.Text
         ComboFormaPagamento.Visible = True
         cmbComponentes.Visible = True
+        ' The lists start without a choice, so the choice made raises SelectedIndexChanged, which copies it into the row.
+        cmbComponentes.SelectedIndex = -1
+        ComboFormaPagamento.SelectedIndex = -1
         cmbComponentes.Select()
         Me.BeginInvoke(New MethodInvoker(AddressOf mostraNovaConta))
 

@@ -26,12 +26,7 @@ Public Class festoque
     End Sub
 
     Private Sub festoque_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        ' Under Mono the bindings lose the designer's formattingEnabled (a blank date then throws in its picker), and an
-        ' empty number box is not taken as an empty value (the box could not be left nor the form closed).
-        For Each b As Binding In TrecebermercadoriasBindingSource.CurrencyManager.Bindings
-            b.FormattingEnabled = True
-            AddHandler b.Parse, Sub(o, ev) If Equals(ev.Value, "") AndAlso ev.DesiredType IsNot GetType(String) Then ev.Value = DBNull.Value
-        Next
+        AceitaVazios(TrecebermercadoriasBindingSource)
 
         'carrega dados dos fornecedores cadastrados
         Me.TfornecedoresTableAdapter.Fill(Me.SistemaDataSet.tfornecedores)

@@ -23,6 +23,15 @@ Module mdl
         Next
     End Sub
 
+    'No Mono, as ligações perdem o formattingEnabled do designer (uma data vazia faz o DateTimePicker falhar) e uma caixa de
+    'número vazia não é tomada como valor vazio (a caixa não podia ser deixada nem o formulário fechado)
+    Public Sub AceitaVazios(bs As BindingSource)
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            b.FormattingEnabled = True
+            AddHandler b.Parse, Sub(o, ev) If Equals(ev.Value, "") AndAlso ev.DesiredType IsNot GetType(String) Then ev.Value = DBNull.Value
+        Next
+    End Sub
+
     'Mostra nos campos ligados os valores da linha atual
     Public Sub LeCampos(bs As BindingSource)
         For Each b As Binding In bs.CurrencyManager.Bindings

@@ -19,6 +19,7 @@ Public Class produtoEd
     End Sub
 
     Private Sub festoque_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AceitaVazios(TrecebermercadoriasBindingSource)
         TextBox1.Text = festoqueNativo.TextBox1.Text
         ' festoqueNativo.TextBox1 selects the mode. Empty text or "sv" loads every row. Any other
         ' text is passed to pCodbarras.
@@ -74,10 +75,11 @@ Public Class produtoEd
         ' the save and shows the error below.
         If Me.QuantidadecompradaTextBox.Text > 0 Then
 
-            ' Stock is derived, never typed: bought minus sold, using VB's implicit text-to-number
-            ' conversion. For example, 50 bought and 12 sold gives 38. It must be set before
-            ' Validate and EndEdit so the bound row gets the new value before UpdateAll.
-            Me.QuantdadeestoqueTextBox.Text = Me.QuantidadecompradaTextBox.Text - Me.QuantidadevendidaTextBox.Text
+            ' Stock is derived, never typed: bought minus sold minus written off (the row's baixa), using
+            ' VB's implicit text-to-number conversion. For example, 50 bought, 12 sold and 3 written off
+            ' gives 35. It must be set before Validate and EndEdit so the bound row gets the new value
+            ' before UpdateAll.
+            Me.QuantdadeestoqueTextBox.Text = Me.QuantidadecompradaTextBox.Text - Me.QuantidadevendidaTextBox.Text - Me.TrecebermercadoriasBindingSource.Current("baixa")
 
             Me.Validate()
             GravaCampos(Me.TrecebermercadoriasBindingSource)

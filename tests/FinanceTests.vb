@@ -97,6 +97,23 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
+    Public Sub ANewBillStoresTheExpenseAndPaymentMethodShownWhenTheListsKeepThem()
+        App.Start()
+        Dim f = Open(Of fcontasPg)(Function(a) a.Button12)
+        For i = 1 To 2
+            f.BindingNavigatorAddNewItem.PerformClick()
+            Ui.Pump(100)
+            f.cmbComponentes.SelectedIndex = f.cmbComponentes.FindStringExact("Aluguel")
+            f.ComboFormaPagamento.SelectedIndex = f.ComboFormaPagamento.FindStringExact("Dinheiro")
+            Type(f.ValorliquidoTextBox, "900")
+            f.VencimentoDateTimePicker.Focus()
+            f.VencimentoDateTimePicker.Checked = True
+            Click(f.salvar)
+        Next
+        Assert.Equal({"Aluguel Dinheiro", "Aluguel Dinheiro"}, Db.Table("SELECT descricao, formaPagamento FROM tcontas1").Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1)))
+    End Sub
+
+    <Fact>
     Public Sub BillsAndReceivablesReportsListTheRowsOfTheirTables()
         App.Start()
         Bill("Aberto", "Aluguel", 89.9, Today)
@@ -196,6 +213,22 @@ Public Class FinanceTests
         Assert.Equal({"Visa"}, Db.Table("SELECT bandeira FROM tcartao").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
         Click(f.Button1)
         Assert.False(f.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ANewCardTakesTheTypePickedWhenTheCardBeforeHadTheSameType()
+        App.Start()
+        Dim f = Open(Of fcartao)(Function(a) a.btncartao)
+        For Each brand In {"Visa", "Master"}
+            Click(f.Button4)
+            Type(f.BandeiraTextBox, brand)
+            f.TipoTextBox.Focus()
+            f.TipoTextBox.SelectedIndex = f.TipoTextBox.FindStringExact("Crédito")
+            Type(f.TxjurosMTextBox, "2")
+            Type(f.TxparceladoMTextBox, "3")
+            Click(f.salvar)
+        Next
+        Assert.Equal(2L, Db.Scalar("SELECT COUNT(*) FROM tcartao WHERE tipo = 'Crédito'"))
     End Sub
 
 End Class

@@ -222,6 +222,40 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub EditingAProductAfterAWriteOffKeepsTheWrittenOffUnitsOutOfTheStock()
+        App.Start()
+        Product("NF-60", "Óleo de Soja", "161", 5, 8, 25)
+        Db.Exec("UPDATE trecebermercadorias SET quantdadeestoque = 22, baixa = 3 WHERE codbarras = '161'") ' 3 written off
+        Dim adm = StockTab()
+        Drive("produtoEd", Sub(f)
+                               Dim ed = DirectCast(f, produtoEd)
+                               Type(ed.PrecovendaTextBox, "8,50")
+                               Press(ed.salvar)
+                               Press(ed.Button1)
+                           End Sub)
+        Click(adm.btnproduto)
+        Assert.Equal(22, CInt(Row("161")("quantdadeestoque")))
+    End Sub
+
+    <Fact>
+    Public Sub EditingAProductWithAnEmptyBoughtQuantityIsRefusedAndTheFormCloses()
+        App.Start()
+        Product("NF-61", "Arroz 5kg", "171", 15, 22, 10)
+        Dim adm = StockTab()
+        Drive("produtoEd", Sub(f)
+                               Dim ed = DirectCast(f, produtoEd)
+                               Type(ed.QuantidadecompradaTextBox, "")
+                               ed.salvar.Select()
+                               Assert.Same(ed.salvar, ed.ActiveControl)
+                               Press(ed.salvar)
+                               Press(ed.Button1)
+                           End Sub)
+        Click(adm.btnproduto)
+        Assert.Contains(Dialogs.Shown, Function(s) s.Contains("por Faltar Dados Digitados"))
+        Assert.Equal(10, CInt(Row("171")("quantidadecomprada")))
+    End Sub
+
+    <Fact>
     Public Sub WritingOffStockLowersItAndCountsTheWriteOffAndRefusesMoreThanTheStock()
         App.Start()
         Product("NF-40", "Sabão em Pó", "777", 2.5, 4, 10)
