@@ -104,6 +104,9 @@ Public Class FinanceTests
             f.BindingNavigatorAddNewItem.PerformClick()
             Ui.Pump(100)
             f.cmbComponentes.SelectedIndex = f.cmbComponentes.FindStringExact("Aluguel")
+            ' Choosing the expense moves to the amount box, still empty; the user goes on to the payment method.
+            f.ComboFormaPagamento.Select()
+            Assert.Same(f.ComboFormaPagamento, f.ActiveControl)
             f.ComboFormaPagamento.SelectedIndex = f.ComboFormaPagamento.FindStringExact("Dinheiro")
             Type(f.ValorliquidoTextBox, "900")
             f.VencimentoDateTimePicker.Focus()
