@@ -22,6 +22,21 @@ Public Class frmAdm
         Me.Label22.Text = 900
     End Sub
 
+    ' Mono's TabControl gives its pages its display area whenever its font is set, also before it has a window; the designer
+    ' sets the font before the size, so the pages were at Mono's default 200x100 when they resumed their layout, and Mono
+    ' anchors a page's controls to its size at that moment. The pages get their designer size back with the control's size.
+    Private pageSize As Size
+
+    Private Sub TabControl1_FontChanged(sender As Object, e As EventArgs) Handles TabControl1.FontChanged
+        pageSize = TabPage1.Size
+    End Sub
+
+    Private Sub TabControl1_Resize(sender As Object, e As EventArgs) Handles TabControl1.Resize
+        For Each p As TabPage In TabControl1.TabPages
+            p.Size = pageSize
+        Next
+    End Sub
+
     ' A top-level form gets no Enter event of its own; Activated is raised each time it comes back to the front.
     Private Sub frmAdm_Enter(sender As Object, e As EventArgs) Handles Me.Enter, Me.Activated
         Me.UsuariosTableAdapter.Fill(Me.SistemaDataSet.usuarios)

@@ -52,6 +52,30 @@ Public Class AdminTests
         Assert.True(login.IsDisposed)
     End Sub
 
+    ' Every control of every tab (and of its groups) lies inside the page as shown after login, and a click in the
+    ' middle of a button reaches that button.
+    <Fact>
+    Public Sub EveryTabShowsItsControlsAndItsButtonsTakeTheClick()
+        App.Start()
+        App.Login("adm", "adm")
+        Dim adm = Forms.frmAdm
+        For Each page As TabPage In adm.TabControl1.TabPages
+            adm.TabControl1.SelectedTab = page
+            Ui.Pump(50)
+            For Each c In page.Controls.Cast(Of Control)().Concat(page.Controls.OfType(Of GroupBox)().SelectMany(Function(g) g.Controls.Cast(Of Control)()))
+                Dim r = page.RectangleToClient(c.Parent.RectangleToScreen(c.Bounds))
+                Assert.True(page.ClientRectangle.Contains(r), page.Text.Trim() & ": " & c.Name & " at " & r.ToString())
+                If TypeOf c Is Button Then
+                    Dim hit As Control = page, mid = c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2))
+                    Do While hit.GetChildAtPoint(hit.PointToClient(mid)) IsNot Nothing
+                        hit = hit.GetChildAtPoint(hit.PointToClient(mid))
+                    Loop
+                    Assert.Same(c, hit)
+                End If
+            Next
+        Next
+    End Sub
+
     <Fact>
     Public Sub EachButtonOpensItsFormAndClosingItRefreshesTheAdminArea()
         App.Start()
