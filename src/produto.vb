@@ -33,6 +33,9 @@ Public Class produto
     ''' The confirm button stays disabled until a search returns rows.
     ''' </summary>
     Private Sub produto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono's tool strip gives a hosted text box the width of its text (an empty one none): the search box keeps its own.
+        ProdutorecebidoToolStripTextBox.TextBox.MinimumSize = New Size(180, 0)
+        ProdutorecebidoToolStripTextBox.TextBox.MaximumSize = New Size(180, 0)
         confirmarexclusao.Enabled = False
         Me.TrecebermercadoriasTableAdapter.Fill(Me.SistemaDataSet.trecebermercadorias)
         TrecebermercadoriasDataGridView.Visible = False

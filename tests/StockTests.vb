@@ -266,6 +266,34 @@ Public Class StockTests
         Assert.Equal(17.5D.ToString("C"), adm.TextBox8.Text)
     End Sub
 
+    ' The write-off form's search box, in its tool strip, takes the click at its middle and shows the typed name,
+    ' also after a write-off.
+    <Fact>
+    Public Sub TheWriteOffSearchBoxTakesTheClickAndTheTypingAlsoAfterAWriteOff()
+        App.Start()
+        Product("NF-40", "Sabão em Pó", "777", 2.5, 4, 10)
+        Dim adm = StockTab()
+        Drive("produto", Sub(f)
+                             Dim p = DirectCast(f, produto)
+                             Dim box = p.ProdutorecebidoToolStripTextBox.TextBox
+                             Dim typeName = Sub()
+                                                Dim mid = box.PointToScreen(New Drawing.Point(box.Width \ 2, box.Height \ 2))
+                                                Assert.Same(box, p.FillByProdToolStrip.GetChildAtPoint(p.FillByProdToolStrip.PointToClient(mid)))
+                                                Type(box, "Sabão em Pó")
+                                                Assert.True(box.ClientSize.Width > TextRenderer.MeasureText(box.Text, box.Font).Width, box.Width.ToString())
+                                            End Sub
+                             typeName()
+                             p.FillByProdToolStripButton.PerformClick()
+                             Type(p.QuantBaixa, "1")
+                             Dialogs.Answer("Yes")
+                             Press(p.confirmarexclusao)
+                             typeName()
+                             Press(p.Button3)
+                         End Sub)
+        Click(adm.btnBaixaEstoque)
+        Assert.Equal(9, CInt(Row("777")("quantdadeestoque")))
+    End Sub
+
     <Fact>
     Public Sub TheStockReportListsTheStockRows()
         App.Start()
