@@ -2,11 +2,6 @@ Partial Public Class FormCaixa
     Inherits System.Windows.Forms.Form
 
     Private Sub FormCaixa_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' Under Mono a new window handle (Fteste2 turns ShowInTaskbar off and on) raises Load again, which would
-        ' restart the session countdown: as on .NET, the till loads once.
-        Static carregado As Boolean
-        If carregado Then Exit Sub
-        carregado = True
         'Inicialmente oculta o label que exibe o tempo limite do Caixa
         Label_24.Visible = False
         Label_23.Visible = False

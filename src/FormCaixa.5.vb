@@ -548,6 +548,23 @@ Partial Public Class FormCaixa
 
     End Sub
 
+    ' Fteste2 switches this during its cycle. Under Mono a new value makes the window anew and leaves the old windows
+    ' of its controls over the new ones, which then take no click (and Load is raised again); there the value is set
+    ' and the window restyled in place, as Mono's own setter does but for making the window anew.
+    Public Shadows Property ShowInTaskbar As Boolean
+        Get
+            Return MyBase.ShowInTaskbar
+        End Get
+        Set(value As Boolean)
+            If Type.GetType("Mono.Runtime") Is Nothing Then
+                MyBase.ShowInTaskbar = value
+            Else
+                GetType(Form).GetField("show_in_taskbar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Me, value)
+                UpdateStyles()
+            End If
+        End Set
+    End Property
+
     Private Sub Label_22_Click(sender As Object, e As EventArgs) Handles Label_22.Click
 
 

@@ -95,6 +95,22 @@ Friend Module Ui
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {New KeyPressEventArgs(c)})
     End Sub
 
+    Private Declare Function XOpenDisplay Lib "libX11" (name As IntPtr) As IntPtr
+    Private Declare Function XCloseDisplay Lib "libX11" (d As IntPtr) As Integer
+    Private Declare Function XDefaultRootWindow Lib "libX11" (d As IntPtr) As IntPtr
+    Private Declare Function XTranslateCoordinates Lib "libX11" (d As IntPtr, src As IntPtr, dest As IntPtr, x As Integer, y As Integer, ByRef dx As Integer, ByRef dy As Integer, ByRef child As IntPtr) As Boolean
+
+    ' Whether the user's click in the middle of the control reaches it: the window that X finds on the screen there is the control's.
+    Public Function Reaches(target As Control) As Boolean
+        Dim d = XOpenDisplay(IntPtr.Zero), root = XDefaultRootWindow(d), w = root, child As IntPtr, x, y As Integer
+        Dim p = target.PointToScreen(New Drawing.Point(target.Width \ 2, target.Height \ 2))
+        Do While XTranslateCoordinates(d, root, w, p.X, p.Y, x, y, child) AndAlso child <> IntPtr.Zero
+            w = child
+        Loop
+        XCloseDisplay(d)
+        Return w = target.Handle
+    End Function
+
     ' A control of a form by name, wherever it sits in the form.
     Public Function Find(Of T As Control)(parent As Control, name As String) As T
         Return CType(parent.Controls.Find(name, True).First(), T)

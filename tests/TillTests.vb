@@ -304,4 +304,27 @@ Public Class TillTests
         c.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub AfterTheNagScreenTheTillSellsAndPaysAgain()
+        Dim c = OpenTill()
+        Scan(c, Arroz)
+        ' The nag screen comes now (its countdown run out) and runs its full cycle.
+        c.Label_11.Text = "0"
+        Until(Function() Forms.Fteste2.Visible, 3000)
+        Dim nag = Forms.Fteste2
+        Until(Function() nag.IsDisposed, 40000)
+        Assert.True(c.Enabled)
+        Assert.True(Ui.Reaches(c.codigodoproduto))
+        Scan(c, Feijao)
+        Assert.Equal("R$ 34,40", c.somado.Text)
+        OnDialog("fecharVenda2", Sub(f)
+                                     Dim p = CType(f, fecharVenda2)
+                                     p.txtrecebido.Text = "50"
+                                     Ui.Key(p.txtrecebido, Keys.ControlKey)
+                                     Ui.Key(p.idcaixa, Keys.Enter)
+                                 End Sub)
+        Ui.Key(c.codigodoproduto, Keys.F4)
+        Assert.Equal(1L, Db.Scalar("SELECT COUNT(*) FROM tvendas WHERE valor = 34.4"))
+    End Sub
+
 End Class
