@@ -253,6 +253,9 @@ Partial Public Class fecharVenda2
         txtvalor.Text = FormCaixa.somado.Text
         txtvalor1.Text = CDec(FormCaixa.somado.Text)
         txtncaixa.Text = FormCaixa.NdoCaixaTextBox1.Text
+        ' Kept at its size: with no till number (no store configuration yet) the auto-sized label would have no width,
+        ' and Mono leaves a window of no width out of the stacking, which brings the grid behind it over the fields.
+        ncaixa.AutoSize = False
         ncaixa.Text = FormCaixa.NdoCaixaTextBox1.Text
         txtoperador.Text = strLogin
         If IsNumeric(FormCaixa.desconto.Text) AndAlso CDec(FormCaixa.desconto.Text) <> 0 Then

@@ -4,10 +4,11 @@ Public Class PaymentTests
 
     Private Shared ReadOnly PdfDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
 
-    ' A fresh install with the store data, two products in stock, a credit and a debit card, and the till open with both sold once.
-    Private Shared Function OpenSale() As FormCaixa
+    ' A fresh install with the store data (none with noConf1), two products in stock, a credit and a
+    ' debit card, and the till open with both sold once.
+    Private Shared Function OpenSale(Optional noConf1 As Boolean = False) As FormCaixa
         App.Start()
-        Db.Exec("INSERT INTO conf1 (Estabelecimento, Endereco, Cidade, CNPJ, NdoCaixa) VALUES ('Mercado Teste', 'Rua A, 10', 'Cidade', '12345678000190', '1')")
+        If Not noConf1 Then Db.Exec("INSERT INTO conf1 (Estabelecimento, Endereco, Cidade, CNPJ, NdoCaixa) VALUES ('Mercado Teste', 'Rua A, 10', 'Cidade', '12345678000190', '1')")
         For Each p In {New Object() {"Arroz", 10.5, "789001", 0, 20}, New Object() {"Feijao", 7.25, "789002", 3, 10}}
             Db.Exec("INSERT INTO trecebermercadorias (""nota fiscal"", produtorecebido, fornecedor, validade, precovenda, precocompra, quantidadecomprada, datacompra, codbarras, lote, quantidadevendida, quantdadeestoque, status, baixa) " &
                     "VALUES ('1', ?, 'Fornecedor', '2030-01-01', ?, 1, 30, '2025-01-01', ?, 'L1', ?, ?, 'Ativo', 0)", p)
@@ -235,6 +236,18 @@ Public Class PaymentTests
                 End Sub)
         Assert.Equal(2, lines)
         Assert.Equal({"1|19", "4|9"}, Texts("SELECT quantidadevendida, quantdadeestoque FROM trecebermercadorias ORDER BY idproduto"))
+    End Sub
+
+    <Fact>
+    Public Sub WithoutAStoreConfigurationThePaymentFormShowsItsFields()
+        Dim cx = OpenSale(noConf1:=True)
+        Dim covered As New List(Of String)
+        Pay(cx, Sub(f)
+                    Ui.Pump(200)
+                    covered.AddRange(From c In New Control() {f.txtvalor, f.txtrecebido, f.Button3, f.Button5, f.Label1} Where Not Ui.Reaches(c) Select c.Name)
+                    Ui.Key(f.txtrecebido, Keys.Escape)
+                End Sub)
+        Assert.Empty(covered)
     End Sub
 
 End Class
