@@ -416,12 +416,12 @@ Partial Public Class FormCaixa
     End Sub
 
     ''' <summary>
-    ''' The till is declared free only when somado.Text is exactly "0". Any other text counts as an
-    ''' open sale.
+    ''' The till is declared free only when somado holds no amount: "0" as Load and the payment leave
+    ''' it, or "R$ 0,00" as a cancelled sale and Nova Venda on an empty till leave it.
     ''' </summary>
     Private Sub flivre()
 
-        If somado.Text <> "0" Then
+        If CDec(somado.Text) <> 0 Then
             codigodoproduto.Text = ""
             MsgBox("O Caixa Não Pode Ser Declarado Como Livre! " & vbLf & "Existe Uma Venda Aberta no Sistema Com Valor de " & somado.Text & ".", MsgBoxStyle.Information, "Orvenia Sistema de Gerenciamento")
         Else

@@ -162,6 +162,22 @@ Public Class TillTests
     End Sub
 
     <Fact>
+    Public Sub AfterASaleCancelledWithItsAuthorizationTheTillCanBeSetFree()
+        Dim c = OpenTill()
+        Scan(c, Arroz)
+        OnDialog("FormCancVenda", Sub(f)
+                                      Dim d = CType(f, FormCancVenda)
+                                      d.TextBox1.Text = "12.345.678"
+                                      d.btnconfirmar.PerformClick()
+                                  End Sub)
+        Ui.Key(c.codigodoproduto, Keys.F11)
+        Assert.StartsWith("Venda Cancelada no Sistema!", Dialogs.Last())
+        Ui.Key(c.codigodoproduto, Keys.L)
+        Assert.True(Forms.formLivre.Visible)
+        Assert.False(c.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub CancellingARecordedSaleFromTheLoginScreenRemovesItsRows()
         App.Start()
         For Each n In {"7", "8"}
