@@ -550,7 +550,9 @@ Partial Public Class FormCaixa
 
     ' Fteste2 switches this during its cycle. Under Mono a new value makes the window anew and leaves the old windows
     ' of its controls over the new ones, which then take no click (and Load is raised again); there the value is set
-    ' and the window restyled in place, as Mono's own setter does but for making the window anew.
+    ' and the window restyled in place, as Mono's own setter does but for making the window anew. Fteste2 shows the
+    ' till again just before switching it on, and a window manager under Mono drops the maximized state of a window
+    ' hidden meanwhile: it is asked for again.
     Public Shadows Property ShowInTaskbar As Boolean
         Get
             Return MyBase.ShowInTaskbar
@@ -561,6 +563,7 @@ Partial Public Class FormCaixa
             Else
                 GetType(Form).GetField("show_in_taskbar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Me, value)
                 UpdateStyles()
+                WindowState = FormWindowState.Maximized
             End If
         End Set
     End Property
