@@ -162,6 +162,22 @@ Public Class TillTests
     End Sub
 
     <Fact>
+    Public Sub AfterASaleCancelledWithItsAuthorizationTheTillCanBeSetFree()
+        Dim c = OpenTill()
+        Scan(c, Arroz)
+        OnDialog("FormCancVenda", Sub(f)
+                                      Dim d = CType(f, FormCancVenda)
+                                      d.TextBox1.Text = "12.345.678"
+                                      d.btnconfirmar.PerformClick()
+                                  End Sub)
+        Ui.Key(c.codigodoproduto, Keys.F11)
+        Assert.StartsWith("Venda Cancelada no Sistema!", Dialogs.Last())
+        Ui.Key(c.codigodoproduto, Keys.L)
+        Assert.True(Forms.formLivre.Visible)
+        Assert.False(c.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub CancellingARecordedSaleFromTheLoginScreenRemovesItsRows()
         App.Start()
         For Each n In {"7", "8"}
@@ -302,6 +318,29 @@ Public Class TillTests
         Assert.True(c.Timer_3.Enabled)
         Forms.Fteste2.Dispose()
         c.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AfterTheNagScreenTheTillSellsAndPaysAgain()
+        Dim c = OpenTill()
+        Scan(c, Arroz)
+        ' The nag screen comes now (its countdown run out) and runs its full cycle.
+        c.Label_11.Text = "0"
+        Until(Function() Forms.Fteste2.Visible, 3000)
+        Dim nag = Forms.Fteste2
+        Until(Function() nag.IsDisposed, 40000)
+        Assert.True(c.Enabled)
+        Assert.True(Ui.Reaches(c.codigodoproduto))
+        Scan(c, Feijao)
+        Assert.Equal("R$ 34,40", c.somado.Text)
+        OnDialog("fecharVenda2", Sub(f)
+                                     Dim p = CType(f, fecharVenda2)
+                                     p.txtrecebido.Text = "50"
+                                     Ui.Key(p.txtrecebido, Keys.ControlKey)
+                                     Ui.Key(p.idcaixa, Keys.Enter)
+                                 End Sub)
+        Ui.Key(c.codigodoproduto, Keys.F4)
+        Assert.Equal(1L, Db.Scalar("SELECT COUNT(*) FROM tvendas WHERE valor = 34.4"))
     End Sub
 
 End Class
