@@ -36,6 +36,16 @@ Public Class TillTests
         Ui.Key(c.codigodoproduto, Keys.Enter)
     End Sub
 
+    ' F11, with the authorization code typed into the cancel dialog.
+    Private Sub CancelSale(c As FormCaixa, code As String)
+        OnDialog("FormCancVenda", Sub(f)
+                                      Dim d = CType(f, FormCancVenda)
+                                      d.TextBox1.Text = code
+                                      d.btnconfirmar.PerformClick()
+                                  End Sub)
+        Ui.Key(c.codigodoproduto, Keys.F11)
+    End Sub
+
     Private Function Line(c As FormCaixa, i As Integer) As String()
         Return c.ListView1.Items(i).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray()
     End Function
@@ -149,12 +159,7 @@ Public Class TillTests
     Public Sub CancellingTheSaleWithAWrongCodeIsRefusedAndTheSaleStays()
         Dim c = OpenTill()
         Scan(c, Arroz)
-        OnDialog("FormCancVenda", Sub(f)
-                                      Dim d = CType(f, FormCancVenda)
-                                      d.TextBox1.Text = "00.000.000"
-                                      d.btnconfirmar.PerformClick()
-                                  End Sub)
-        Ui.Key(c.codigodoproduto, Keys.F11)
+        CancelSale(c, "00.000.000")
         Assert.Contains("A Venda Não Foi Cancelada!", Dialogs.Last())
         Assert.Equal(1, c.ListView1.Items.Count)
         Assert.Equal("R$ 25,90", c.somado.Text)
@@ -165,12 +170,7 @@ Public Class TillTests
     Public Sub AfterASaleCancelledWithItsAuthorizationTheTillCanBeSetFree()
         Dim c = OpenTill()
         Scan(c, Arroz)
-        OnDialog("FormCancVenda", Sub(f)
-                                      Dim d = CType(f, FormCancVenda)
-                                      d.TextBox1.Text = "12.345.678"
-                                      d.btnconfirmar.PerformClick()
-                                  End Sub)
-        Ui.Key(c.codigodoproduto, Keys.F11)
+        CancelSale(c, "12.345.678")
         Assert.StartsWith("Venda Cancelada no Sistema!", Dialogs.Last())
         Ui.Key(c.codigodoproduto, Keys.L)
         Assert.True(Forms.formLivre.Visible)
