@@ -12,6 +12,7 @@ Public Class DatabaseSistema
     End Sub
 
     Private Sub DatabaseSistema_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         ' Paired with the Start in FormClosing; every way out of this form closes it, so the timer
         ' always resumes.
         Call FormCaixa.Timer_1.Stop()

@@ -5,6 +5,7 @@ Public Class FormConsultaPreco
     End Sub
 
     Private Sub FormConsultaPreco_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         ' FormCaixa.Timer_1 stays stopped while this window is open and is restarted in
         ' FormClosing.
         FormCaixa.Timer_1.Stop()

@@ -12,6 +12,7 @@ Public Class cadastro
     End Sub
 
     Private Sub cadastro_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         Me.UsuariosTableAdapter.Fill(Me.SistemaDataSet.usuarios)
         Me.UsuariosBindingSource.AddNew()
         ' Under Mono AddNew leaves the position on the old row.

@@ -17,6 +17,7 @@ Public Class conf1
     End Sub
 
     Private Sub conf1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
 
 
         ' Cleared before Fill so that any text in it afterwards comes from a stored row.

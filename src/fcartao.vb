@@ -16,6 +16,7 @@ Public Class fcartao
     End Sub
 
     Private Sub fcartao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         ' Fields stay locked until the new or edit button is pressed.
         Me.TcartaoTableAdapter.Fill(Me.SistemaDataSet.tcartao)
         BandeiraTextBox.Enabled = False

@@ -53,6 +53,7 @@ Public Class fcontasPg
 
 
     Private Sub fcontasPg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        LimitesNaEscala(Me)
         ' Choosing the expense moves to the amount box, still empty: under Mono it could not be left otherwise.
         AceitaVazios(Tcontas1BindingSource)
 

@@ -242,6 +242,7 @@ Partial Public Class fecharVenda2
     ''' id, the total from FormCaixa, till number, operator, discount and a clean screen.
     ''' </summary>
     Private Sub fecharVenda2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         FormCaixa.Timer_1.Stop()
         For Each b In Ligacoes(Me)
             b.Control.CausesValidation = False

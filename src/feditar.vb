@@ -11,6 +11,7 @@ Public Class feditar
     End Sub
 
     Private Sub feditar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         Me.UsuariosTableAdapter.Fill(Me.SistemaDataSet.usuarios)
         nao.Checked = True
         If sim.Checked Then

@@ -11,6 +11,7 @@ Public Class fexcluir
     End Sub
 
     Private Sub fexcluir_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         Me.UsuariosTableAdapter.Fill(Me.SistemaDataSet.usuarios)
     End Sub
 

@@ -7,6 +7,7 @@ Public Class frmFornecEd
     End Sub
 
     Private Sub frmFornecEd_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         Me.TfornecedoresTableAdapter.Fill(Me.SistemaDataSet.tfornecedores)
         Me.EmpresaTextBox.Select()
 

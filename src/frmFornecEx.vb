@@ -16,6 +16,7 @@ Public Class frmFornecEx
     End Sub
 
     Private Sub frmFornecEx_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         Me.TfornecedoresTableAdapter.Fill(Me.SistemaDataSet.tfornecedores)
 
     End Sub

@@ -1,6 +1,7 @@
 Public Class frmFornecedores
 
     Private Sub frmFornecedores_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         Me.TfornecedoresTableAdapter.Fill(Me.SistemaDataSet.tfornecedores)
         Me.TfornecedoresTableAdapter.Fill(Me.SistemaDataSet.tfornecedores)
         'abre arquivo para receber os dados

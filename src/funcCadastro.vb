@@ -8,6 +8,7 @@ Public Class funcCadastro
     End Sub
 
     Private Sub funcCadastro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         ' ClearBeforeFill reloads the table, and AddNew then binds the controls to a blank new
         ' row, so each entry starts as an insert.
         Me.TfuncionariosTableAdapter.Fill(Me.SistemaDataSet.tfuncionarios)

@@ -6,6 +6,7 @@ Public Class funcieditar
 
     End Sub
     Private Sub funcieditar_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         Me.TfuncionariosTableAdapter.Fill(Me.SistemaDataSet.tfuncionarios)
         ' Under Mono an empty salary box is not taken as an empty value: the box could not be left nor the form closed.
         AddHandler SalárioTextBox.DataBindings("Text").Parse, Sub(o, ev) If Equals(ev.Value, "") Then ev.Value = DBNull.Value

@@ -9,6 +9,7 @@ Public Class funciexcluir
     End Sub
 
     Private Sub funciexcluir_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         Me.TfuncionariosTableAdapter.Fill(Me.SistemaDataSet.tfuncionarios)
         ' Under Mono an empty salary box is not taken as an empty value: the box could not be left nor the form closed.
         AddHandler SalárioTextBox.DataBindings("Text").Parse, Sub(o, ev) If Equals(ev.Value, "") Then ev.Value = DBNull.Value

@@ -32,6 +32,13 @@ Module mdl
         Next
     End Sub
 
+    'No Mono, MinimumSize e MaximumSize não crescem com o formulário quando ele se ajusta à fonte, como no .NET: um gerenciador
+    'de janelas o prendia ao tamanho do designer e o cortava. Nos formulários de tamanho fixo, os limites passam ao tamanho ajustado
+    Public Sub LimitesNaEscala(f As Form)
+        f.MinimumSize = f.Size
+        f.MaximumSize = f.Size
+    End Sub
+
     'Mostra nos campos ligados os valores da linha atual
     Public Sub LeCampos(bs As BindingSource)
         For Each b As Binding In bs.CurrencyManager.Bindings

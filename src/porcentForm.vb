@@ -30,6 +30,7 @@ Public Class porcentForm
     ''' GroupBox1 gets focus so its KeyDown handler receives F1, F4 and Esc.
     ''' </summary>
     Private Sub porcentForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         FormCaixa.Timer_1.Stop()
         GroupBox1.Select()
         GroupBox1.Focus()

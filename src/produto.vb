@@ -33,6 +33,7 @@ Public Class produto
     ''' The confirm button stays disabled until a search returns rows.
     ''' </summary>
     Private Sub produto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LimitesNaEscala(Me)
         ' Mono's tool strip gives a hosted text box the width of its text (an empty one none): the search box keeps its own.
         ProdutorecebidoToolStripTextBox.TextBox.MinimumSize = New Size(180, 0)
         ProdutorecebidoToolStripTextBox.TextBox.MaximumSize = New Size(180, 0)

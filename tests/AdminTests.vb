@@ -76,6 +76,24 @@ Public Class AdminTests
         Next
     End Sub
 
+    ' The forms of fixed size, once shown at the size they take for the font, have limits that hold that size: a window
+    ' manager keeps a window within them. Logged in at the till, which the till's forms stop and start.
+    <Fact>
+    Public Sub EveryFixedSizeFormHasLimitsThatHoldTheSizeItIsShownAt()
+        App.Start()
+        App.Login("pdv", "pdv")
+        For Each f As Form In {Forms.DatabaseSistema, Forms.FormConsultaPreco, Forms.cadastro, Forms.conf1, Forms.fcartao, Forms.fcontasPg,
+                               Forms.fecharVenda2, Forms.feditar, Forms.fexcluir, Forms.frmFornecEd, Forms.frmFornecEx, Forms.frmFornecedores,
+                               Forms.funcCadastro, Forms.funcieditar, Forms.funciexcluir, Forms.porcentForm, Forms.produto}
+            f.Show()
+            Ui.Pump(50)
+            Dim s = f.Size, min = f.MinimumSize, max = f.MaximumSize
+            Assert.True(min.Width <= s.Width AndAlso min.Height <= s.Height AndAlso s.Width <= max.Width AndAlso s.Height <= max.Height,
+                        f.Name & ": " & s.ToString() & " within " & min.ToString() & " to " & max.ToString())
+            f.Close()
+        Next
+    End Sub
+
     <Fact>
     Public Sub EachButtonOpensItsFormAndClosingItRefreshesTheAdminArea()
         App.Start()
