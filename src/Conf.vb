@@ -47,35 +47,36 @@ Public Class conf
     End Sub
 
     Private Sub PGravaCliente()
+        Dim blnGravado As Boolean = False
         Using cnn As OleDb.OleDbConnection = mdl.GetConnection
             Try
                 cnn.Open()
 
-                ' Without a chosen image nothing is inserted, but the closing message still shows
-                ' and the application ends.
+                ' Without a chosen image nothing is inserted, and the closing message is not shown.
                 If strImgName <> "" Then
-                    Dim fs As IO.FileStream
-                    fs = New IO.FileStream(strImgName, IO.FileMode.Open, IO.FileAccess.Read)
+                    Using fs As New IO.FileStream(strImgName, IO.FileMode.Open, IO.FileAccess.Read)
 
-                    ' The upper bound is inclusive. A 1000-byte file gives ImgData(999), which is
-                    ' 1000 bytes.
-                    Dim ImgData(fs.Length - 1) As Byte
-                    fs.Read(ImgData, 0, Convert.ToInt64(fs.Length))
+                        ' The upper bound is inclusive. A 1000-byte file gives ImgData(999), which is
+                        ' 1000 bytes.
+                        Dim ImgData(fs.Length - 1) As Byte
+                        fs.Read(ImgData, 0, Convert.ToInt64(fs.Length))
 
-                    Dim strSQL As String
-                    ' OLE DB binds ? placeholders by position, so the Parameters.Add order must
-                    ' match this column list. The parameter names are not used.
-                    strSQL = "INSERT INTO conf (Estabelecimento, Endereco, Cidade, CNPJ, NdoCaixa, [Imagem]) VALUES (?,?,?,?,?,?)"
+                        Dim strSQL As String
+                        ' OLE DB binds ? placeholders by position, so the Parameters.Add order must
+                        ' match this column list. The parameter names are not used.
+                        strSQL = "INSERT INTO conf (Estabelecimento, Endereco, Cidade, CNPJ, NdoCaixa, [Imagem]) VALUES (?,?,?,?,?,?)"
 
-                    Dim Cmd As New OleDb.OleDbCommand(strSQL, cnn)
-                    Cmd.Parameters.Add(New OleDb.OleDbParameter("@Estabelecimento", EstabelecimentoTextBox.Text))
-                    Cmd.Parameters.Add(New OleDb.OleDbParameter("@Endereco", EnderecoTextBox.Text))
-                    Cmd.Parameters.Add(New OleDb.OleDbParameter("@Cidade", CidadeTextBox.Text))
-                    Cmd.Parameters.Add(New OleDb.OleDbParameter("@CNPJ", CNPJTextBox.Text))
-                    Cmd.Parameters.Add(New OleDb.OleDbParameter("@NdoCaixa", NdoCaixaTextBox.Text))
-                    Cmd.Parameters.Add(New OleDb.OleDbParameter("@Imagem", OleDb.OleDbType.Binary, ImgData.Length)).Value = ImgData
-                    Cmd.ExecuteNonQuery()
-                    ImagemPictureBox.Image = Nothing
+                        Dim Cmd As New OleDb.OleDbCommand(strSQL, cnn)
+                        Cmd.Parameters.Add(New OleDb.OleDbParameter("@Estabelecimento", EstabelecimentoTextBox.Text))
+                        Cmd.Parameters.Add(New OleDb.OleDbParameter("@Endereco", EnderecoTextBox.Text))
+                        Cmd.Parameters.Add(New OleDb.OleDbParameter("@Cidade", CidadeTextBox.Text))
+                        Cmd.Parameters.Add(New OleDb.OleDbParameter("@CNPJ", CNPJTextBox.Text))
+                        Cmd.Parameters.Add(New OleDb.OleDbParameter("@NdoCaixa", NdoCaixaTextBox.Text))
+                        Cmd.Parameters.Add(New OleDb.OleDbParameter("@Imagem", OleDb.OleDbType.Binary, ImgData.Length)).Value = ImgData
+                        Cmd.ExecuteNonQuery()
+                        blnGravado = True
+                        ImagemPictureBox.Image = Nothing
+                    End Using
                 End If
 
             Catch ex As Exception
@@ -87,7 +88,8 @@ Public Class conf
         End Using
 
         ' End stops the whole process at once, so the new details are read on the next start. This
-        ' also runs after an error caught above.
+        ' only runs after a successful insert.
+        If Not blnGravado Then Exit Sub
         MsgBox("Os Valores Atuais Foram Gravados no Sistema." & vbLf & "O Sistema Precisa Reiniciar Agora Para Validar os Novos Valores.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
         End
     End Sub
@@ -104,8 +106,8 @@ Public Class conf
             ofdImg.Filter = "Imagens (*.jpg;*.bmp;*.gif)|*.jpg;*.bmp;*.gif"
 
             If ofdImg.ShowDialog = Windows.Forms.DialogResult.OK Then
+                ImagemPictureBox.Image = New Bitmap(ofdImg.FileName)
                 strImgName = ofdImg.FileName
-                ImagemPictureBox.Image = New Bitmap(strImgName)
             End If
 
         Catch ex As Exception
