@@ -41,16 +41,24 @@ Public Class DatabaseSistema
                "Status da Configuração: Copiado com Sucesso!", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Zenretor Sistema de Gerenciamento")
                 MsgBox("Alteração Feita no Sistema" & vbLf & _
                 "Telefone do Suporte Zenretor: (00) 5555-0123", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Zenretor Sistema de Gerenciamento") 'Exibe uma mensagem de Rodapé      
+                Dim temp As String = "C:\Sistema de Gerenciamento\sistema.dsg.tmp"
+                If My.Computer.FileSystem.FileExists(temp) Then
+                    Kill(temp)
+                End If
+                ' UICancelOption.DoNothing means a cancelled copy raises no exception; it leaves no
+                ' temporary file, so the database stays as it is and the form stays open.
+                My.Computer.FileSystem.CopyFile( _
+                teste.Text, temp, _
+                               Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, _
+                Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                If Not My.Computer.FileSystem.FileExists(temp) Then
+                    Exit Sub
+                End If
                 If My.Computer.FileSystem.FileExists("C:\Sistema de Gerenciamento\sistema.dsg") Then
                     Kill("C:\Sistema de Gerenciamento\sistema.dsg")
                 Else
                 End If
-                ' UICancelOption.DoNothing means a cancelled copy raises no exception, so the next
-                ' copy and Close still run.
-                My.Computer.FileSystem.CopyFile( _
-                teste.Text, "C:\Sistema de Gerenciamento\sistema.dsg", _
-                               Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, _
-                Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                My.Computer.FileSystem.MoveFile(temp, "C:\Sistema de Gerenciamento\sistema.dsg")
                 My.Computer.FileSystem.CopyFile( _
                 "C:\Program Files\Sistema de Gerenciamento\recdrs.mpxt", "C:\Sistema de Gerenciamento\sistema.mpxt", _
                 Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, _

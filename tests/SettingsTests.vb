@@ -170,6 +170,14 @@ Public Class SettingsTests
         Assert.Equal(1L, Db.Scalar("SELECT COUNT(*) FROM usuarios WHERE login = 'reparo'"))
         Assert.True(File.Exists("C:\Sistema de Gerenciamento\sistema.mpxt"))
         Assert.True(caixa.Timer_1.Enabled)
+
+        ' The database itself, chosen as the file to repair from, stays.
+        Forms.DatabaseSistema.Dispose()
+        before = File.ReadAllBytes(App.DataFile)
+        PickFile(Path.GetFullPath(App.DataFile))
+        Repair("1alt")
+        Ui.Key(caixa, Keys.Control Or Keys.R)
+        Assert.Equal(before, File.ReadAllBytes(App.DataFile))
     End Sub
 
 End Class

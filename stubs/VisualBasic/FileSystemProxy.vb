@@ -30,6 +30,10 @@ Namespace My
             Microsoft.VisualBasic.FileIO.FileSystem.CopyFile(sourceFileName, destinationFileName, showUI, onUserCancel)
         End Sub
 
+        Public Sub MoveFile(sourceFileName As String, destinationFileName As String)
+            Microsoft.VisualBasic.FileIO.FileSystem.MoveFile(sourceFileName, destinationFileName)
+        End Sub
+
     End Class
 
 End Namespace
