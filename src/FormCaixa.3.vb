@@ -134,7 +134,8 @@ Partial Public Class FormCaixa
                             great.Fill(ds, "tprodutos")
 
                             ' Every produtorecebido value is appended to ListBox1 each time a sale
-                            ' is closed. The list is not cleared first.
+                            ' is closed. The list is cleared first.
+                            ListBox1.Items.Clear()
                             For Each rows As DataRow In ds.Tables("tprodutos").Rows
 
 
@@ -143,9 +144,8 @@ Partial Public Class FormCaixa
                             Next
 
                         Catch ex As Exception
-                            ' Any failure while opening or reading tprodutos shows this message,
-                            ' not only a missing product.
-                            MsgBox("Produto Não Localizado!", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
+                            ' Any failure while opening or reading tprodutos shows the error text.
+                            MsgBox("Erro ao Carregar os Produtos: " & ex.Message, MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
                             codigodoproduto.Text = ""
                             nomedoproduto.Text = ""
 
@@ -391,6 +391,7 @@ Partial Public Class FormCaixa
 
                         great.Fill(ds, "tprodutos")
 
+                        ListBox1.Items.Clear()
                         For Each rows As DataRow In ds.Tables("tprodutos").Rows
 
 
@@ -399,7 +400,7 @@ Partial Public Class FormCaixa
                         Next
 
                     Catch ex As Exception
-                        MsgBox("Produto Não Localizado!", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
+                        MsgBox("Erro ao Carregar os Produtos: " & ex.Message, MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
                         codigodoproduto.Text = ""
                         nomedoproduto.Text = ""
 
@@ -541,8 +542,10 @@ Partial Public Class FormCaixa
 
                 MsgBox("Produto Cancelado da Lista de Compras!", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
 
-                ' recalcula marks the sale open again even when the list is now empty.
+                ' recalcula marks the sale open again even when the list is now empty, so the
+                ' flag is hidden again when no rows remain.
                 recalcula()
+                If ListView1.Items.Count = 0 Then somado.Visible = False
             Else
 
                 MsgBox("A Lista de Compras Não Foi Alterada!", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
@@ -597,6 +600,7 @@ Partial Public Class FormCaixa
                 MsgBox("Produto Cancelado da Lista de Compras!", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
 
                 recalcula()
+                If ListView1.Items.Count = 0 Then somado.Visible = False
             Else
 
                 MsgBox("A Lista de Compras Não Foi Alterada!", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")

@@ -228,7 +228,7 @@ Partial Public Class FormCaixa
                     Dim reader As OleDbDataReader = Nothing
                     Dim reader1 As OleDbDataReader = Nothing
 
-                    ' Each name in tprodutos is appended to ListBox1. The existing entries are not
+                    ' Each name in tprodutos is appended to ListBox1. The existing entries are
                     ' cleared first.
                     Using connection As OleDbConnection = GetConnection()
                         Try
@@ -240,11 +240,12 @@ Partial Public Class FormCaixa
                             Dim adapter As OleDbDataAdapter = New OleDbDataAdapter(command1)
                             Dim ds As DataSet = New DataSet
                             adapter.Fill(ds, "tprodutos")
+                            ListBox1.Items.Clear()
                             For Each row As DataRow In ds.Tables("tprodutos").Rows
                                 ListBox1.Items.Add(row.Item("produtorecebido").ToString())
                             Next
                         Catch ex As Exception
-                            MsgBox("Produto Não Localizado!", MsgBoxStyle.Information, "Orvenia Sistema de Gerenciamento")
+                            MsgBox("Erro ao Carregar os Produtos: " & ex.Message, MsgBoxStyle.Information, "Orvenia Sistema de Gerenciamento")
                             codigodoproduto.Text = ""
                             nomedoproduto.Text = ""
                             codigodoproduto.Focus()

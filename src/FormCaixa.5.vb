@@ -171,8 +171,7 @@ Partial Public Class FormCaixa
                 Dim dr2 As OleDbDataReader = Nothing
 
                 ' This runs only after the fecharVenda2 dialog has closed. It adds every product
-                ' name from tprodutos to ListBox1, and any failure shows the same "not found"
-                ' message as a lookup.
+                ' name from tprodutos to ListBox1, cleared first, and any failure shows its error.
                 Using con As OleDbConnection = GetConnection()
                     Try
 
@@ -186,6 +185,7 @@ Partial Public Class FormCaixa
 
                         adaptador.Fill(dtst, "tprodutos")
 
+                        ListBox1.Items.Clear()
                         For Each row As DataRow In dtst.Tables("tprodutos").Rows
 
                             ListBox1.Items.Add(row("produtorecebido").ToString)
@@ -195,7 +195,7 @@ Partial Public Class FormCaixa
 
                     Catch ex As Exception
 
-                        MsgBox("Produto Não Localizado!", vbInformation, "Zenretor Sistema de Gerenciamento")
+                        MsgBox("Erro ao Carregar os Produtos: " & ex.Message, vbInformation, "Zenretor Sistema de Gerenciamento")
                         Me.codigodoproduto.Text = ""
                         Me.nomedoproduto.Text = ""
                         Me.codigodoproduto.Focus()

@@ -153,6 +153,12 @@ Public Class TillTests
         Ui.Key(c.codigodoproduto, Keys.F10)
         Assert.Equal("A Lista de Compras Não Foi Alterada!", Dialogs.Last())
         Assert.Equal(1, c.ListView1.Items.Count)
+
+        ' With the last item cancelled no sale is open, so F12 may close the till.
+        Dialogs.Answer("1")
+        Ui.Key(c.codigodoproduto, Keys.F10)
+        Assert.Equal(0, c.ListView1.Items.Count)
+        Assert.False(c.somado.Visible)
     End Sub
 
     <Fact>
