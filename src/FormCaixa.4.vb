@@ -497,7 +497,7 @@ Partial Public Class FormCaixa
                 Dim query As String
                 ' The OleDb parameter is positional, so the "?" name is ignored. Wrapping the code
                 ' in % matches any barcode that contains the typed text, and only the first row
-                ' returned is used.
+                ' returned is used; CodigoExatoPrimeiro puts an exact match first.
                 query = "SELECT * from Trecebermercadorias WHERE codbarras LIKE ?"
                 Dim command As OleDbCommand = New OleDbCommand(query, connection)
                 command.Parameters.AddWithValue("?", "%" & codigodoproduto.Text & "%")
@@ -505,6 +505,7 @@ Partial Public Class FormCaixa
 
                 Dim table As DataTable = New DataTable
                 adapter.Fill(table)
+                CodigoExatoPrimeiro(table, codigodoproduto.Text)
                 DataGridView10.DataSource = table
 
                 ' If the query returns no rows, Rows(0) throws. The Catch block then reports

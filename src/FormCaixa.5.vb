@@ -304,9 +304,11 @@ Partial Public Class FormCaixa
                 Dim adaptador As New OleDbDataAdapter(comando)
                 Dim dt As New DataTable
                 adaptador.Fill(dt)
+                CodigoExatoPrimeiro(dt, codigodoproduto.Text)
                 DataGridView10.DataSource = dt
 
 
+                ' An exact barcode match is moved to the first row by CodigoExatoPrimeiro.
                 ' The first matching row wins. Cells(2) is read as the product name and Cells(5)
                 ' as the unit price, so reordering the table's columns changes what is shown. With
                 ' no match, Rows(0) throws and the catch below reports "Produto Não Localizado!".

@@ -39,6 +39,22 @@ Module mdl
         f.MaximumSize = f.Size
     End Sub
 
+    'A busca por código de barras acha também os códigos que contêm o digitado; a linha cujo código é o próprio digitado
+    'passa à frente, pois é a primeira linha que dá o produto
+    Public Sub CodigoExatoPrimeiro(dt As DataTable, codigo As String)
+        For i As Integer = 0 To dt.Rows.Count - 1
+            If dt.Rows(i)("codbarras").ToString() = codigo Then
+                If i > 0 Then
+                    Dim exato As DataRow = dt.NewRow()
+                    exato.ItemArray = dt.Rows(i).ItemArray
+                    dt.Rows.RemoveAt(i)
+                    dt.Rows.InsertAt(exato, 0)
+                End If
+                Exit Sub
+            End If
+        Next
+    End Sub
+
     'Mostra nos campos ligados os valores da linha atual
     Public Sub LeCampos(bs As BindingSource)
         For Each b As Binding In bs.CurrencyManager.Bindings

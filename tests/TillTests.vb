@@ -82,6 +82,12 @@ Public Class TillTests
         Assert.Equal("Produto Não Localizado!", Dialogs.Last())
         Assert.Equal(2, c.ListView1.Items.Count)
         Assert.Equal("R$ 51,40", c.somado.Text)
+
+        ' A barcode that is also part of the longer ones before it sells its own product.
+        Db.Exec("INSERT INTO trecebermercadorias (""nota fiscal"", produtorecebido, fornecedor, validade, precovenda, precocompra, quantidadecomprada, datacompra, codbarras, lote, quantidadevendida, quantdadeestoque, status, baixa) " &
+                "VALUES ('1002', 'Sal 1kg', 'Distribuidora Sul', '2027-12-31', 3.2, 2.0, 50, '2026-01-05', '7891000', 'L1', 0, 50, 'Ativo', 0)")
+        Scan(c, "7891000")
+        Assert.Equal({"4", "7891000", "Sal 1kg", "R$ 3,20", "1", "R$ 3,20"}, Line(c, 2))
     End Sub
 
     <Fact>
