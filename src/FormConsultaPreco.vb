@@ -81,12 +81,15 @@ Public Class FormConsultaPreco
         If codigodoproduto.Text <> "" Then
             Using con As OleDb.OleDbConnection = GetConnection()
 
+                Dim semLinhas As Boolean = False
+
                 Try
 
                     con.Open()
 
                     ' Every keystroke runs this query as a substring match, so typing "789" also
-                    ' matches a barcode such as "1789". Only the first returned row is used.
+                    ' matches a barcode such as "1789". Only the first returned row is used, and
+                    ' CodigoExatoPrimeiro puts an exact match first.
                     Dim sql As String = "SELECT * from Trecebermercadorias WHERE codbarras LIKE ?"
 
                     Dim cmd As New OleDb.OleDbCommand(sql, con)
@@ -98,6 +101,10 @@ Public Class FormConsultaPreco
                     Dim dt As New DataTable()
 
                     da.Fill(dt)
+
+                    semLinhas = (dt.Rows.Count = 0)
+
+                    CodigoExatoPrimeiro(dt, codigodoproduto.Text)
 
                     DataGridView10.DataSource = dt
 
@@ -128,7 +135,11 @@ Public Class FormConsultaPreco
                     precounitario.Text = ""
                     precounitario2.Text = ""
                     codigodoproduto.Focus()
-                    MsgBox("Produto Não Localizado!", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
+                    If semLinhas Then
+                        MsgBox("Produto Não Localizado!", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
+                    Else
+                        MsgBox(ex.Message, MsgBoxStyle.Critical, "Zenretor Sistema de Gerenciamento")
+                    End If
                     codigodoproduto.Focus()
                 Finally
                     con.Close()
