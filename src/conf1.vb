@@ -66,7 +66,11 @@ Public Class conf1
                     ' VB arrays take the upper index, so a 5000-byte file gives indices 0 to 4999.
                     Dim bytImgData(fs.Length - 1) As Byte
 
-                    fs.Read(bytImgData, 0, Convert.ToInt32(fs.Length))
+                    Try
+                        fs.Read(bytImgData, 0, Convert.ToInt32(fs.Length))
+                    Finally
+                        fs.Close()
+                    End Try
 
                     ' OleDb binds "?" placeholders by position and ignores parameter names, so the
                     ' Add calls must follow this column order.
@@ -86,6 +90,7 @@ Public Class conf1
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Return
             Finally
                 Conn.Close()
                 ' Runs whether or not the insert succeeded, so saving again needs a new logo pick.
@@ -104,7 +109,7 @@ Public Class conf1
     End Sub
     Private Sub btnLoadImage_Click(sender As Object, e As EventArgs) Handles btnLoadImage.Click
         MsgBox("O Tamanho Recomendado é de 360px X 260px. Usando Imagens com Tamanhos e/ou Proporções Diferentes, o Sistema Redimensionará, Podendo Ocasionar Distorções.", 64, "Zenretor Sistema de Gerenciamento")
-        Button11.Enabled = True
+        Button11.Enabled = strImgName <> ""
         PCarregaImagemCliente()
     End Sub
 
@@ -114,8 +119,8 @@ Public Class conf1
             ofd.Filter = "Imagens Suportadas (*.jpg;*.bmp;*.gif)|*.jpg;*.bmp;*.gif"
             ofd.Title = "Zenretor Sistema de Gerenciamento - Carregar Logomarca do Cliente"
             If ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ImagemPictureBox.Image = New Bitmap(ofd.FileName)
                 strImgName = ofd.FileName
-                ImagemPictureBox.Image = New Bitmap(strImgName)
                 Button11.Enabled = True
                 btnLoadImage.Enabled = True
                 Button11.Focus()
