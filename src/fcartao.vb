@@ -42,7 +42,7 @@ Public Class fcartao
     End Sub
 
     Private Sub salvar_Click(sender As System.Object, e As System.EventArgs) Handles salvar.Click
-        If BandeiraTextBox.Text <> "" And TipoTextBox.Text <> "" Then
+        If BandeiraTextBox.Text <> "" And TipoTextBox.Text <> "" And IsNumeric(TxjurosMTextBox.Text) And IsNumeric(TxparceladoMTextBox.Text) Then
 
             ' Both rate fields must hold numbers in the current culture's format, because the text
             ' is converted to Double. A typed 2,5 is stored as 0,025 in the hidden fraction box.
@@ -67,7 +67,7 @@ Public Class fcartao
             TxparceladoMTextBox.Enabled = False
 
         Else
-            MsgBox("Erro ao Tentar Cadastrar o Cartão. Informe a Bandeira e o Tipo do Cartão.", 16, "Zenretor Sistema de Gerenciamento")
+            MsgBox("Erro ao Tentar Cadastrar o Cartão. Informe a Bandeira, o Tipo e as Taxas do Cartão.", 16, "Zenretor Sistema de Gerenciamento")
 
             BandeiraTextBox.Select()
         End If
@@ -118,7 +118,7 @@ Public Class fcartao
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         intPerguntae = MsgBox("Tem Certeza de Que Deseja Excluir o Cartão " & BandeiraTextBox.Text & "?" & vbLf & vbLf & "Clicando em ""Sim"" o Cartão Será Excluído Permanentemente." & vbLf & "Clicando em ""Não"" o Sistema Abortará a Exclusão.", 36, "Zenretor - Sistema de Gerenciamento")
-        If intPerguntae = DialogResult.Yes Then
+        If intPerguntae = DialogResult.Yes And TcartaoBindingSource.Count > 0 Then
             MsgBox("O Cartão " & BandeiraTextBox.Text & " Foi Excluído. Esta Ação Não Pode Ser Desfeita, Pois o Sistema Salvou Automaticamente a Ação.", 64, "Zenretor Sistema de Gerenciamento")
             TcartaoBindingSource.RemoveCurrent()
             Me.Validate()

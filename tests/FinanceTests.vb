@@ -175,11 +175,15 @@ Public Class FinanceTests
         App.Start()
         Dim f = Open(Of fcartao)(Function(a) a.btncartao)
         Dim card = Function(b As String) Db.Table("SELECT tipo, txjuros, txparcelado, txjurosM, txparceladoM FROM tcartao WHERE bandeira = ?", b)
-        ' A brand or type left empty is refused.
+        ' A brand, type or rate left empty is refused.
         Click(f.Button4)
         Type(f.TipoTextBox, "Crédito")
         Click(f.salvar)
-        Assert.True(Said("Informe a Bandeira e o Tipo do Cartão"))
+        Assert.True(Said("Informe a Bandeira, o Tipo e as Taxas do Cartão"))
+        Type(f.BandeiraTextBox, "Visa")
+        Dialogs.Shown.Clear()
+        Click(f.salvar)
+        Assert.True(Said("Informe a Bandeira, o Tipo e as Taxas do Cartão"))
         Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM tcartao"))
 
         ' Register: the rates typed in % are stored as fractions.
