@@ -47,11 +47,11 @@ Public Class fcontasRelatorioReceber2
         Me.DataGridView3.ColumnCount = 1
         Me.DataGridView3.Columns(0).Name = "Valores"
 
-        ' i1 is a string counter that late binding treats as a number: "0" += 1 gives "1", and
-        ' Rows(i1) converts it back to an integer row index. It advances only after a login row is
-        ' accepted.
+        ' i1 is a string that late binding treats as a number: Rows(i1) converts it back to an
+        ' integer row index. It is set to the current row's index at the top of each pass.
         Dim i1 As String = "0"
         For Each row1 As DataGridViewRow In UsuariosDataGridView.Rows
+            i1 = row1.Index
 
 
             ' A Nothing cell compares equal to "" here. Empty logins and the grid's blank new-user
@@ -80,7 +80,6 @@ Public Class fcontasRelatorioReceber2
                 Dim cbx1 As String = valorTotal.ToString("C")
                 DataGridView3.Rows.Add(New Object() {cbx1})
 
-                i1 += 1
                 cbx = "0"
             End If
         Next
@@ -100,7 +99,7 @@ Public Class fcontasRelatorioReceber2
         For Each row As DataGridViewRow In DataGridView2.Rows
 
 
-            If Not DataGridView2.Rows(0).Cells(0).Value = "" Then
+            If Not row.Cells(0).Value = "" Then
                 ' The total comes back from DataGridView3 as currency text and is converted to
                 ' Double before being formatted again. DataGridView3 must therefore only hold text
                 ' that the current culture can parse back. For example, a total of 12.5 is stored
@@ -574,6 +573,7 @@ Public Class fcontasRelatorioReceber2
 
             Dim i1 As String = "0"
             For Each row1 As DataGridViewRow In UsuariosDataGridView.Rows
+                i1 = row1.Index
 
 
                 If Not UsuariosDataGridView.Rows(i1).Cells(1).Value = "" Then
@@ -593,7 +593,6 @@ Public Class fcontasRelatorioReceber2
                     Dim cbx1 As String = valorTotal.ToString("C")
                     DataGridView3.Rows.Add(New Object() {cbx1})
 
-                    i1 += 1
                     cbx = "0"
                 End If
             Next
@@ -613,7 +612,7 @@ Public Class fcontasRelatorioReceber2
             For Each row As DataGridViewRow In DataGridView2.Rows
 
 
-                If Not DataGridView2.Rows(0).Cells(0).Value = "" Then
+                If Not row.Cells(0).Value = "" Then
                     Dim cbx As Double = DataGridView3.Rows(i).Cells(0).Value
                     Dim linha As String() = {DataGridView2.Rows(i).Cells(0).Value, cbx.ToString("C")}
                     Me.DataGridView1.Rows.Add(linha)
@@ -689,6 +688,7 @@ Public Class fcontasRelatorioReceber2
 
             Dim i1 As String = "0"
             For Each row1 As DataGridViewRow In UsuariosDataGridView.Rows
+                i1 = row1.Index
 
                 If Not UsuariosDataGridView.Rows(i1).Cells(1).Value = "" Then
                     Dim cbx As String = UsuariosDataGridView.Rows(i1).Cells(1).Value
@@ -707,7 +707,6 @@ Public Class fcontasRelatorioReceber2
                     Dim cbx1 As String = valorTotal.ToString("C")
                     DataGridView3.Rows.Add(New Object() {cbx1})
 
-                    i1 += 1
                     cbx = "0"
                 End If
             Next
@@ -728,7 +727,7 @@ Public Class fcontasRelatorioReceber2
             For Each row As DataGridViewRow In DataGridView2.Rows
 
 
-                If Not DataGridView2.Rows(0).Cells(0).Value = "" Then
+                If Not row.Cells(0).Value = "" Then
                     Dim cbx As Double = DataGridView3.Rows(i).Cells(0).Value
                     Dim linha As String() = {DataGridView2.Rows(i).Cells(0).Value, cbx.ToString("C")}
                     Me.DataGridView1.Rows.Add(linha)
