@@ -114,7 +114,7 @@ Partial Public Class fecharVenda2
                 Dim MCondicao As String = vlam + 1
                 Dim operacao As String = 1
                 ' The split is not rounded here. 100 over 3 gives 33.333…, and FormatNumber turns
-                ' each instalment into 33.33.
+                ' each instalment into 33.33, except the first, which takes the remainder (33.34).
                 Dim valortotal As String = ValorTextBox.Text / vlam
 
                 ' Each pass adds one tvendas2 instalment row and one tcontas receivable, then
@@ -129,13 +129,16 @@ Partial Public Class fecharVenda2
                     Me.Tvendas2BindingSource.AddNew()
 
                     ValorTextBox1.Text = FormatNumber(valortotal, 2)
+                    If CDbl(operacao) = 1 Then ValorTextBox1.Text = FormatNumber(CDbl(ValorTextBox.Text) - CDbl(ValorTextBox1.Text) * (CDbl(vlam) - 1), 2)
                     StatusTextBox1.Text = "Fechado"
                     NcaixaTextBox1.Text = txtncaixa.Text
                     OperadorTextBox1.Text = OperadorTextBox.Text
                     FormapagamentoTextBox1.Text = "Crédito"
                     IdcancelaTextBox1.Text = gravaid.Text
 
-                    PrevisaorecebimentoTextBox1.Text = Today
+                    ' Instalment n falls due n months after the sale.
+                    DataMenorQue = DataAgora.AddMonths(CInt(operacao))
+                    PrevisaorecebimentoTextBox1.Text = DataMenorQue
                     ' operacao is a String, so + joins text here and gives "Parcela 2 de 3".
                     ParcelasTextBox1.Text = "Parcela " + operacao + " de " + parcelas.TextBox1.Text
 
@@ -207,7 +210,7 @@ Partial Public Class fecharVenda2
                     If Forma2TextBox.Text = 11 Then MêsTextBox.Text = "Novembro"
                     If Forma2TextBox.Text = 12 Then MêsTextBox.Text = "Dezembro"
 
-                    VencimentoTextBox.Text = Today
+                    VencimentoTextBox.Text = DataMenorQue
                     VencimentoTextBox1.Text = Today
 
                     ' Validate pushes any pending control edits into the bindings. All three

@@ -164,9 +164,13 @@ Public Class PaymentTests
                     Ui.Key(f.idcaixa, Keys.Enter)
                 End Sub)
         Assert.Equal({"3|17,75|Crédito|3"}, Texts("SELECT idvenda, valor, formapagamento, parcelas FROM tvendas"))
-        Assert.Equal({"Parcela 1 de 3|5,92|3-1", "Parcela 2 de 3|5,92|3-2", "Parcela 3 de 3|5,92|3-3"}, Texts("SELECT parcelas, valor, idvendaParcela FROM tvendas2 ORDER BY idvenda"))
-        ' 5,92 less the card's 4 % for instalments.
-        Assert.Equal(Enumerable.Repeat("Venda em Crédito - Visa|5,92|5,68|Visa", 3), Texts("SELECT descricao, valorliquido, valorfaturado, bandeira FROM tcontas ORDER BY cod"))
+        ' The first instalment takes the cent that the split leaves over, and instalment n falls due n months after the sale.
+        Assert.Equal({"Parcela 1 de 3|5,91|3-1", "Parcela 2 de 3|5,92|3-2", "Parcela 3 de 3|5,92|3-3"}, Texts("SELECT parcelas, valor, idvendaParcela FROM tvendas2 ORDER BY idvenda"))
+        Dim months = {1, 2, 3}.Select(Function(n) Today.AddMonths(n))
+        Assert.Equal(months, Rows("SELECT previsaorecebimento FROM tvendas2 ORDER BY idvenda").Select(Function(r) CDate(r(0)).Date))
+        ' Each instalment less the card's 4 % for instalments, in the month it falls due.
+        Assert.Equal(months.Select(Function(d, i) "Venda em Crédito - Visa|" & If(i = 0, "5,91|5,67", "5,92|5,68") & "|Visa|" & d.Month),
+                     Texts("SELECT descricao, valorliquido, valorfaturado, bandeira, forma2 FROM tcontas ORDER BY cod"))
         Dim receipt = Printed(since)
         Assert.Contains("FORMA DE PAGAMENTO: Crédito", receipt)
         Assert.Contains("FINANCIAMENTO EM 03 X R$ 5,92", receipt)
