@@ -307,10 +307,7 @@ Partial Public Class fecharVenda2
                 PrevisaorecebimentoTextBox.Text = Today
 
 
-                ' A single tcontas row is added before the loop. The loop fills its fields on
-                ' every pass.
-                Me.TcontasTableAdapter.Fill(Me.SistemaDataSet.tcontas)
-                Me.TcontasBindingSource.AddNew()
+                ' A tcontas row is added on every pass of the loop below, one per installment.
                 Dim i35 As DateInterval
                 i35 = DateInterval.Month
                 Dim ano35a As String
@@ -321,7 +318,6 @@ Partial Public Class fecharVenda2
                 Dim Numerop35b As Double
                 Mode35b = parcelas.TextBox1.Text
                 Numerop35b = Val(Mode35b)
-                IdcancelaTextBox2.Text = gravaid.Text
 
                 Dim diav As Date
                 Dim diaproximo As Date
@@ -337,18 +333,22 @@ Partial Public Class fecharVenda2
                 vz = CDbl(Mode35b) + 1
                 z = 1
                 w = 1
-                ' Each installment is the total divided by the count. Each one is rounded to two
-                ' places on its own, so the rows can fall short of the total. For example, 100 in
-                ' 3 gives 33,33 each, which adds up to 99,99.
+                ' Each installment is the total divided by the count, rounded to two places, and
+                ' the first one takes the remainder. For example, 100 in 3 gives 33,34, 33,33 and
+                ' 33,33, which adds up to 100,00.
                 parcela = CDbl(ValorTextBox.Text) / CDbl(Mode35b)
                 Do While CDbl(vz) > CDbl(z)
                     ' tvendas2 is reloaded and a new row added on every pass, so each installment
                     ' becomes its own record.
                     Me.Tvendas2TableAdapter.Fill(Me.SistemaDataSet.tvendas2)
                     Me.Tvendas2BindingSource.AddNew()
+                    Me.TcontasTableAdapter.Fill(Me.SistemaDataSet.tcontas)
+                    Me.TcontasBindingSource.AddNew()
+                    IdcancelaTextBox2.Text = gravaid.Text
 
 
                     ValorTextBox1.Text = FormatNumber(parcela, 2)
+                    If CDbl(z) = 1 Then ValorTextBox1.Text = FormatNumber(CDbl(ValorTextBox.Text) - CDbl(ValorTextBox1.Text) * (CDbl(Mode35b) - 1), 2)
                     StatusTextBox1.Text = "Fechado"
                     NcaixaTextBox1.Text = txtncaixa.Text
                     OperadorTextBox1.Text = OperadorTextBox.Text
@@ -356,9 +356,9 @@ Partial Public Class fecharVenda2
 
                     IdcancelaTextBox1.Text = gravaid.Text
                     Numerop35b = Val(w)
-                    ' Every installment gets today as its expected receipt date; the dates are not
-                    ' spread across months.
-                    PrevisaorecebimentoTextBox1.Text = Today
+                    ' Each installment's expected receipt date is one more month ahead of today.
+                    diaproximo = DateAdd(i35, Numerop35b, ano35b)
+                    PrevisaorecebimentoTextBox1.Text = diaproximo
                     ' z is a string, so "+" joins text here, giving for example "Parcela 2 de 3".
                     ' The installment id below becomes "42-2" in the same way.
                     ParcelasTextBox1.Text = "Parcela " + z + " de " + parcelas.TextBox1.Text
@@ -428,7 +428,7 @@ Partial Public Class fecharVenda2
                     If Forma2TextBox.Text = 12 Then
                         MêsTextBox.Text = "Dezembro"
                     End If
-                    VencimentoTextBox.Text = Today
+                    VencimentoTextBox.Text = PrevisaorecebimentoTextBox1.Text
                     VencimentoTextBox1.Text = Today
                     Me.Validate()
 

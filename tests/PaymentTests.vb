@@ -39,6 +39,15 @@ Public Class PaymentTests
                                                               End Sub)))
     End Sub
 
+    ' The credit card dialog, when it shows: three instalments, confirmed.
+    Private Shared Sub ThreeInstalments()
+        OnDialog("parcelas", Sub(d)
+                                 Dim p = CType(d, parcelas)
+                                 p.TextBox1.Text = "3"
+                                 p.Button1.PerformClick()
+                             End Sub)
+    End Sub
+
     ' F4 in the till opens the payment screen; pay runs on it once it shows (the posted call runs in its modal loop),
     ' and this returns when it has closed.
     Private Shared Sub Pay(cx As FormCaixa, pay As Action(Of fecharVenda2))
@@ -154,11 +163,7 @@ Public Class PaymentTests
     Public Sub CreditInInstalmentsStoresEachInstalmentNetOfTheRateAndPrints()
         Dim cx = OpenSale()
         Dim since = Date.Now
-        OnDialog("parcelas", Sub(d)
-                                 Dim p = CType(d, parcelas)
-                                 p.TextBox1.Text = "3"
-                                 p.Button1.PerformClick()
-                             End Sub)
+        ThreeInstalments()
         Pay(cx, Sub(f)
                     f.Button5.PerformClick()
                     Ui.Key(f.idcaixa, Keys.Enter)
@@ -190,6 +195,22 @@ Public Class PaymentTests
         Assert.Equal("-1|", after)
         Assert.Empty(Rows("SELECT * FROM tvendas"))
         Assert.Equal(2, cx.ListView1.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub CreditTypedAfterACancelledCardDialogStoresOneReceivablePerInstalment()
+        Dim cx = OpenSale()
+        OnDialog("parcelas", Sub(d) CType(d, parcelas).Button2.PerformClick())
+        ThreeInstalments()
+        Pay(cx, Sub(f)
+                    Ui.Key(f.txtrecebido, Keys.F2)
+                    Ui.Pump(200)
+                    f.txtrecebido.Text = "17,75"
+                    Ui.Key(f.txtrecebido, Keys.Enter)
+                    Ui.Key(f.idcaixa, Keys.Enter)
+                End Sub)
+        Assert.Equal({"Parcela 1 de 3|5,91", "Parcela 2 de 3|5,92", "Parcela 3 de 3|5,92"}, Texts("SELECT parcelas, valor FROM tvendas2 ORDER BY idvenda"))
+        Assert.Equal({"5,91", "5,92", "5,92"}, Texts("SELECT valorliquido FROM tcontas ORDER BY cod"))
     End Sub
 
     <Fact>
