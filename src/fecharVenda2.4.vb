@@ -384,8 +384,8 @@ Partial Public Class fecharVenda2
                 Me.PrevisaorecebimentoTextBox.Text = Today
 
                 Me.TcontasTableAdapter.Fill(Me.SistemaDataSet.tcontas)
-                ' Only this one tcontas row is added for a credit sale. Each loop pass overwrites
-                ' its fields and saves again, so it ends holding the last instalment's values.
+                ' The first tcontas row of a credit sale is added here. Each later loop pass adds
+                ' its own row, so every instalment keeps its values.
                 Me.TcontasBindingSource.AddNew()
 
                 datecont2 = DateInterval.Month
@@ -421,14 +421,17 @@ Partial Public Class fecharVenda2
 
 
                 ' Each instalment is the total divided by the count typed in the parcelas dialog,
-                ' rounded to two places with no remainder carried. For example, 100 over 3 gives
-                ' 33.33 three times, which saves 99.99 in all.
+                ' rounded to two places, and the first one takes the remainder. For example, 100
+                ' over 3 gives 33.34, 33.33 and 33.33, which saves 100.00 in all.
                 auxparco = CDbl(ValorTextBox.Text) / CDbl(previsãoconta3)
                 While CDbl(parc1) > CDbl(parc2)
 
                     Me.Tvendas2TableAdapter.Fill(Me.SistemaDataSet.tvendas2)
                     Me.Tvendas2BindingSource.AddNew()
                     Me.ValorTextBox1.Text = FormatNumber(auxparco, 2)
+                    If CDbl(parc2) = 1 Then
+                        Me.ValorTextBox1.Text = FormatNumber(CDbl(ValorTextBox.Text) - CDbl(Me.ValorTextBox1.Text) * (CDbl(previsãoconta3) - 1), 2)
+                    End If
                     Me.StatusTextBox1.Text = "Fechado"
                     Me.NcaixaTextBox1.Text = txtncaixa.Text
                     Me.OperadorTextBox1.Text = Me.OperadorTextBox.Text
@@ -437,7 +440,9 @@ Partial Public Class fecharVenda2
                     Me.FormapagamentoTextBox1.Text = "Crédito"
                     Me.IdcancelaTextBox1.Text = gravaid.Text
                     previsãoconta4 = Val(parc3)
-                    Me.PrevisaorecebimentoTextBox1.Text = Today
+                    ' Instalment n falls due n months after the sale.
+                    data2 = DateAdd(datecont2, previsãoconta4, previsãoconta5)
+                    Me.PrevisaorecebimentoTextBox1.Text = data2
 
 
 
@@ -460,6 +465,11 @@ Partial Public Class fecharVenda2
                     parc3 = CDbl(parc3) + 1
 
                     '<------------------ TCONTAS de execução -------------------->
+
+                    If CDbl(parc2) > 2 Then
+                        Me.TcontasBindingSource.AddNew()
+                        Me.IdcancelaTextBox2.Text = gravaid.Text
+                    End If
 
                     Me.DescricaoTextBox.Text = "Venda em " & Me.FormapagamentoTextBox1.Text
                     Me.ClassificacaoTextBox.Text = "A Receber"
@@ -523,7 +533,7 @@ Partial Public Class fecharVenda2
                         Me.MêsTextBox.Text = "Dezembro"
                     End If
 
-                    Me.VencimentoTextBox.Text = Today
+                    Me.VencimentoTextBox.Text = Me.PrevisaorecebimentoTextBox1.Text
                     Me.VencimentoTextBox1.Text = Today
 
                     'ATRÁVES DESTA INFORMAO,SERA SABIDO SE O ID CORRESPONDE A TABELA TVENDAS OU TVENDAS2
