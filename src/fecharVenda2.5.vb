@@ -156,7 +156,7 @@ Partial Public Class fecharVenda2
         e.Graphics.DrawString("FORMA DE PAGAMENTO: " & txtformapagamento.Text, New System.Drawing.Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 10, linhatotal)
         linhatotal = linhatotal + 8
 
-        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 10, linhaquantidadetotal) ' imprime uma linha de contorno do produto
+        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 10, linhatotal) ' imprime uma linha de contorno do produto
 
         linhatotal = linhatotal + 8
         e.Graphics.DrawString("- - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 10, linhatotal)
@@ -197,17 +197,20 @@ Partial Public Class fecharVenda2
 
                 ' Each item gets its own connection, which the Using disposes at the end of the
                 ' pass.
+                Dim localizado As Boolean = False
                 Using conn As OleDbConnection = mdl.GetConnection
                     Try
                         conn.Open() '//  ABRE CONEXAO
                         Dim strsql As String = "SELECT * from Trecebermercadorias WHERE codbarras LIKE @codbarras" '// CONSULTA FEITA A TABELA
                         Dim com As New OleDbCommand(strsql, conn) '// COMANDO DE CONSULTA DE SQL PASSANDO A STRING SQL E A CONEXAO DE UNIÃO DE DADOS
                         ' With % on both sides, LIKE matches any barcode that contains the text.
-                        ' When several rows match, only Rows(0) is used below.
+                        ' When several rows match, only Rows(0) is used below, and
+                        ' CodigoExatoPrimeiro puts an exact match first, as the till did.
                         com.Parameters.AddWithValue("@codbarras", "%" & ListView1.Items(ln).SubItems(1).Text & "%")
                         Dim da As New System.Data.OleDb.OleDbDataAdapter(com) '// REALIZA A UNIÃO COM O LOAD PORÉM PRECISAMOS ARMAZERA EM UMA DATA TABLE, PARTIMOS DO PRINCIPIO QUE É A UNIÃO NA VARIÁVEL 
                         Dim dt As New DataTable '// VARIÁVEL DO TIPO DATATABLE 
                         da.Fill(dt) '// DESPEJANDO TODA UNIÃO DE DADOS DEPOIS DE TRABALHADO PARA VARIÁVEL JÁ EM FORMA DE TABELA
+                        CodigoExatoPrimeiro(dt, ListView1.Items(ln).SubItems(1).Text)
                         ' The counts are read back from the grid by column position. Cells(11) and
                         ' Cells(12) depend on the column order that SELECT * returns from
                         ' Trecebermercadorias.
@@ -221,6 +224,7 @@ Partial Public Class fecharVenda2
                         ' and stock becomes 17.
                         quantidadevendida = quantidadevendida + ListView1.Items(ln).SubItems(4).Text
                         quantidadeestoque = quantidadeestoque - ListView1.Items(ln).SubItems(4).Text '//Pega o numero total de entrada somando com o valor que esta explodindo a quantidade em estoque
+                        localizado = True
 
 
                     Catch ex As Exception
@@ -229,25 +233,27 @@ Partial Public Class fecharVenda2
                     Finally
 
 
-                        Try
-                            ' Rows are written back by idproduto, the value from SubItems(0),
-                            ' while the lookup above used the barcode from SubItems(1).
-                            Dim strupdatevendido As String = "update Trecebermercadorias set quantidadevendida=@calcvendida, quantdadeestoque=@calcestoque where idproduto=@idproduto"
-                            Dim com6 As New OleDbCommand(strupdatevendido, conn)
-                            ' OleDb binds parameters by position, not by name, so these three
-                            ' AddWithValue calls must stay in the same order as the placeholders
-                            ' in the SQL.
-                            com6.Parameters.AddWithValue("@calcvendida", quantidadevendida)
-                            com6.Parameters.AddWithValue("@calcestoque", quantidadeestoque)
-                            com6.Parameters.AddWithValue("@idproduto", idproduto)
-                            ' Both counts are written by a single statement, so sold and stock are
-                            ' always updated together for the row.
-                            com6.ExecuteNonQuery()
+                        If localizado Then
+                            Try
+                                ' Rows are written back by idproduto, the value from SubItems(0),
+                                ' while the lookup above used the barcode from SubItems(1).
+                                Dim strupdatevendido As String = "update Trecebermercadorias set quantidadevendida=@calcvendida, quantdadeestoque=@calcestoque where idproduto=@idproduto"
+                                Dim com6 As New OleDbCommand(strupdatevendido, conn)
+                                ' OleDb binds parameters by position, not by name, so these three
+                                ' AddWithValue calls must stay in the same order as the placeholders
+                                ' in the SQL.
+                                com6.Parameters.AddWithValue("@calcvendida", quantidadevendida)
+                                com6.Parameters.AddWithValue("@calcestoque", quantidadeestoque)
+                                com6.Parameters.AddWithValue("@idproduto", idproduto)
+                                ' Both counts are written by a single statement, so sold and stock are
+                                ' always updated together for the row.
+                                com6.ExecuteNonQuery()
 
-                        Catch ex As Exception
-                            MsgBox("Produto Não Localizado!", MsgBoxStyle.Information, "Contoso Sistema de Gerenciamento")
-                        Finally
-                        End Try
+                            Catch ex As Exception
+                                MsgBox("Erro ao atualizar o estoque do produto " & idproduto & ": " & ex.Message, MsgBoxStyle.Critical, "Contoso Sistema de Gerenciamento")
+                            Finally
+                            End Try
+                        End If
 
                         conn.Close()
                     End Try
@@ -394,7 +400,7 @@ Partial Public Class fecharVenda2
         y2 = y2 + 15
 
 
-        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, y) ' linha de separação
+        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, y2) ' linha de separação
 
 
         ' Together with the 15 added above, the short separator sits 23 below the instalment line.
