@@ -36,6 +36,9 @@ Partial Public Class fecharVenda2
         ' Ln indexes FormCaixa.ListView1.Items alongside the For Each. It must go up exactly once
         ' per pass, in step with X.
         Ln = "0" '//LOOP QUE CONTA A LINHA DE ITEM
+        ' A later page resumes at the first item that did not fit (see CupomSemEspaco).
+        Ln = proximoItemCupom
+        X = proximoItemCupom + 1
 
         '----------------------- INICIO STRING DE FORMATAÇÃO DE MOEDA PARA PRECO DA --------------------------------------------------------------------
         Dim sf As New StringFormat '//  Instancia o StringFormat para desconto
@@ -82,6 +85,8 @@ Partial Public Class fecharVenda2
         '----------------------- AQUI INFORMAÇÕES PREENCHIDAS VINDO DO DATAGRIDVIEW RECUSO DMIN -------------------------------------------------------------------------------------------------------------
 
         For Each Item As ListViewItem In FormCaixa.ListView1.Items '//FOR PARA ITERAÇÃO DA LISTVIEW COMPLETA
+            If Item.Index < proximoItemCupom Then Continue For
+            If CupomSemEspaco(e, linhatotal, Me.Font.Height, Ln) Then Exit Sub
 
             ' The row reads FormCaixa.ListView1, not this form's ListView1. SubItems(0) is the
             ' code and SubItems(2) the description.
@@ -101,6 +106,7 @@ Partial Public Class fecharVenda2
             linhaquantidadetotal = linhatotal + 15  '//  USADO PARA AFASTAR O LINHATOTAL
             linhatotal = linhaquantidadetotal + 10  '//  USADO PARA AFASTAR O SUBTOTAL
         Next
+        If CupomSemEspaco(e, linhatotal, 143 + Me.Font.Height, Ln) Then Exit Sub
 
         '----------------------- TERMINA AS INFORMAÇÕES PREENCHIDAS VINDO DO DATAGRIDVIEW RECUSO DMIN -------------------------------------------------------------------------------------------------------------
         e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, linhaquantidadetotal) ' imprime uma linha de contorno do produto
@@ -169,6 +175,7 @@ Partial Public Class fecharVenda2
         e.Graphics.DrawString("- - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 10, linhatotal)
 
         '----------------------- TERMINA AS INFORMAÇÕES DO DADOS DO BANCO DE DADOS -------------------------------------------------------------------------------------------------------------    
+        proximoItemCupom = 0
 
         idcaixa.Focus()  '// FOCO VOLTAR PARA WRITE
     End Sub
@@ -320,6 +327,8 @@ Partial Public Class fecharVenda2
         X = "001" '//  CONTADOR DE ITENS LISTADOS NO DATAGRID
 
         Ln = "0" '//LOOP QUE CONTA A LINHA DE ITEM
+        Ln = proximoItemCupom
+        X = proximoItemCupom + 1
 
         '----------------------- INICIO STRING DE FORMATAÇÃO DE MOEDA PARA PRECO DA --------------------------------------------------------------------
         Dim sf As New StringFormat '//  Instancia o StringFormat para desconto
@@ -356,6 +365,8 @@ Partial Public Class fecharVenda2
 
         '----------------------- AQUI FOR LOOP PARA LISTVIEW IMPRIMIR TODOS OS ITENS SELECIONADOS OU ALTERADOS -------------------------------------------------------------------------------------------------------------
         For Each Item As ListViewItem In FormCaixa.ListView1.Items '//FOR PARA ITERAÇÃO DA LISTVIEW COMPLETA
+            If Item.Index < proximoItemCupom Then Continue For
+            If CupomSemEspaco(e, y2, Me.Font.Height, Ln) Then Exit Sub
 
             ' This layout starts item rows at X 20, where the laser layout starts at 10.
             e.Graphics.DrawString(X & "  " & FormCaixa.ListView1.Items(Ln).SubItems(0).Text & "  " & StrConv(FormCaixa.ListView1.Items(Ln).SubItems(2).Text, VbStrConv.Uppercase, 0), New System.Drawing.Font("Microsoft Sans Serif", 7, FontStyle.Regular), Brushes.Black, 20, y)
@@ -369,6 +380,7 @@ Partial Public Class fecharVenda2
             y = y2 + 20
             y2 = y + 15
         Next
+        If CupomSemEspaco(e, y2, 168 + Me.Font.Height, Ln) Then Exit Sub
         e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, y) ' linha de separação
         e.Graphics.DrawString("VALOR TOTAL A PAGAR", New System.Drawing.Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, y2)
         ' The amount due is right-aligned on the same row as its label.
@@ -415,6 +427,7 @@ Partial Public Class fecharVenda2
         y2 = y2 + 15
         e.Graphics.DrawString("- - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, y2)
         '----------------------- TERMINA AS INFORMAÇÕES DO DADOS DO BANCO DE DADOS -------------------------------------------------------------------------------------------------------------
+        proximoItemCupom = 0
 
         idcaixa.Focus() '//  FOCO USUARIO MAIS LEITOR
 

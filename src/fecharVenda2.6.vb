@@ -1,10 +1,28 @@
 Partial Class fecharVenda2
     Inherits System.Windows.Forms.Form
 
+    Private proximoItemCupom As Integer
+
     ''' <summary>
-    ''' Draws the receipt for the cart in FormCaixa.ListView1 on a single page. HasMorePages is
-    ''' never set, so every item goes on this one page however many there are. The header and item
-    ''' rows come from FormCaixa, the totals from this form's text boxes.
+    ''' When rows of the given height from linha on would pass the page's bottom margin, and this page
+    ''' already holds items, asks for another page that resumes at item. Mono draws on the printer page
+    ''' in points (1/72 inch) where .NET draws in hundredths of an inch, the unit of MarginBounds.
+    ''' </summary>
+    Private Function CupomSemEspaco(e As System.Drawing.Printing.PrintPageEventArgs, linha As Integer, altura As Integer, item As Integer) As Boolean
+        Dim fundo As Single = e.MarginBounds.Bottom
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then fundo = fundo * 72 / 100
+        If linha + altura > fundo AndAlso item > proximoItemCupom Then
+            proximoItemCupom = item
+            e.HasMorePages = True
+            Return True
+        End If
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Draws the receipt for the cart in FormCaixa.ListView1. When items or totals do not fit on
+    ''' the page, HasMorePages is set and the next page resumes at the first undrawn item. The
+    ''' header and item rows come from FormCaixa, the totals from this form's text boxes.
     ''' </summary>
     Private Sub PrintDocument3_PrintPage(sender As System.Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
         Dim posicao As Integer
@@ -21,8 +39,11 @@ Partial Class fecharVenda2
         'cabeçalho
         contador = "001"
         ' contador and posicao are Integers, so these strings convert: contador starts at 1 and
-        ' prints as 1, 2, 3 without leading zeros, and posicao starts at 0.
+        ' prints as 1, 2, 3 without leading zeros, and posicao starts at 0. Later pages resume
+        ' from proximoItemCupom.
         posicao = "0"
+        posicao = proximoItemCupom
+        contador = proximoItemCupom + 1
         Dim numbers As New StringFormat()
         ' Far alignment inside a RectangleF right-aligns text to the rectangle's right edge, here
         ' 20 + 260 = 280, so the amounts line up in one column.
@@ -47,10 +68,12 @@ Partial Class fecharVenda2
         e.Graphics.DrawString("ITEM  CODIGO         DESCRICAO                       VL ITEM" & vbLf &
                               "    QTD.   UN. VL UNIT.                                     SUBTOTAL", New Font("Microsoft Sans Serif", 7, FontStyle.Regular), Brushes.Black, 20, 125)
         e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, 140)
-        ' The loop variable is unused; rows are read by posicao, which must advance once per pass
-        ' to stay in step with the enumeration. Each row needs at least six subitems (indices 0 to
+        ' Rows are read by posicao, which must advance once per drawn row to stay in step with
+        ' the enumeration. Each row needs at least six subitems (indices 0 to
         ' 5), or the indexer throws ArgumentOutOfRangeException.
         For Each lsv As ListViewItem In FormCaixa.ListView1.Items
+            If lsv.Index < proximoItemCupom Then Continue For
+            If CupomSemEspaco(e, LinhaQtd, Me.Font.Height, posicao) Then Exit Sub
             'descrição
             e.Graphics.DrawString(contador & "  " & FormCaixa.ListView1.Items(posicao).SubItems(0).Text & "  " & StrConv(FormCaixa.ListView1.Items(posicao).SubItems(2).Text, VbStrConv.Uppercase), New Font("Microsoft Sans Serif", 7, FontStyle.Regular), Brushes.Black, 20, Linha)
             e.Graphics.DrawString("", New Font("Microsoft Sans Serif", 7, FontStyle.Regular), Brushes.Black, New RectangleF(20, Linha, 300, Me.Font.Height), numbers)
@@ -65,6 +88,7 @@ Partial Class fecharVenda2
             Linha = LinhaQtd + 20
             LinhaQtd = Linha + 15
         Next
+        If CupomSemEspaco(e, LinhaQtd, 168 + Me.Font.Height, posicao) Then Exit Sub
         'rodapé
         e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, Linha)
         e.Graphics.DrawString("VALOR TOTAL A PAGAR", New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, LinhaQtd)
@@ -85,7 +109,7 @@ Partial Class fecharVenda2
         LinhaQtd = LinhaQtd + 15
         e.Graphics.DrawString("FINANCIAMENTO DE R$ " & ValorTextBox1.Text, New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, LinhaQtd)
         LinhaQtd = LinhaQtd + 15
-        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, Linha)
+        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, LinhaQtd)
         LinhaQtd = LinhaQtd + 8
         e.Graphics.DrawString("- - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, LinhaQtd)
         LinhaQtd = LinhaQtd + 15
@@ -94,7 +118,8 @@ Partial Class fecharVenda2
         e.Graphics.DrawString("DATA/HORA " & Now & " - PDV: " & ncaixa.Text, New Font("Microsoft Sans Serif", 7, FontStyle.Regular), Brushes.Black, 20, LinhaQtd)
         LinhaQtd = LinhaQtd + 15
         e.Graphics.DrawString("- - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, LinhaQtd)
-        ' This runs after each page is drawn and moves input focus to idcaixa.
+        proximoItemCupom = 0
+        ' This runs after the last page is drawn and moves input focus to idcaixa.
         idcaixa.Focus()
     End Sub
 
@@ -169,7 +194,7 @@ Partial Class fecharVenda2
         LinhaQtd = LinhaQtd + 15
         e.Graphics.DrawString("FORMA DE PAGAMENTO: " & txtformapagamento.Text, New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, LinhaQtd)
         LinhaQtd = LinhaQtd + 15
-        e.Graphics.DrawString("- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, LinhaY)
+        e.Graphics.DrawString("- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, LinhaQtd)
         LinhaQtd = LinhaQtd + 8
         e.Graphics.DrawString("- - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, LinhaQtd)
         LinhaQtd = LinhaQtd + 15
