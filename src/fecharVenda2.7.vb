@@ -3,6 +3,8 @@ Imports System.Drawing.Printing
 Partial Public Class fecharVenda2
     Inherits System.Windows.Forms.Form
 
+    Private recargaFalhou As Boolean
+
     Private Sub PrintDocument22_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument22.PrintPage
 
         PrintDocument22.DefaultPageSettings.Landscape = False
@@ -76,11 +78,11 @@ Partial Public Class fecharVenda2
         yPos = yPos + 15
         e.Graphics.DrawString("FORMA DE PAGAMENTO: " & txtformapagamento.Text, New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, yPos)
         yPos = yPos + 15
-        ' A zero is prefixed to the instalment count, so a value of 3 prints as "FINANCIAMENTO EM
-        ' 03 X R$ " followed by ValorTextBox1.
-        e.Graphics.DrawString("FINANCIAMENTO EM 0" & parcelas.TextBox1.Text & " X" & " R$" & " " & ValorTextBox1.Text, New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, yPos)
+        ' The instalment count is padded to two digits with a zero, so a value of 3 prints as
+        ' "FINANCIAMENTO EM 03 X R$ " followed by ValorTextBox1.
+        e.Graphics.DrawString("FINANCIAMENTO EM " & parcelas.TextBox1.Text.PadLeft(2, "0"c) & " X" & " R$" & " " & ValorTextBox1.Text, New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, yPos)
         yPos = yPos + 15
-        e.Graphics.DrawString("- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, topMargin)
+        e.Graphics.DrawString("- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, yPos)
         yPos = yPos + 8
         e.Graphics.DrawString("- - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, yPos)
         yPos = yPos + 15
@@ -157,7 +159,7 @@ Partial Public Class fecharVenda2
         yPos = yPos + 15
         e.Graphics.DrawString("FINANCIAMENTO DE R$ " & ValorTextBox1.Text, New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, yPos)
         yPos = yPos + 15
-        e.Graphics.DrawString("- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, topMargin)
+        e.Graphics.DrawString("- - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, yPos)
         yPos = yPos + 8
         e.Graphics.DrawString("- - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, yPos)
         yPos = yPos + 15
@@ -245,8 +247,8 @@ Partial Public Class fecharVenda2
 
 
     ''' <summary>
-    ''' Same load as organiza. On failure it calls cadastra1 again, so the two keep alternating
-    ''' until a load succeeds.
+    ''' Same load as organiza. On failure it calls cadastra1 once more and stops if that reload
+    ''' also fails.
     ''' </summary>
     Private Sub organizaOutro()
         Using cn As OleDbConnection = GetConnection()
@@ -260,7 +262,11 @@ Partial Public Class fecharVenda2
                 DataGridView1.DataSource = tabela
                 DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(0)
             Catch ex As Exception
-                cadastra1()
+                If Not recargaFalhou Then
+                    recargaFalhou = True
+                    cadastra1()
+                    recargaFalhou = False
+                End If
             Finally
                 cn.Close()
             End Try
