@@ -292,8 +292,9 @@ Partial Public Class fecharVenda2
                     Me.IdcancelaTextBox1.Text = gravaid.Text
 
                     varV2 = Val(contprod)
+                    DatahjBusiness = DateAdd(valor3, varV2, data4)
 
-                    Me.PrevisaorecebimentoTextBox1.Text = CStr(Today)
+                    Me.PrevisaorecebimentoTextBox1.Text = CStr(DatahjBusiness)
                     ' The label reads, for example, "Parcela 2 de 4".
                     Me.ParcelasTextBox1.Text = "Parcela " & contador & " de " & parcelasComp.TextBox1.Text
 
@@ -317,8 +318,8 @@ Partial Public Class fecharVenda2
                     Me.DescricaoTextBox.Text = "Venda em Crédito - " & TextBox2.Text
                     Me.ClassificacaoTextBox.Text = "A Receber"
                     Me.ValorliquidoTextBox.Text = Me.ValorTextBox1.Text
-                    ' Every installment gets the current year and month, and today's receipt and
-                    ' due date. Only the label and the id suffix change per pass.
+                    ' Each installment takes the year, month and receipt date of its own month,
+                    ' counted one month apart from today. The due date fields stay today's.
                     Me.FormaTextBox.Text = DatePart(DateInterval.Year, DatahjBusiness)
                     Me.ObservacoesTextBox.Text = Me.PrevisaorecebimentoTextBox1.Text
 
