@@ -118,7 +118,7 @@ Partial Public Class fecharVenda2
         e.Graphics.DrawString("DINHEIRO: " & Recebido.ToString("C"), New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, Y2)
 
         Y2 = Y2 + 15
-        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, X2, Y)
+        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, X2, Y2)
         Y2 = Y2 + 8
         e.Graphics.DrawString("- - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, Y2)
         Y2 = Y2 + 15
@@ -232,7 +232,7 @@ Partial Public Class fecharVenda2
         e.Graphics.DrawString("DINHEIRO: " & Recebido.ToString("C"), New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, Y2)
 
         Y2 = Y2 + 15
-        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, X2, Y)
+        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, X2, Y2)
         Y2 = Y2 + 8
         e.Graphics.DrawString("- - - - - - - - - - - - - -", New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, Y2)
         Y2 = Y2 + 15
