@@ -229,8 +229,8 @@ Public Class festoque
     End Sub
 
     Private Sub PrecovendaTextBox_Enter(sender As System.Object, e As System.EventArgs) Handles PrecovendaTextBox.Enter
-        DatacompraTextBox.Text = Today
-        ValidadeTextBox.Text = DateAdd(DateInterval.Day, 365, Today)
+        If DatacompraTextBox.Text = "" Then DatacompraTextBox.Text = Today
+        If ValidadeTextBox.Text = "" Then ValidadeTextBox.Text = DateAdd(DateInterval.Day, 365, Today)
         QuantidadevendidaTextBox.Text = 0
         salvar.Enabled = True
     End Sub
