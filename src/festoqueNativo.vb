@@ -228,7 +228,7 @@ Public Class festoqueNativo
         TrecebermercadoriasDataGridView.CurrentCell.Selected = True
         ' Setting TextBox1 fires TextChanged, which copies the value into produtoEd before the
         ' dialog opens. This line must stay ahead of ShowDialog.
-        TextBox1.Text = TrecebermercadoriasDataGridView.CurrentCell.Value
+        TextBox1.Text = Convert.ToString(TrecebermercadoriasDataGridView.CurrentCell.Value)
         produtoEd.ShowDialog()
         ' Reloads the full table after the dialog closes, so edits or deletions made there show
         ' up. The search boxes are then cleared and editar is hidden, because the grid no longer
