@@ -60,7 +60,8 @@ Public Class fexcluir
         If intPerguntae = 6 Then
 
             ' This only marks the current row deleted in the DataSet; the database changes at
-            ' UpdateAll. With no rows there is no current item, and the call throws.
+            ' UpdateAll. With no rows there is no current item, so nothing is removed.
+            If UsuariosBindingSource.Current Is Nothing Then Exit Sub
             UsuariosBindingSource.RemoveCurrent()
 
             Me.Validate()
