@@ -84,14 +84,25 @@ Public Class formback
     End Sub
     Private Sub PGravaCliente()
         If (My.Computer.FileSystem.FileExists("C:\Sistema de Gerenciamento\backup2.1.r1.bsg")) Then
-            ' The copy overload has no overwrite flag, so the old file is deleted first. If the
-            ' copy dialog is then cancelled, DoNothing returns quietly and no backup file remains.
-            Kill("C:\Sistema de Gerenciamento\backup2.1.r1.bsg")
-            My.Computer.FileSystem.CopyFile("C:\Sistema de Gerenciamento\sistema.dsg", "C:\Sistema de Gerenciamento\backup2.1.r1.bsg", FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
-            MsgBox("O Backup do Sistema de Gerenciamento" & vbLf & "Foi Atualizado Com Sucesso!", MsgBoxStyle.Critical, "Zenretor Sistema de Gerenciamento")
+            ' The copy overload has no overwrite flag, so the old file is moved aside first. If the
+            ' copy dialog is then cancelled, DoNothing returns quietly and the old file is put back.
+            Dim anterior As String = "C:\Sistema de Gerenciamento\backup2.1.r1.bsg.old"
+            If System.IO.File.Exists(anterior) Then Kill(anterior)
+            System.IO.File.Move("C:\Sistema de Gerenciamento\backup2.1.r1.bsg", anterior)
+            Try
+                My.Computer.FileSystem.CopyFile("C:\Sistema de Gerenciamento\sistema.dsg", "C:\Sistema de Gerenciamento\backup2.1.r1.bsg", FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            Finally
+                If Not System.IO.File.Exists("C:\Sistema de Gerenciamento\backup2.1.r1.bsg") Then System.IO.File.Move(anterior, "C:\Sistema de Gerenciamento\backup2.1.r1.bsg")
+            End Try
+            If System.IO.File.Exists(anterior) Then
+                Kill(anterior)
+                MsgBox("O Backup do Sistema de Gerenciamento" & vbLf & "Foi Atualizado Com Sucesso!", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
+            End If
         Else
             My.Computer.FileSystem.CopyFile("C:\Sistema de Gerenciamento\sistema.dsg", "C:\Sistema de Gerenciamento\backup2.1.r1.bsg", FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
-            MsgBox("O Backup do Sistema de Gerenciamento" & vbLf & "Foi Executado Com Sucesso!", MsgBoxStyle.Critical, "Zenretor Sistema de Gerenciamento")
+            If System.IO.File.Exists("C:\Sistema de Gerenciamento\backup2.1.r1.bsg") Then
+                MsgBox("O Backup do Sistema de Gerenciamento" & vbLf & "Foi Executado Com Sucesso!", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
+            End If
         End If
         recarregarT()
     End Sub
@@ -157,7 +168,11 @@ Public Class formback
             Label7.Visible = False
             Label8.Visible = False
             Dim cr, lw As Date
-            ' This runs only after PGravaCliente has copied the file and started Timer2 through
+            If Not My.Computer.FileSystem.FileExists("C:\Sistema de Gerenciamento\backup2.1.r1.bsg") Then
+                recarregar()
+                Exit Sub
+            End If
+            ' This runs only after PGravaCliente has attempted the copy and started Timer2 through
             ' recarregarT.
             cr = System.IO.File.GetCreationTime("C:\Sistema de Gerenciamento\backup2.1.r1.bsg")
             lw = System.IO.File.GetLastWriteTime("C:\Sistema de Gerenciamento\backup2.1.r1.bsg")
