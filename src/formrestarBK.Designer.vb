@@ -79,6 +79,7 @@ Partial Class formrestarBK
         'Timer1
         '
         Me.Timer1.Enabled = True
+        Me.Timer1.Interval = 1000
         '
         'formrestarBK
         '

@@ -2,8 +2,7 @@ Public Class formrestarBK
 
 
     ''' <summary>
-    ''' Same countdown as formrestart. Timer1 has no interval set, so it uses the default of 100 ms,
-    ''' and 6 down to -1 takes about 0.7 s.
+    ''' Same countdown as formrestart. Timer1 ticks every second, so 6 down to -1 takes about 7 s.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Label3.Text = Label3.Text - 1

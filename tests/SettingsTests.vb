@@ -125,7 +125,7 @@ Public Class SettingsTests
         Ui.Pump(200)
         Forms.formback.Button3.PerformClick()
         ' formrestarBK counts down, then formrestart22 starts the loader and closes the admin area.
-        Ui.Until(Function() adm.IsDisposed, 5000)
+        Ui.Until(Function() adm.IsDisposed, 10000)
         Assert.True(adm.IsDisposed)
         ' formrestarBK hides frmAdm after that, which makes a new (never shown) one: its session timer must not run here.
         Forms.frmAdm.Dispose()
