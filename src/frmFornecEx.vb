@@ -28,8 +28,9 @@ Public Class frmFornecEx
     Private Sub salvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles salvar.Click
         intPerguntae = MsgBox("Tem Certeza de Que Deseja Excluir Este Fornecedor?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Zenretor - Sistema de Gerenciamento")
         If intPerguntae = vbYes Then
-            ' RemoveCurrent only marks the row deleted locally; UpdateAll sends the delete. Throws
-            ' if no supplier is loaded.
+            ' RemoveCurrent only marks the row deleted locally; UpdateAll sends the delete. Nothing
+            ' is done if no supplier is loaded.
+            If TfornecedoresBindingSource.Current Is Nothing Then Exit Sub
             TfornecedoresBindingSource.RemoveCurrent()
             Me.Validate()
             Me.TfornecedoresBindingSource.EndEdit()
