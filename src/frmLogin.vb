@@ -103,6 +103,8 @@ Public Class frmLogin
 
                 End If
             Catch ex As Exception
+                MsgBox("Erro ao efetuar o Login no Sistema:" & vbLf & ex.Message, _
+                       MsgBoxStyle.Critical, "Zenretor Sistema de Gerenciamento informa: ")
             Finally
                 oleDbCon.Close()
             End Try
