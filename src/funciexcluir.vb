@@ -47,7 +47,7 @@ Public Class funciexcluir
 
         ' 6 is the value MsgBox returns for Yes; No, the only other button, falls to the Else
         ' branch.
-        If intPerguntae = 6 Then
+        If intPerguntae = 6 AndAlso Me.TfuncionariosBindingSource.Current IsNot Nothing Then
             ' se pressionou SIM
             Me.TfuncionariosBindingSource.RemoveCurrent()
             Me.Validate()
