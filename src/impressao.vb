@@ -1,5 +1,7 @@
 Imports System.Data.OleDb
 Public Class impressao
+    Private linha_atual As Integer = 0 'Proxima linha da grelha a imprimir
+    Private pagina_atual As Integer = 1 'Numero da pagina a imprimir
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim larg_papel As Single = e.MarginBounds.Left 'Para definir a margem esquerda
         Dim alt_papel As Single = e.MarginBounds.Right 'Para definir a margem direita
@@ -31,7 +33,7 @@ Public Class impressao
         If cont_linhas <= total_de_linhas_por_pagina Then
             ' RowCount - 2 skips the grid's last row, the blank new-row placeholder whose cells
             ' hold no value; with no data rows the loop never runs.
-            For itens As Integer = 0 To TcartaoDataGridView.RowCount - 2
+            For itens As Integer = linha_atual To TcartaoDataGridView.RowCount - 2
                 ' Rows start at y 250 and step 25, so 26 rows fit below 900 (250 + 25 × 26 = 900).
                 If y_alt < 900 Then
                     e.Graphics.DrawString(TcartaoDataGridView.Item(0, itens).Value.ToString, tam_letra, Brushes.Black, larg_papel, y_alt) 'Como vao cair os itens, tem que mudar 
@@ -40,8 +42,10 @@ Public Class impressao
                     y_alt += 25
                 Else
                     total_de_linhas_por_pagina = cont_linhas
-                    If y_alt < 900 Then
-                        e.HasMorePages = False
+                    If y_alt >= 900 Then
+                        linha_atual = itens
+                        e.HasMorePages = True
+                        Exit For
                     End If
                     y_alt = 295
                 End If
@@ -50,16 +54,28 @@ Public Class impressao
 
             Next
         End If
-        Dim cont_paginas As Integer = 1
+        Dim cont_paginas As Integer = pagina_atual
         e.Graphics.DrawLine(linha, larg_papel, fim_folha, alt_papel, fim_folha) 'Por ultimo, desenhar a linha de rodapé
         e.Graphics.DrawString(Date.Now.ToString, tam_letra_pq, Brushes.Black, larg_papel, fim_folha, New StringFormat)
-        ' HasMorePages is never set True, so a single page is printed and the number stays 1.
+        ' The page number counts up while HasMorePages asks for another page.
         e.Graphics.DrawString("Pag." & cont_paginas, tam_letra_pq, Brushes.Black, alt_papel, fim_folha, New StringFormat)
+        If e.HasMorePages Then
+            pagina_atual += 1
+        Else
+            linha_atual = 0
+            pagina_atual = 1
+        End If
+        linha.Dispose()
+        tam_letra.Dispose()
+        tam_letra_titulo.Dispose()
+        tam_letra_subtitulo.Dispose()
+        tam_letra_pq.Dispose()
+        tam_letra_dados.Dispose()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' The preview runs PrintPage once and Print runs it again; all drawing state is local, so
-        ' each run starts fresh.
+        ' The preview runs PrintPage once and Print runs it again; the row and page counters are
+        ' reset after the last page, so each run starts fresh.
         PrintPreviewDialog1.ShowDialog()
         Dim impr As New PrintDialog
         impr.Document = PrintDocument1
