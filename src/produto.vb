@@ -110,6 +110,11 @@ Public Class produto
         If QuantBaixa.Text = "" Then
             QuantBaixa.Text = 0
         End If
+        Dim quantidadeInformada As Double
+        If Not Double.TryParse(QuantBaixa.Text, quantidadeInformada) OrElse Not (quantidadeInformada >= 0) Then
+            MsgBox("A Quantidade Informada Para a Baixa de Estoque é Inválida." & vbLf & "Informe Um Número Igual ou Maior Que Zero.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Zenretor Sistema de Gerenciamento")
+            Exit Sub
+        End If
         If CType(QuantBaixa.Text, Double) > CType(QuantdadeestoqueTextBox.Text, Double) Then
             MsgBox("A Baixa de Estoque Não Será Realizada, Pois Não Existem Quantidades Suficientes Deste Produto no Estoque." & vbLf & "A Quantidade Informada Para Este Produto, Deve Ser de no Máximo " & QuantdadeestoqueTextBox.Text & " peças.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Zenretor Sistema de Gerenciamento")
         Else
