@@ -71,9 +71,9 @@ Public Class produtoEd
         ' here stores the chosen supplier in the row that is saved.
         FornecedorTextBox.Text = ComboBox1.Text
 
-        ' The text is converted to a number for this comparison. Zero or a negative quantity skips
-        ' the save and shows the error below.
-        If Me.QuantidadecompradaTextBox.Text > 0 Then
+        ' The text is converted to a number for this comparison. Non-numeric quantities, or zero or
+        ' a negative bought quantity, skip the save and show the error below.
+        If IsNumeric(Me.QuantidadecompradaTextBox.Text) AndAlso IsNumeric(Me.QuantidadevendidaTextBox.Text) AndAlso Me.QuantidadecompradaTextBox.Text > 0 Then
 
             ' Stock is derived, never typed: bought minus sold minus written off (the row's baixa), using
             ' VB's implicit text-to-number conversion. For example, 50 bought, 12 sold and 3 written off
