@@ -32,14 +32,14 @@ Public Class conf1
             Me.Conf1BindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
             Me.Conf1TableAdapter.Fill(Me.SistemaDataSet.conf1)
-            MsgBox("Os Dados Atuais Foram Apagados, Pois o Sistema Não Permite Múltiplos Dados.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("Os Dados Atuais Foram Apagados, Pois o Sistema Não Permite Múltiplos Dados.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
 
             TextBox1.Text = ""
 
             EstabelecimentoTextBox.Focus()
             EstabelecimentoTextBox.Select()
         Else
-            MsgBox("Estes Dados Serão Usados Para Personalizar Seu Sistema.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("Estes Dados Serão Usados Para Personalizar Seu Sistema.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
             ' Gives the bound text boxes a blank row to type into. This row is not what gets
             ' saved; the INSERT reads the text boxes.
             Me.Conf1BindingSource.AddNew()
@@ -108,7 +108,7 @@ Public Class conf1
 
     End Sub
     Private Sub btnLoadImage_Click(sender As Object, e As EventArgs) Handles btnLoadImage.Click
-        MsgBox("O Tamanho Recomendado é de 360px X 260px. Usando Imagens com Tamanhos e/ou Proporções Diferentes, o Sistema Redimensionará, Podendo Ocasionar Distorções.", 64, "Zenretor Sistema de Gerenciamento")
+        MsgBox("O Tamanho Recomendado é de 360px X 260px. Usando Imagens com Tamanhos e/ou Proporções Diferentes, o Sistema Redimensionará, Podendo Ocasionar Distorções.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
         Button11.Enabled = strImgName <> ""
         PCarregaImagemCliente()
     End Sub
@@ -127,7 +127,7 @@ Public Class conf1
                 Button11.Select()
             End If
         Catch ex As Exception
-            MsgBox("jpg, bmp e gif São os Formatos Desejados." & vbLf & "Erro ao Carregar a Imagem Desejada. Verifique o Formato da Imagem.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("jpg, bmp e gif São os Formatos Desejados." & vbLf & "Erro ao Carregar a Imagem Desejada. Verifique o Formato da Imagem.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
             Button11.Enabled = False
             btnLoadImage.Enabled = True
         End Try
@@ -137,7 +137,7 @@ Public Class conf1
         ' An empty field also fails IsNumeric, so tabbing past it shows the message.
         If IsNumeric(NdoCaixaTextBox.Text) = False Then
             NdoCaixaTextBox.Text = ""
-            MsgBox("Informação Necessária! Digite Apenas Números, Sem Pontos, Letras ou Símbolos.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("Informação Necessária! Digite Apenas Números, Sem Pontos, Letras ou Símbolos.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
             NdoCaixaTextBox.Select()
         End If
     End Sub
@@ -148,7 +148,7 @@ Public Class conf1
         TextBox1.Text = TextBox1.Text.Replace(".", "")
         If IsNumeric(TextBox1.Text) = False Then
             TextBox1.Text = ""
-            MsgBox("Informação Necessária! Digite Apenas Números, Sem Pontos, Letras ou Símbolos.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("Informação Necessária! Digite Apenas Números, Sem Pontos, Letras ou Símbolos.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
             TextBox1.Select()
         End If
     End Sub

@@ -55,8 +55,7 @@ Public Class fcartao
             ' above must come first or the old values are saved.
             Me.TcartaoBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
-            ' 64 is an information box, 16 a critical box and 36 a Yes/No question.
-            MsgBox("O Cartão " & BandeiraTextBox.Text & " Foi Cadastrado no Sistema.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("O Cartão " & BandeiraTextBox.Text & " Foi Cadastrado no Sistema.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
 
             recarrega()
             BandeiraTextBox.Enabled = False
@@ -67,7 +66,7 @@ Public Class fcartao
             TxparceladoMTextBox.Enabled = False
 
         Else
-            MsgBox("Erro ao Tentar Cadastrar o Cartão. Informe a Bandeira, o Tipo e as Taxas do Cartão.", 16, "Zenretor Sistema de Gerenciamento")
+            MsgBox("Erro ao Tentar Cadastrar o Cartão. Informe a Bandeira, o Tipo e as Taxas do Cartão.", MsgBoxStyle.Critical, "Zenretor Sistema de Gerenciamento")
 
             BandeiraTextBox.Select()
         End If
@@ -103,30 +102,30 @@ Public Class fcartao
     End Sub
     Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs)
 
-        intPerguntae = MsgBox("Tem Certeza de Que Deseja Excluir Este Cartão?", 36, "Zenretor - Sistema de Gerenciamento")
+        intPerguntae = MsgBox("Tem Certeza de Que Deseja Excluir Este Cartão?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Zenretor - Sistema de Gerenciamento")
         If intPerguntae = DialogResult.Yes Then
             TcartaoBindingSource.RemoveCurrent()
 
             Me.Validate()
             Me.TcartaoBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
-            MsgBox("Excluído com Suecesso. Esta Ação Não Pode Ser Desfeita.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("Excluído com Suecesso. Esta Ação Não Pode Ser Desfeita.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
 
         Else
             Me.Close()
         End If
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        intPerguntae = MsgBox("Tem Certeza de Que Deseja Excluir o Cartão " & BandeiraTextBox.Text & "?" & vbLf & vbLf & "Clicando em ""Sim"" o Cartão Será Excluído Permanentemente." & vbLf & "Clicando em ""Não"" o Sistema Abortará a Exclusão.", 36, "Zenretor - Sistema de Gerenciamento")
+        intPerguntae = MsgBox("Tem Certeza de Que Deseja Excluir o Cartão " & BandeiraTextBox.Text & "?" & vbLf & vbLf & "Clicando em ""Sim"" o Cartão Será Excluído Permanentemente." & vbLf & "Clicando em ""Não"" o Sistema Abortará a Exclusão.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Zenretor - Sistema de Gerenciamento")
         If intPerguntae = DialogResult.Yes And TcartaoBindingSource.Count > 0 Then
-            MsgBox("O Cartão " & BandeiraTextBox.Text & " Foi Excluído. Esta Ação Não Pode Ser Desfeita, Pois o Sistema Salvou Automaticamente a Ação.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("O Cartão " & BandeiraTextBox.Text & " Foi Excluído. Esta Ação Não Pode Ser Desfeita, Pois o Sistema Salvou Automaticamente a Ação.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
             TcartaoBindingSource.RemoveCurrent()
             Me.Validate()
             Me.TcartaoBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
             recarrega()
         Else
-            MsgBox("Você Decidiu Abortar a Exclusão, e Por Isso Nada Foi Alterado. O Cartão Permanece Ativo no Sistema.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("Você Decidiu Abortar a Exclusão, e Por Isso Nada Foi Alterado. O Cartão Permanece Ativo no Sistema.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
         End If
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click

@@ -56,8 +56,8 @@ Public Class fexcluir
 
         intPerguntae = MsgBox("Tem Certeza de Que Deseja Excluir Este Usuário?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Zenretor - Sistema de Gerenciamento")
 
-        ' 6 is the Yes result of a YesNo MsgBox; any other answer leaves the data untouched.
-        If intPerguntae = 6 Then
+        ' Any answer other than Yes leaves the data untouched.
+        If intPerguntae = MsgBoxResult.Yes Then
 
             ' This only marks the current row deleted in the DataSet; the database changes at
             ' UpdateAll. With no rows there is no current item, so nothing is removed.

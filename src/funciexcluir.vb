@@ -45,9 +45,8 @@ Public Class funciexcluir
     Private Sub salvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles salvar.Click
         intPerguntae = MsgBox("Tem Certeza de Que Deseja Excluir Este Funcionário?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Zenretor - Sistema de Gerenciamento")
 
-        ' 6 is the value MsgBox returns for Yes; No, the only other button, falls to the Else
-        ' branch.
-        If intPerguntae = 6 AndAlso Me.TfuncionariosBindingSource.Current IsNot Nothing Then
+        ' No, the only other button, falls to the Else branch.
+        If intPerguntae = MsgBoxResult.Yes AndAlso Me.TfuncionariosBindingSource.Current IsNot Nothing Then
             ' se pressionou SIM
             Me.TfuncionariosBindingSource.RemoveCurrent()
             Me.Validate()

@@ -119,8 +119,7 @@ Public Class produto
             MsgBox("A Baixa de Estoque Não Será Realizada, Pois Não Existem Quantidades Suficientes Deste Produto no Estoque." & vbLf & "A Quantidade Informada Para Este Produto, Deve Ser de no Máximo " & QuantdadeestoqueTextBox.Text & " peças.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Zenretor Sistema de Gerenciamento")
         Else
             intPerguntae = MsgBox("Tem Certeza de Que Quer Executar a Baixa de Estoque no Produto " & ProdutorecebidoTextBox.Text & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Zenretor - Sistema de Gerenciamento")
-            ' 6 is the Yes result of MsgBox.
-            If intPerguntae = 6 Then
+            If intPerguntae = MsgBoxResult.Yes Then
                 ' Example: price 2.5, stock 10, quantity 4 gives a write-off value of 10 and new
                 ' stock of 6.
                 valorbaixa.Text = CType(PrecocompraTextBox.Text, Double) * CType(QuantBaixa.Text, Double)
