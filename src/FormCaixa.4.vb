@@ -228,7 +228,7 @@ Partial Public Class FormCaixa
                     Dim reader As OleDbDataReader = Nothing
                     Dim reader1 As OleDbDataReader = Nothing
 
-                    ' Each name in tprodutos is appended to ListBox1. The existing entries are not
+                    ' Each name in tprodutos is appended to ListBox1. The existing entries are
                     ' cleared first.
                     Using connection As OleDbConnection = GetConnection()
                         Try
@@ -240,11 +240,12 @@ Partial Public Class FormCaixa
                             Dim adapter As OleDbDataAdapter = New OleDbDataAdapter(command1)
                             Dim ds As DataSet = New DataSet
                             adapter.Fill(ds, "tprodutos")
+                            ListBox1.Items.Clear()
                             For Each row As DataRow In ds.Tables("tprodutos").Rows
                                 ListBox1.Items.Add(row.Item("produtorecebido").ToString())
                             Next
                         Catch ex As Exception
-                            MsgBox("Produto Não Localizado!", MsgBoxStyle.Information, "Orvenia Sistema de Gerenciamento")
+                            MsgBox("Erro ao Carregar os Produtos: " & ex.Message, MsgBoxStyle.Information, "Orvenia Sistema de Gerenciamento")
                             codigodoproduto.Text = ""
                             nomedoproduto.Text = ""
                             codigodoproduto.Focus()
@@ -496,7 +497,7 @@ Partial Public Class FormCaixa
                 Dim query As String
                 ' The OleDb parameter is positional, so the "?" name is ignored. Wrapping the code
                 ' in % matches any barcode that contains the typed text, and only the first row
-                ' returned is used.
+                ' returned is used; CodigoExatoPrimeiro puts an exact match first.
                 query = "SELECT * from Trecebermercadorias WHERE codbarras LIKE ?"
                 Dim command As OleDbCommand = New OleDbCommand(query, connection)
                 command.Parameters.AddWithValue("?", "%" & codigodoproduto.Text & "%")
@@ -504,6 +505,7 @@ Partial Public Class FormCaixa
 
                 Dim table As DataTable = New DataTable
                 adapter.Fill(table)
+                CodigoExatoPrimeiro(table, codigodoproduto.Text)
                 DataGridView10.DataSource = table
 
                 ' If the query returns no rows, Rows(0) throws. The Catch block then reports

@@ -171,8 +171,7 @@ Partial Public Class FormCaixa
                 Dim dr2 As OleDbDataReader = Nothing
 
                 ' This runs only after the fecharVenda2 dialog has closed. It adds every product
-                ' name from tprodutos to ListBox1, and any failure shows the same "not found"
-                ' message as a lookup.
+                ' name from tprodutos to ListBox1, cleared first, and any failure shows its error.
                 Using con As OleDbConnection = GetConnection()
                     Try
 
@@ -186,6 +185,7 @@ Partial Public Class FormCaixa
 
                         adaptador.Fill(dtst, "tprodutos")
 
+                        ListBox1.Items.Clear()
                         For Each row As DataRow In dtst.Tables("tprodutos").Rows
 
                             ListBox1.Items.Add(row("produtorecebido").ToString)
@@ -195,7 +195,7 @@ Partial Public Class FormCaixa
 
                     Catch ex As Exception
 
-                        MsgBox("Produto Não Localizado!", vbInformation, "Zenretor Sistema de Gerenciamento")
+                        MsgBox("Erro ao Carregar os Produtos: " & ex.Message, vbInformation, "Zenretor Sistema de Gerenciamento")
                         Me.codigodoproduto.Text = ""
                         Me.nomedoproduto.Text = ""
                         Me.codigodoproduto.Focus()
@@ -304,9 +304,11 @@ Partial Public Class FormCaixa
                 Dim adaptador As New OleDbDataAdapter(comando)
                 Dim dt As New DataTable
                 adaptador.Fill(dt)
+                CodigoExatoPrimeiro(dt, codigodoproduto.Text)
                 DataGridView10.DataSource = dt
 
 
+                ' An exact barcode match is moved to the first row by CodigoExatoPrimeiro.
                 ' The first matching row wins. Cells(2) is read as the product name and Cells(5)
                 ' as the unit price, so reordering the table's columns changes what is shown. With
                 ' no match, Rows(0) throws and the catch below reports "Produto Não Localizado!".

@@ -32,14 +32,14 @@ Public Class conf1
             Me.Conf1BindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SistemaDataSet)
             Me.Conf1TableAdapter.Fill(Me.SistemaDataSet.conf1)
-            MsgBox("Os Dados Atuais Foram Apagados, Pois o Sistema Não Permite Múltiplos Dados.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("Os Dados Atuais Foram Apagados, Pois o Sistema Não Permite Múltiplos Dados.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
 
             TextBox1.Text = ""
 
             EstabelecimentoTextBox.Focus()
             EstabelecimentoTextBox.Select()
         Else
-            MsgBox("Estes Dados Serão Usados Para Personalizar Seu Sistema.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("Estes Dados Serão Usados Para Personalizar Seu Sistema.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
             ' Gives the bound text boxes a blank row to type into. This row is not what gets
             ' saved; the INSERT reads the text boxes.
             Me.Conf1BindingSource.AddNew()
@@ -66,7 +66,11 @@ Public Class conf1
                     ' VB arrays take the upper index, so a 5000-byte file gives indices 0 to 4999.
                     Dim bytImgData(fs.Length - 1) As Byte
 
-                    fs.Read(bytImgData, 0, Convert.ToInt32(fs.Length))
+                    Try
+                        fs.Read(bytImgData, 0, Convert.ToInt32(fs.Length))
+                    Finally
+                        fs.Close()
+                    End Try
 
                     ' OleDb binds "?" placeholders by position and ignores parameter names, so the
                     ' Add calls must follow this column order.
@@ -86,6 +90,7 @@ Public Class conf1
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Return
             Finally
                 Conn.Close()
                 ' Runs whether or not the insert succeeded, so saving again needs a new logo pick.
@@ -103,8 +108,8 @@ Public Class conf1
 
     End Sub
     Private Sub btnLoadImage_Click(sender As Object, e As EventArgs) Handles btnLoadImage.Click
-        MsgBox("O Tamanho Recomendado é de 360px X 260px. Usando Imagens com Tamanhos e/ou Proporções Diferentes, o Sistema Redimensionará, Podendo Ocasionar Distorções.", 64, "Zenretor Sistema de Gerenciamento")
-        Button11.Enabled = True
+        MsgBox("O Tamanho Recomendado é de 360px X 260px. Usando Imagens com Tamanhos e/ou Proporções Diferentes, o Sistema Redimensionará, Podendo Ocasionar Distorções.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
+        Button11.Enabled = strImgName <> ""
         PCarregaImagemCliente()
     End Sub
 
@@ -114,15 +119,15 @@ Public Class conf1
             ofd.Filter = "Imagens Suportadas (*.jpg;*.bmp;*.gif)|*.jpg;*.bmp;*.gif"
             ofd.Title = "Zenretor Sistema de Gerenciamento - Carregar Logomarca do Cliente"
             If ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ImagemPictureBox.Image = New Bitmap(ofd.FileName)
                 strImgName = ofd.FileName
-                ImagemPictureBox.Image = New Bitmap(strImgName)
                 Button11.Enabled = True
                 btnLoadImage.Enabled = True
                 Button11.Focus()
                 Button11.Select()
             End If
         Catch ex As Exception
-            MsgBox("jpg, bmp e gif São os Formatos Desejados." & vbLf & "Erro ao Carregar a Imagem Desejada. Verifique o Formato da Imagem.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("jpg, bmp e gif São os Formatos Desejados." & vbLf & "Erro ao Carregar a Imagem Desejada. Verifique o Formato da Imagem.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
             Button11.Enabled = False
             btnLoadImage.Enabled = True
         End Try
@@ -132,7 +137,7 @@ Public Class conf1
         ' An empty field also fails IsNumeric, so tabbing past it shows the message.
         If IsNumeric(NdoCaixaTextBox.Text) = False Then
             NdoCaixaTextBox.Text = ""
-            MsgBox("Informação Necessária! Digite Apenas Números, Sem Pontos, Letras ou Símbolos.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("Informação Necessária! Digite Apenas Números, Sem Pontos, Letras ou Símbolos.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
             NdoCaixaTextBox.Select()
         End If
     End Sub
@@ -143,7 +148,7 @@ Public Class conf1
         TextBox1.Text = TextBox1.Text.Replace(".", "")
         If IsNumeric(TextBox1.Text) = False Then
             TextBox1.Text = ""
-            MsgBox("Informação Necessária! Digite Apenas Números, Sem Pontos, Letras ou Símbolos.", 64, "Zenretor Sistema de Gerenciamento")
+            MsgBox("Informação Necessária! Digite Apenas Números, Sem Pontos, Letras ou Símbolos.", MsgBoxStyle.Information, "Zenretor Sistema de Gerenciamento")
             TextBox1.Select()
         End If
     End Sub

@@ -36,6 +36,9 @@ Partial Public Class fecharVenda2
         ' Ln indexes FormCaixa.ListView1.Items alongside the For Each. It must go up exactly once
         ' per pass, in step with X.
         Ln = "0" '//LOOP QUE CONTA A LINHA DE ITEM
+        ' A later page resumes at the first item that did not fit (see CupomSemEspaco).
+        Ln = proximoItemCupom
+        X = proximoItemCupom + 1
 
         '----------------------- INICIO STRING DE FORMATAÇÃO DE MOEDA PARA PRECO DA --------------------------------------------------------------------
         Dim sf As New StringFormat '//  Instancia o StringFormat para desconto
@@ -82,6 +85,8 @@ Partial Public Class fecharVenda2
         '----------------------- AQUI INFORMAÇÕES PREENCHIDAS VINDO DO DATAGRIDVIEW RECUSO DMIN -------------------------------------------------------------------------------------------------------------
 
         For Each Item As ListViewItem In FormCaixa.ListView1.Items '//FOR PARA ITERAÇÃO DA LISTVIEW COMPLETA
+            If Item.Index < proximoItemCupom Then Continue For
+            If CupomSemEspaco(e, linhatotal, Me.Font.Height, Ln) Then Exit Sub
 
             ' The row reads FormCaixa.ListView1, not this form's ListView1. SubItems(0) is the
             ' code and SubItems(2) the description.
@@ -101,6 +106,7 @@ Partial Public Class fecharVenda2
             linhaquantidadetotal = linhatotal + 15  '//  USADO PARA AFASTAR O LINHATOTAL
             linhatotal = linhaquantidadetotal + 10  '//  USADO PARA AFASTAR O SUBTOTAL
         Next
+        If CupomSemEspaco(e, linhatotal, 143 + Me.Font.Height, Ln) Then Exit Sub
 
         '----------------------- TERMINA AS INFORMAÇÕES PREENCHIDAS VINDO DO DATAGRIDVIEW RECUSO DMIN -------------------------------------------------------------------------------------------------------------
         e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, linhaquantidadetotal) ' imprime uma linha de contorno do produto
@@ -156,7 +162,7 @@ Partial Public Class fecharVenda2
         e.Graphics.DrawString("FORMA DE PAGAMENTO: " & txtformapagamento.Text, New System.Drawing.Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 10, linhatotal)
         linhatotal = linhatotal + 8
 
-        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 10, linhaquantidadetotal) ' imprime uma linha de contorno do produto
+        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 10, linhatotal) ' imprime uma linha de contorno do produto
 
         linhatotal = linhatotal + 8
         e.Graphics.DrawString("- - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 10, linhatotal)
@@ -169,6 +175,7 @@ Partial Public Class fecharVenda2
         e.Graphics.DrawString("- - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 10, linhatotal)
 
         '----------------------- TERMINA AS INFORMAÇÕES DO DADOS DO BANCO DE DADOS -------------------------------------------------------------------------------------------------------------    
+        proximoItemCupom = 0
 
         idcaixa.Focus()  '// FOCO VOLTAR PARA WRITE
     End Sub
@@ -197,17 +204,20 @@ Partial Public Class fecharVenda2
 
                 ' Each item gets its own connection, which the Using disposes at the end of the
                 ' pass.
+                Dim localizado As Boolean = False
                 Using conn As OleDbConnection = mdl.GetConnection
                     Try
                         conn.Open() '//  ABRE CONEXAO
                         Dim strsql As String = "SELECT * from Trecebermercadorias WHERE codbarras LIKE @codbarras" '// CONSULTA FEITA A TABELA
                         Dim com As New OleDbCommand(strsql, conn) '// COMANDO DE CONSULTA DE SQL PASSANDO A STRING SQL E A CONEXAO DE UNIÃO DE DADOS
                         ' With % on both sides, LIKE matches any barcode that contains the text.
-                        ' When several rows match, only Rows(0) is used below.
+                        ' When several rows match, only Rows(0) is used below, and
+                        ' CodigoExatoPrimeiro puts an exact match first, as the till did.
                         com.Parameters.AddWithValue("@codbarras", "%" & ListView1.Items(ln).SubItems(1).Text & "%")
                         Dim da As New System.Data.OleDb.OleDbDataAdapter(com) '// REALIZA A UNIÃO COM O LOAD PORÉM PRECISAMOS ARMAZERA EM UMA DATA TABLE, PARTIMOS DO PRINCIPIO QUE É A UNIÃO NA VARIÁVEL 
                         Dim dt As New DataTable '// VARIÁVEL DO TIPO DATATABLE 
                         da.Fill(dt) '// DESPEJANDO TODA UNIÃO DE DADOS DEPOIS DE TRABALHADO PARA VARIÁVEL JÁ EM FORMA DE TABELA
+                        CodigoExatoPrimeiro(dt, ListView1.Items(ln).SubItems(1).Text)
                         ' The counts are read back from the grid by column position. Cells(11) and
                         ' Cells(12) depend on the column order that SELECT * returns from
                         ' Trecebermercadorias.
@@ -221,6 +231,7 @@ Partial Public Class fecharVenda2
                         ' and stock becomes 17.
                         quantidadevendida = quantidadevendida + ListView1.Items(ln).SubItems(4).Text
                         quantidadeestoque = quantidadeestoque - ListView1.Items(ln).SubItems(4).Text '//Pega o numero total de entrada somando com o valor que esta explodindo a quantidade em estoque
+                        localizado = True
 
 
                     Catch ex As Exception
@@ -229,25 +240,27 @@ Partial Public Class fecharVenda2
                     Finally
 
 
-                        Try
-                            ' Rows are written back by idproduto, the value from SubItems(0),
-                            ' while the lookup above used the barcode from SubItems(1).
-                            Dim strupdatevendido As String = "update Trecebermercadorias set quantidadevendida=@calcvendida, quantdadeestoque=@calcestoque where idproduto=@idproduto"
-                            Dim com6 As New OleDbCommand(strupdatevendido, conn)
-                            ' OleDb binds parameters by position, not by name, so these three
-                            ' AddWithValue calls must stay in the same order as the placeholders
-                            ' in the SQL.
-                            com6.Parameters.AddWithValue("@calcvendida", quantidadevendida)
-                            com6.Parameters.AddWithValue("@calcestoque", quantidadeestoque)
-                            com6.Parameters.AddWithValue("@idproduto", idproduto)
-                            ' Both counts are written by a single statement, so sold and stock are
-                            ' always updated together for the row.
-                            com6.ExecuteNonQuery()
+                        If localizado Then
+                            Try
+                                ' Rows are written back by idproduto, the value from SubItems(0),
+                                ' while the lookup above used the barcode from SubItems(1).
+                                Dim strupdatevendido As String = "update Trecebermercadorias set quantidadevendida=@calcvendida, quantdadeestoque=@calcestoque where idproduto=@idproduto"
+                                Dim com6 As New OleDbCommand(strupdatevendido, conn)
+                                ' OleDb binds parameters by position, not by name, so these three
+                                ' AddWithValue calls must stay in the same order as the placeholders
+                                ' in the SQL.
+                                com6.Parameters.AddWithValue("@calcvendida", quantidadevendida)
+                                com6.Parameters.AddWithValue("@calcestoque", quantidadeestoque)
+                                com6.Parameters.AddWithValue("@idproduto", idproduto)
+                                ' Both counts are written by a single statement, so sold and stock are
+                                ' always updated together for the row.
+                                com6.ExecuteNonQuery()
 
-                        Catch ex As Exception
-                            MsgBox("Produto Não Localizado!", MsgBoxStyle.Information, "Contoso Sistema de Gerenciamento")
-                        Finally
-                        End Try
+                            Catch ex As Exception
+                                MsgBox("Erro ao atualizar o estoque do produto " & idproduto & ": " & ex.Message, MsgBoxStyle.Critical, "Contoso Sistema de Gerenciamento")
+                            Finally
+                            End Try
+                        End If
 
                         conn.Close()
                     End Try
@@ -314,6 +327,8 @@ Partial Public Class fecharVenda2
         X = "001" '//  CONTADOR DE ITENS LISTADOS NO DATAGRID
 
         Ln = "0" '//LOOP QUE CONTA A LINHA DE ITEM
+        Ln = proximoItemCupom
+        X = proximoItemCupom + 1
 
         '----------------------- INICIO STRING DE FORMATAÇÃO DE MOEDA PARA PRECO DA --------------------------------------------------------------------
         Dim sf As New StringFormat '//  Instancia o StringFormat para desconto
@@ -350,6 +365,8 @@ Partial Public Class fecharVenda2
 
         '----------------------- AQUI FOR LOOP PARA LISTVIEW IMPRIMIR TODOS OS ITENS SELECIONADOS OU ALTERADOS -------------------------------------------------------------------------------------------------------------
         For Each Item As ListViewItem In FormCaixa.ListView1.Items '//FOR PARA ITERAÇÃO DA LISTVIEW COMPLETA
+            If Item.Index < proximoItemCupom Then Continue For
+            If CupomSemEspaco(e, y2, Me.Font.Height, Ln) Then Exit Sub
 
             ' This layout starts item rows at X 20, where the laser layout starts at 10.
             e.Graphics.DrawString(X & "  " & FormCaixa.ListView1.Items(Ln).SubItems(0).Text & "  " & StrConv(FormCaixa.ListView1.Items(Ln).SubItems(2).Text, VbStrConv.Uppercase, 0), New System.Drawing.Font("Microsoft Sans Serif", 7, FontStyle.Regular), Brushes.Black, 20, y)
@@ -363,6 +380,7 @@ Partial Public Class fecharVenda2
             y = y2 + 20
             y2 = y + 15
         Next
+        If CupomSemEspaco(e, y2, 168 + Me.Font.Height, Ln) Then Exit Sub
         e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, y) ' linha de separação
         e.Graphics.DrawString("VALOR TOTAL A PAGAR", New System.Drawing.Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, y2)
         ' The amount due is right-aligned on the same row as its label.
@@ -394,7 +412,7 @@ Partial Public Class fecharVenda2
         y2 = y2 + 15
 
 
-        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, y) ' linha de separação
+        e.Graphics.DrawString(" - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 9, FontStyle.Regular), Brushes.Black, 20, y2) ' linha de separação
 
 
         ' Together with the 15 added above, the short separator sits 23 below the instalment line.
@@ -409,6 +427,7 @@ Partial Public Class fecharVenda2
         y2 = y2 + 15
         e.Graphics.DrawString("- - - - - - - - - - - - - -", New System.Drawing.Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, 20, y2)
         '----------------------- TERMINA AS INFORMAÇÕES DO DADOS DO BANCO DE DADOS -------------------------------------------------------------------------------------------------------------
+        proximoItemCupom = 0
 
         idcaixa.Focus() '//  FOCO USUARIO MAIS LEITOR
 

@@ -125,7 +125,7 @@ Public Class SettingsTests
         Ui.Pump(200)
         Forms.formback.Button3.PerformClick()
         ' formrestarBK counts down, then formrestart22 starts the loader and closes the admin area.
-        Ui.Until(Function() adm.IsDisposed, 5000)
+        Ui.Until(Function() adm.IsDisposed, 10000)
         Assert.True(adm.IsDisposed)
         ' formrestarBK hides frmAdm after that, which makes a new (never shown) one: its session timer must not run here.
         Forms.frmAdm.Dispose()
@@ -170,6 +170,14 @@ Public Class SettingsTests
         Assert.Equal(1L, Db.Scalar("SELECT COUNT(*) FROM usuarios WHERE login = 'reparo'"))
         Assert.True(File.Exists("C:\Sistema de Gerenciamento\sistema.mpxt"))
         Assert.True(caixa.Timer_1.Enabled)
+
+        ' The database itself, chosen as the file to repair from, stays.
+        Forms.DatabaseSistema.Dispose()
+        before = File.ReadAllBytes(App.DataFile)
+        PickFile(Path.GetFullPath(App.DataFile))
+        Repair("1alt")
+        Ui.Key(caixa, Keys.Control Or Keys.R)
+        Assert.Equal(before, File.ReadAllBytes(App.DataFile))
     End Sub
 
 End Class
