@@ -42,12 +42,9 @@ Public Class impressao
                     y_alt += 25
                 Else
                     total_de_linhas_por_pagina = cont_linhas
-                    If y_alt >= 900 Then
-                        linha_atual = itens
-                        e.HasMorePages = True
-                        Exit For
-                    End If
-                    y_alt = 295
+                    linha_atual = itens
+                    e.HasMorePages = True
+                    Exit For
                 End If
 
                 cont_linhas += 1
