@@ -278,6 +278,18 @@ Partial Public Class fecharVenda2
             ' until the dialog closes.
             If txtformapagamento.Text = "Crédito" Then
                 parcelas.ShowDialog()
+                ' A cancelled dialog (-1) saves nothing: the layout is restored, as F3 does, and the
+                ' amount can be typed again.
+                If parcelas.TextBox1.Text = -1 Then
+                    lbltroco.Visible = False
+                    Panel6.Visible = False
+                    txttroco.Visible = False
+                    Panel1.Visible = False
+                    GroupBox1.Visible = True
+                    txtrecebido.ReadOnly = False
+                    volta()
+                    Exit Sub
+                End If
                 ' For credit the received field is overwritten with the sale total.
                 txtrecebido.Text = txtvalor1.Text
 

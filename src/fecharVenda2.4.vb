@@ -348,6 +348,18 @@ Partial Public Class fecharVenda2
                 ' This opens as a modal dialog. The instalment count is read from
                 ' parcelas.TextBox1 only after it closes.
                 parcelas.ShowDialog()
+                ' A cancelled dialog (-1) saves nothing: the layout is restored, as F3 does, and the
+                ' amount can be typed again.
+                If parcelas.TextBox1.Text = -1 Then
+                    lbltroco.Visible = False
+                    Panel6.Visible = False
+                    txttroco.Visible = False
+                    Panel1.Visible = False
+                    GroupBox1.Visible = True
+                    txtrecebido.ReadOnly = False
+                    volta()
+                    Exit Sub
+                End If
 
 
                 ' For credit, the received field is set to exactly the sale total.

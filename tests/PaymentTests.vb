@@ -200,15 +200,21 @@ Public Class PaymentTests
     <Fact>
     Public Sub CreditTypedAfterACancelledCardDialogStoresOneReceivablePerInstalment()
         Dim cx = OpenSale()
-        OnDialog("parcelas", Sub(d) CType(d, parcelas).Button2.PerformClick())
+        For i = 1 To 3
+            OnDialog("parcelas", Sub(d) CType(d, parcelas).Button2.PerformClick())
+        Next
         ThreeInstalments()
+        ' Cancelled at F2, then after the amount with Ctrl and with Enter: each cancel goes back to the amount.
         Pay(cx, Sub(f)
                     Ui.Key(f.txtrecebido, Keys.F2)
-                    Ui.Pump(200)
-                    f.txtrecebido.Text = "17,75"
-                    Ui.Key(f.txtrecebido, Keys.Enter)
+                    For Each k In {Keys.ControlKey, Keys.Enter, Keys.Enter}
+                        Ui.Pump(200)
+                        f.txtrecebido.Text = "17,75"
+                        Ui.Key(f.txtrecebido, k)
+                    Next
                     Ui.Key(f.idcaixa, Keys.Enter)
                 End Sub)
+        Assert.Equal({"17,75|3"}, Texts("SELECT valor, parcelas FROM tvendas"))
         Assert.Equal({"Parcela 1 de 3|5,91", "Parcela 2 de 3|5,92", "Parcela 3 de 3|5,92"}, Texts("SELECT parcelas, valor FROM tvendas2 ORDER BY idvenda"))
         Assert.Equal({"5,91", "5,92", "5,92"}, Texts("SELECT valorliquido FROM tcontas ORDER BY cod"))
     End Sub
